@@ -1,0 +1,18 @@
+namespace UiPath
+{
+    public static class MapFilePathToActivity_93063903935340c8aab522ec692cb083
+    {
+        public static System.Activities.Activity MapFilePathToActivity(string relativePath)
+        {
+            // Doubled backslashes collapse first, then all become forward slashes, so "a\\\\b" and
+            // "a\\b" both match as "a/b".
+            relativePath = relativePath?.Replace("\\\\", "\\").Replace('\\', '/');
+            if (relativePath == "Main.xaml") {
+                // Creates the workflow by assembly and type name; Unwrap yields the instance from
+                // the returned handle.
+                return (System.Activities.Activity)System.Activator.CreateInstance("WelbeRo_Main", "WelbeRo.Main").Unwrap();
+            }
+            return null;
+        }
+    }
+}

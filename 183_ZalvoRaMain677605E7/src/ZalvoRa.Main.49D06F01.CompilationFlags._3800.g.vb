@@ -1,0 +1,3 @@
+Public Module CompilationFlags
+    Public Const EnableCurrentDirectoryWrapper As Boolean = True
+End Module
