@@ -231,7 +231,7 @@ Public Class Main_Expressions
     Public Function CanExecuteExpression(ByVal expressionText As String, _
                                            ByVal isReference As Boolean, _
                                            ByVal locations As IList(Of LocationReference), _
-                                           ByRef expressionId As Int32) As Boolean Implements System.Activities.XamlIntegration.ICompiledExpressionRoot.CanExecuteExpression
+                                           ByRef expressionId As Int32) As Boolean
         Throw New NotImplementedException
     End Function
 
