@@ -7,7 +7,7 @@ namespace UiPath {
             relativePath = relativePath?.Replace("\\\\", "\\").Replace('\\', '/');
             if ("Main.xaml" == relativePath) {
                 // Creates a new workflow instance on every call, loaded by assembly and type name.
-                return (System.Activities.Activity)(Activator.CreateInstance(@"JALRALOR UiPath_Intégration_code_VB_Net_Main", @"ZalvoRo_Intégration_code_VB_Net.Main").Unwrap());
+                return (System.Activities.Activity)(Activator.CreateInstance(@"JALRALOR UiPath_Intégration_code_VB_Net_Main", @"CallaTix.Main").Unwrap());
             }
             return null;
         }
