@@ -502,11 +502,9 @@ Implements System.Activities.XamlIntegration.ICompiledExpressionRoot
             expressionId = 5
             Return true
         End If
-        ' This text has two spaces after the first '+'. The workflow's expression must contain
-        ' exactly that spacing for this entry to match.
         If ((isReference = false)  _
                     AndAlso ((type Is GetType(System.Int32)) _
-                    AndAlso ((expressionText = "cumulCAFrance +  cumulCAFrance + CInt(secteur(""CA""))") _
+                    AndAlso ((expressionText = "cumulCAFrance + CInt(secteur(""CA""))") _
                     AndAlso (Main_Expressions_TypedDataContext3_ForReadOnly.Validate(locations, true, 0) = true)))) Then
             expressionId = 6
             Return true
@@ -2018,7 +2016,7 @@ Implements System.Activities.XamlIntegration.ICompiledExpressionRoot
         Friend Function __Expr6GetTree() As System.Linq.Expressions.Expression
             ' This is the tree form of __Expr6Get. InvokeExpression evaluates the method, while
             ' GetExpressionTreeForExpression hands out this tree, so any edit must go to both.
-            Dim exprTree As System.Linq.Expressions.Expression(Of System.Func(Of System.Int32)) = (Function() (cumulCAFrance + cumulCAFrance + CType(secteur("CA"),Integer)))
+            Dim exprTree As System.Linq.Expressions.Expression(Of System.Func(Of System.Int32)) = (Function() (cumulCAFrance + CType(secteur("CA"),Integer)))
             Return MyBase.RewriteExpressionTree(exprTree)
         End Function
         
@@ -2027,7 +2025,7 @@ Implements System.Activities.XamlIntegration.ICompiledExpressionRoot
             ' CType converts the CA cell to Integer from a string or another number type. A DBNull
             ' cell or non-numeric text throws InvalidCastException. A fractional value is rounded
             ' half to even, so 2.5 becomes 2 and 3.5 becomes 4.
-            Return (Me.cumulCAFrance + Me.cumulCAFrance + CType(Me.secteur("CA"),Integer))
+            Return (Me.cumulCAFrance + CType(Me.secteur("CA"),Integer))
         End Function
         
         Public Function ValueType___Expr6Get() As System.Int32
