@@ -180,13 +180,12 @@ namespace QuadaRa{
                     // parsed from ExpressionText at run time. If it is missing, the workflow
                     // cannot evaluate "mois" or the message texts as compiled code. It must be
                     // registered on this instance before the workflow runs.
-                    CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new QuadaRa.Namespace_fbb5.Main_Expressions(this));
+                    CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_fbb5.Main_Expressions(this));
             }
             // method with the actual implementation
             private System.Activities.Activity GetImplementation() {
                 IdRefDictionary = new Dictionary<object,string>(ConstructorIdRefDictionary);
                 return (System.Activities.Statements.Sequence)(Init(new System.Activities.Statements.Sequence() {
-                    DisplayName = "Détermination du nom du mois",
                     Variables = {new Variable<System.Int32>("mois")},
                     Activities = {(UiPath.Core.Activities.InputDialog)(Init(new UiPath.Core.Activities.InputDialog() {
                         Title = new System.Activities.InArgument<System.String>(new System.Activities.Expressions.Literal<System.String>() { Value = "Numéro du mois" , DisplayName = "Literal<String>" } ),
