@@ -130,7 +130,7 @@ namespace BraroTro
                     new System.Activities.Expressions.AssemblyReference() {
                         AssemblyName = new System.Reflection.AssemblyName("UiPath.Workflow")}});
             this.Implementation = () => this.GetImplementation();
-            System.Activities.Expressions.CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new BraroTro.Namespace_c2rq0kiuz5.Composant_PGCD_Expressions(this));
+            System.Activities.Expressions.CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_c2rq0kiuz5.Composant_PGCD_Expressions(this));
         }
 
         /// <summary>

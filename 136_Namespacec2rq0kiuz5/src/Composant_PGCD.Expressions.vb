@@ -392,7 +392,7 @@ Public Class Composant_PGCD_Expressions
     End Function
 
     <CodeDom.Compiler.GeneratedCodeAttribute("UiPath.Workflow", "6.0.0.0"), System.ComponentModel.BrowsableAttribute(False), System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)> _
-    Public Function CanExecuteExpression(ByVal expressionText As String, ByVal isReference As Boolean, ByVal locations As IList(Of LocationReference), ByRef expressionId As Integer) As Boolean Implements ICompiledExpressionRoot.CanExecuteExpression
+    Public Function CanExecuteExpression(ByVal expressionText As String, ByVal isReference As Boolean, ByVal locations As IList(Of LocationReference), ByRef expressionId As Integer) As Boolean
         ' Matching always needs the expected result type, and this overload always throws
         ' NotImplementedException.
         Throw New NotImplementedException()
