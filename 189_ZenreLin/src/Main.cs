@@ -56,6 +56,7 @@ namespace ZenreLin
             // The tree is built lazily on first request of Implementation, after the namespace and
             // reference settings above are attached to this instance.
             Implementation = CreateWorkflow;
+            CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_wctorovly5.Main_Expressions(this));
         }
 
         private Activity CreateWorkflow()
