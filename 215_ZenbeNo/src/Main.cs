@@ -15,6 +15,7 @@ using Microsoft.VisualBasic.CompilerServices;
 using Microsoft.VisualBasic.Activities;
 using UiPath.Core;
 using UiPath.Core.Activities;
+using Activity = System.Activities.Activity;
 
 namespace ZenbeNo
 {
@@ -93,7 +94,7 @@ namespace ZenbeNo
             base.Implementation = new System.Func<Activity>(getImplementation);
             // Compiled expressions are bound to this root so that the VB texts resolve against the
             // compiled Main_Expressions class.
-            CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_ed18.Main_Expressions(this));
+            CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_tdviw03l91.Main_Expressions(this));
         }
 		
         /// <summary>
