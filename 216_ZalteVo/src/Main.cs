@@ -110,7 +110,7 @@ namespace ZalteVo
             // Registers the generated class that evaluates the VB expression strings below.
             // Without it, the expressions would need compiling at run time against the namespaces
             // and references set above.
-            global::System.Activities.Expressions.CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new ZalteVo_Expressions_Main.Main_Expressions(this));
+            global::System.Activities.Expressions.CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_eda3.Main_Expressions(this));
         }
         private global::System.Activities.Activity GetImplementation()
         {
