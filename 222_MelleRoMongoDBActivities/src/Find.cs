@@ -108,7 +108,7 @@ namespace MelleRo.MongoDB.Activities
 
             if (Query == null)
             {
-                metadata.AddValidationError(string.Format(Resources.ValidationMissingQuery_Error, nameof(Query)));
+                metadata.AddValidationError(string.Format(Resources.ValidationValue_Error, nameof(Query)));
             }
 
             base.CacheMetadata(metadata);
