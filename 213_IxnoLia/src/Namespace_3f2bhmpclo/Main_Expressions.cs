@@ -1,0 +1,569 @@
+using System;
+using System.Activities;
+using System.Activities.Expressions;
+using System.Activities.XamlIntegration;
+using System.CodeDom.Compiler;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Linq;
+using System.Linq.Expressions;
+using System.Runtime.CompilerServices;
+using Microsoft.VisualBasic.CompilerServices;
+using MongoDB.Driver;
+namespace Namespace_3f2bhmpclo
+{
+	public class Main_Expressions : ICompiledExpressionRoot
+	{
+		#region Private Members
+
+		private Activity rootActivity;
+		private object dataContextActivities;
+		private bool forImplementation;
+
+		#endregion
+
+		#region Constructors
+
+		public Main_Expressions(Activity rootActivity)
+		{
+			forImplementation = true;
+			if (rootActivity == null)
+			{
+				throw new ArgumentNullException("rootActivity");
+			}
+			this.rootActivity = rootActivity;
+		}
+
+		#endregion
+
+		#region ICompiledExpressionRoot Members
+
+		[GeneratedCode("UiPath.Workflow", "6.0.0.0")]
+		[Browsable(false)]
+		[EditorBrowsable(EditorBrowsableState.Never)]
+		public string GetLanguage()
+		{
+			return "VB";
+		}
+
+		[GeneratedCode("UiPath.Workflow", "6.0.0.0")]
+		[Browsable(false)]
+		[EditorBrowsable(EditorBrowsableState.Never)]
+		public object InvokeExpression(
+			int expressionId,
+			IList<LocationReference> locations,
+			ActivityContext activityContext)
+		{
+			if (dataContextActivities == null)
+			{
+				dataContextActivities = Main_Expressions_TypedDataContext0_ForReadOnly.GetDataContextActivitiesHelper(
+					rootActivity, forImplementation);
+			}
+			object result;
+			if (expressionId == 0)
+			{
+				var cachedCompiledDataContext =
+					Main_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(dataContextActivities,
+						activityContext, rootActivity, forImplementation, 1);
+				if (cachedCompiledDataContext[0] == null)
+				{
+					cachedCompiledDataContext[0] = new Main_Expressions_TypedDataContext2_ForReadOnly(locations, activityContext, true);
+				}
+				var __dataContext = (Main_Expressions_TypedDataContext2_ForReadOnly) cachedCompiledDataContext[0];
+				result = __dataContext.ValueType___Expr0Get();
+			}
+			else
+			{
+				result = null;
+			}
+			return result;
+		}
+
+		[GeneratedCode("UiPath.Workflow", "6.0.0.0")]
+		[Browsable(false)]
+		[EditorBrowsable(EditorBrowsableState.Never)]
+		public object InvokeExpression(int expressionId, IList<Location> locations)
+		{
+			object result;
+			if (expressionId == 0)
+			{
+				var __dataContext = new Main_Expressions_TypedDataContext2_ForReadOnly(locations, true);
+				result = __dataContext.ValueType___Expr0Get();
+			}
+			else
+			{
+				result = null;
+			}
+			return result;
+		}
+
+		[GeneratedCode("UiPath.Workflow", "6.0.0.0")]
+		[Browsable(false)]
+		[EditorBrowsable(EditorBrowsableState.Never)]
+		public bool CanExecuteExpression(
+			Type type,
+			string expressionText,
+			bool isReference,
+			IList<LocationReference> locations,
+			ref int expressionId)
+		{
+			if (!isReference && type == typeof(object) && Operators.CompareString(expressionText,
+					"\"Suppression de la collection 'voitures_sport_FRA' terminée\"", false) == 0 &&
+			    Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))
+			{
+				expressionId = 0;
+				return true;
+			}
+			expressionId = -1;
+			return false;
+		}
+
+		[GeneratedCode("UiPath.Workflow", "6.0.0.0")]
+		[Browsable(false)]
+		[EditorBrowsable(EditorBrowsableState.Never)]
+		public IList<string> GetRequiredLocations(int expressionId)
+		{
+			return new List<string>();
+		}
+
+		[GeneratedCode("UiPath.Workflow", "6.0.0.0")]
+		[Browsable(false)]
+		[EditorBrowsable(EditorBrowsableState.Never)]
+		public Expression GetExpressionTreeForExpression(
+			int expressionId,
+			IList<LocationReference> locationReferences)
+		{
+			Expression result;
+			if (expressionId == 0)
+			{
+				var __dataContext = new Main_Expressions_TypedDataContext2_ForReadOnly(locationReferences);
+				result = __dataContext.__Expr0GetTree();
+			}
+			else
+			{
+				result = null;
+			}
+			return result;
+		}
+
+		#endregion
+
+		#region Private Typed Data Context
+		[GeneratedCode("UiPath.Workflow", "6.0.0.0")]
+		[Browsable(false)]
+		[EditorBrowsable(EditorBrowsableState.Never)]
+		private class Main_Expressions_TypedDataContext0 : CompiledDataContext
+		{
+			#region Private Cached Locations Members
+			private int locationsOffset;
+			// Property Count Member
+			private static int expectedLocationsCount;
+			#endregion
+
+			#region Constructors
+			public Main_Expressions_TypedDataContext0(IList<LocationReference> locations,
+				ActivityContext activityContext, bool computelocationsOffset) : base(locations, activityContext)
+			{
+				if (computelocationsOffset) SetLocationsOffset(locations.Count - expectedLocationsCount);
+			}
+
+			public Main_Expressions_TypedDataContext0(IList<Location> locations, bool computelocationsOffset)
+				: base(locations)
+			{
+				if (computelocationsOffset) SetLocationsOffset(locations.Count - expectedLocationsCount);
+			}
+
+			public Main_Expressions_TypedDataContext0(IList<LocationReference> locationReferences)
+				: base(locationReferences)
+			{
+			}
+			#endregion
+
+			#region Protected Cached Locations Members
+			internal static object GetDataContextActivitiesHelper(Activity compiledRoot, bool forImplementation)
+			{
+				return CompiledDataContext.GetDataContextActivities(compiledRoot, forImplementation);
+			}
+
+			internal static CompiledDataContext[] GetCompiledDataContextCacheHelper(object dataContextActivities, ActivityContext activityContext,
+				Activity compiledRoot, bool forImplementation, int compiledDataContextCount)
+			{
+				return CompiledDataContext.GetCompiledDataContextCache(dataContextActivities, activityContext, compiledRoot,
+					forImplementation, compiledDataContextCount);
+			}
+
+			public virtual void SetLocationsOffset(int locationsOffsetValue)
+			{
+				locationsOffset = locationsOffsetValue;
+			}
+			#endregion
+
+			#region Private Cached Locations Members
+			public static bool Validate(IList<LocationReference> locationReferences,
+				bool validateLocationCount, int offset)
+			{
+				if (validateLocationCount && locationReferences.Count < 0)
+				{
+					return false;
+				}
+				expectedLocationsCount = 0;
+
+				return true;
+			}
+			#endregion
+		}
+
+		[GeneratedCode("UiPath.Workflow", "6.0.0.0")]
+		[Browsable(false)]
+		[EditorBrowsable(EditorBrowsableState.Never)]
+		private class Main_Expressions_TypedDataContext0_ForReadOnly : CompiledDataContext
+		{
+			#region Private Cached Locations Members
+			private int locationsOffset;
+			// Property Count Member
+			private static int expectedLocationsCount;
+			#endregion
+
+			#region Constructors
+			public Main_Expressions_TypedDataContext0_ForReadOnly(IList<LocationReference> locations,
+				ActivityContext activityContext, bool computelocationsOffset) : base(locations, activityContext)
+			{
+				if (computelocationsOffset) SetLocationsOffset(locations.Count - expectedLocationsCount);
+			}
+
+			public Main_Expressions_TypedDataContext0_ForReadOnly(IList<Location> locations, bool computelocationsOffset)
+				: base(locations)
+			{
+				if (computelocationsOffset) SetLocationsOffset(locations.Count - expectedLocationsCount);
+			}
+
+			public Main_Expressions_TypedDataContext0_ForReadOnly(IList<LocationReference> locationReferences)
+				: base(locationReferences)
+			{
+			}
+			#endregion
+
+			#region Protected Cached Locations Members
+			internal static object GetDataContextActivitiesHelper(Activity compiledRoot, bool forImplementation)
+			{
+				return CompiledDataContext.GetDataContextActivities(compiledRoot, forImplementation);
+			}
+
+			internal static CompiledDataContext[] GetCompiledDataContextCacheHelper(object dataContextActivities, ActivityContext activityContext,
+				Activity compiledRoot, bool forImplementation, int compiledDataContextCount)
+			{
+				return CompiledDataContext.GetCompiledDataContextCache(dataContextActivities, activityContext, compiledRoot,
+					forImplementation, compiledDataContextCount);
+			}
+
+			public virtual void SetLocationsOffset(int locationsOffsetValue)
+			{
+				locationsOffset = locationsOffsetValue;
+			}
+			#endregion
+
+			#region Private Cached Locations Members
+			public static bool Validate(IList<LocationReference> locationReferences,
+				bool validateLocationCount, int offset)
+			{
+				if (validateLocationCount && locationReferences.Count < 0)
+				{
+					return false;
+				}
+				expectedLocationsCount = 0;
+
+				return true;
+			}
+			#endregion
+		}
+
+		[GeneratedCode("UiPath.Workflow", "6.0.0.0")]
+		[Browsable(false)]
+		[EditorBrowsable(EditorBrowsableState.Never)]
+		private class Main_Expressions_TypedDataContext1 : Main_Expressions_TypedDataContext0
+		{
+			#region Private Cached Locations Members
+			private int locationsOffset;
+			// Property Count Member
+			private static int expectedLocationsCount;
+			#endregion
+
+			#region Constructors
+			public Main_Expressions_TypedDataContext1(IList<LocationReference> locations,
+				ActivityContext activityContext, bool computelocationsOffset) : base(locations, activityContext, false)
+			{
+				if (computelocationsOffset) SetLocationsOffset(locations.Count - expectedLocationsCount);
+			}
+
+			public Main_Expressions_TypedDataContext1(IList<Location> locations, bool computelocationsOffset)
+				: base(locations, false)
+			{
+				if (computelocationsOffset) SetLocationsOffset(locations.Count - expectedLocationsCount);
+			}
+
+			public Main_Expressions_TypedDataContext1(IList<LocationReference> locationReferences)
+				: base(locationReferences)
+			{
+			}
+			#endregion
+
+			#region Protected Cached Locations Members
+			internal static new CompiledDataContext[] GetCompiledDataContextCacheHelper(object dataContextActivities, ActivityContext activityContext,
+				Activity compiledRoot, bool forImplementation, int compiledDataContextCount)
+			{
+				return CompiledDataContext.GetCompiledDataContextCache(dataContextActivities, activityContext, compiledRoot,
+					forImplementation, compiledDataContextCount);
+			}
+
+			public virtual new void SetLocationsOffset(int locationsOffsetValue)
+			{
+				locationsOffset = locationsOffsetValue;
+				base.SetLocationsOffset(locationsOffset);
+			}
+			#endregion
+
+			#region Private Cached Locations Members
+			public static new bool Validate(IList<LocationReference> locationReferences,
+				bool validateLocationCount, int offset)
+			{
+				if (validateLocationCount && locationReferences.Count < 0)
+				{
+					return false;
+				}
+				expectedLocationsCount = 0;
+				return Main_Expressions_TypedDataContext0.Validate(locationReferences, false, offset);
+			}
+			#endregion
+		}
+
+		[GeneratedCode("UiPath.Workflow", "6.0.0.0")]
+		[Browsable(false)]
+		[EditorBrowsable(EditorBrowsableState.Never)]
+		private class Main_Expressions_TypedDataContext1_ForReadOnly : Main_Expressions_TypedDataContext0_ForReadOnly
+		{
+			#region Private Cached Locations Members
+			private int locationsOffset;
+			// Property Count Member
+			private static int expectedLocationsCount;
+			#endregion
+
+			#region Constructors
+			public Main_Expressions_TypedDataContext1_ForReadOnly(IList<LocationReference> locations,
+				ActivityContext activityContext, bool computelocationsOffset) : base(locations, activityContext, false)
+			{
+				if (computelocationsOffset) SetLocationsOffset(locations.Count - expectedLocationsCount);
+			}
+
+			public Main_Expressions_TypedDataContext1_ForReadOnly(IList<Location> locations, bool computelocationsOffset)
+				: base(locations, false)
+			{
+				if (computelocationsOffset) SetLocationsOffset(locations.Count - expectedLocationsCount);
+			}
+
+			public Main_Expressions_TypedDataContext1_ForReadOnly(IList<LocationReference> locationReferences)
+				: base(locationReferences)
+			{
+			}
+			#endregion
+
+			#region Protected Cached Locations Members
+			internal static new CompiledDataContext[] GetCompiledDataContextCacheHelper(object dataContextActivities, ActivityContext activityContext,
+				Activity compiledRoot, bool forImplementation, int compiledDataContextCount)
+			{
+				return CompiledDataContext.GetCompiledDataContextCache(dataContextActivities, activityContext, compiledRoot,
+					forImplementation, compiledDataContextCount);
+			}
+
+			public virtual new void SetLocationsOffset(int locationsOffsetValue)
+			{
+				locationsOffset = locationsOffsetValue;
+				base.SetLocationsOffset(locationsOffset);
+			}
+			#endregion
+
+			#region Private Cached Locations Members
+			public static new bool Validate(IList<LocationReference> locationReferences,
+				bool validateLocationCount, int offset)
+			{
+				if (validateLocationCount && locationReferences.Count < 0)
+				{
+					return false;
+				}
+				expectedLocationsCount = 0;
+				return Main_Expressions_TypedDataContext0_ForReadOnly.Validate(locationReferences, false, offset);
+			}
+			#endregion
+		}
+
+		[GeneratedCode("UiPath.Workflow", "6.0.0.0")]
+		[Browsable(false)]
+		[EditorBrowsable(EditorBrowsableState.Never)]
+		private class Main_Expressions_TypedDataContext2 : Main_Expressions_TypedDataContext1
+		{
+			#region Private Cached Locations Members
+			private int locationsOffset;
+			// Property Count Member
+			private static int expectedLocationsCount;
+			#endregion
+
+			#region Constructors
+			public Main_Expressions_TypedDataContext2(IList<LocationReference> locations,
+				ActivityContext activityContext, bool computelocationsOffset) : base(locations, activityContext, false)
+			{
+				if (computelocationsOffset) SetLocationsOffset(locations.Count - expectedLocationsCount);
+			}
+
+			public Main_Expressions_TypedDataContext2(IList<Location> locations, bool computelocationsOffset)
+				: base(locations, false)
+			{
+				if (computelocationsOffset) SetLocationsOffset(locations.Count - expectedLocationsCount);
+			}
+
+			public Main_Expressions_TypedDataContext2(IList<LocationReference> locationReferences)
+				: base(locationReferences)
+			{
+			}
+			#endregion
+
+			#region Protected Cached Locations Members
+			protected MongoClient MongoClient
+			{
+				get { return (MongoClient) GetVariableValue(0 + locationsOffset); }
+
+				set { SetVariableValue(0 + locationsOffset, value); }
+			}
+
+			internal static new CompiledDataContext[] GetCompiledDataContextCacheHelper(object dataContextActivities, ActivityContext activityContext,
+				Activity compiledRoot, bool forImplementation, int compiledDataContextCount)
+			{
+				return CompiledDataContext.GetCompiledDataContextCache(dataContextActivities, activityContext, compiledRoot,
+					forImplementation, compiledDataContextCount);
+			}
+
+			public virtual new void SetLocationsOffset(int locationsOffsetValue)
+			{
+				locationsOffset = locationsOffsetValue;
+				base.SetLocationsOffset(locationsOffset);
+			}
+			#endregion
+
+			#region Private Cached Locations Members
+			public static new bool Validate(IList<LocationReference> locationReferences,
+				bool validateLocationCount, int offset)
+			{
+				if (validateLocationCount && locationReferences.Count < 1)
+				{
+					return false;
+				}
+				if (validateLocationCount)
+				{
+					offset = locationReferences.Count - 1;
+				}
+				expectedLocationsCount = 1;
+				if (Operators.CompareString(locationReferences[offset + 0].Name, "MongoClient", false) != 0 ||
+				    locationReferences[offset + 0].Type != typeof(MongoClient))
+				{
+					return false;
+				}
+				return Main_Expressions_TypedDataContext1.Validate(locationReferences, false, offset);
+			}
+			#endregion
+		}
+
+		[GeneratedCode("UiPath.Workflow", "6.0.0.0")]
+		[Browsable(false)]
+		[EditorBrowsable(EditorBrowsableState.Never)]
+		private class Main_Expressions_TypedDataContext2_ForReadOnly : Main_Expressions_TypedDataContext1_ForReadOnly
+		{
+			#region Private Cached Locations Members
+			private int locationsOffset;
+			// Property Count Member
+			private static int expectedLocationsCount;
+			#endregion
+
+			#region Constructors
+			public Main_Expressions_TypedDataContext2_ForReadOnly(IList<LocationReference> locations,
+				ActivityContext activityContext, bool computelocationsOffset) : base(locations, activityContext, false)
+			{
+				if (computelocationsOffset) SetLocationsOffset(locations.Count - expectedLocationsCount);
+			}
+
+			public Main_Expressions_TypedDataContext2_ForReadOnly(IList<Location> locations, bool computelocationsOffset)
+				: base(locations, false)
+			{
+				if (computelocationsOffset) SetLocationsOffset(locations.Count - expectedLocationsCount);
+			}
+
+			public Main_Expressions_TypedDataContext2_ForReadOnly(IList<LocationReference> locationReferences)
+				: base(locationReferences)
+			{
+			}
+			#endregion
+
+			#region Protected Cached Locations Members
+			protected MongoClient MongoClient
+			{
+				get { return (MongoClient) GetVariableValue(0 + locationsOffset); }
+			}
+
+			internal static new CompiledDataContext[] GetCompiledDataContextCacheHelper(object dataContextActivities, ActivityContext activityContext,
+				Activity compiledRoot, bool forImplementation, int compiledDataContextCount)
+			{
+				return CompiledDataContext.GetCompiledDataContextCache(dataContextActivities, activityContext, compiledRoot,
+					forImplementation, compiledDataContextCount);
+			}
+
+			public virtual new void SetLocationsOffset(int locationsOffsetValue)
+			{
+				locationsOffset = locationsOffsetValue;
+				base.SetLocationsOffset(locationsOffset);
+			}
+			#endregion
+
+			#region Protected Repository Expressions
+			internal Expression __Expr0GetTree()
+			{
+				Expression<Func<object>> __expr0 = () => "Suppression de la collection 'voitures_sport_FRA' terminée";
+				return RewriteExpressionTree(__expr0);
+			}
+
+			[System.Diagnostics.DebuggerHidden]
+			public object __Expr0Get()
+			{
+				return "Suppression de la collection 'voitures_sport_FRA' terminée";
+			}
+
+			public object ValueType___Expr0Get()
+			{
+				GetValueTypeValues();
+				return __Expr0Get();
+			}
+
+			#endregion
+
+			#region Private Cached Locations Members
+			public static new bool Validate(IList<LocationReference> locationReferences,
+				bool validateLocationCount, int offset)
+			{
+				if (validateLocationCount && locationReferences.Count < 1)
+				{
+					return false;
+				}
+				if (validateLocationCount)
+				{
+					offset = locationReferences.Count - 1;
+				}
+				expectedLocationsCount = 1;
+				if (Operators.CompareString(locationReferences[offset + 0].Name, "MongoClient", false) != 0 ||
+				    locationReferences[offset + 0].Type != typeof(MongoClient))
+				{
+					return false;
+				}
+				return Main_Expressions_TypedDataContext1_ForReadOnly.Validate(locationReferences, false, offset);
+			}
+			#endregion
+		}
+
+		#endregion
+	}
+}
