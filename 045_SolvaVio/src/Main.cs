@@ -90,7 +90,7 @@ namespace SolvaVio
             // The VB expression texts below, such as "affichageListeCollections" and
             // "listeCollections", are served by the compiled expression root. Any change to an
             // ExpressionText must stay in step with Main_Expressions.
-            CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_5xm0hyh39i.Main_Expressions(this));
+            CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_k7ugc786d7.Main_Expressions(this));
         }
         private Activity GetImplementation()
         {

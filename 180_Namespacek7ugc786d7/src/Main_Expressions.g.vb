@@ -219,7 +219,7 @@ Public Class Main_Expressions
     <System.CodeDom.Compiler.GeneratedCodeAttribute("UiPath.Workflow", "6.0.0.0")>  _
     <System.ComponentModel.BrowsableAttribute(false)>  _
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>  _
-    Public Function CanExecuteExpression(expressionText As String, isReference As Boolean, locations As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByRef expressionId As Integer) As Boolean Implements System.Activities.XamlIntegration.ICompiledExpressionRoot.CanExecuteExpression
+    Public Function CanExecuteExpression(expressionText As String, isReference As Boolean, locations As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByRef expressionId As Integer) As Boolean
         Throw New System.NotImplementedException
     End Function
     
@@ -505,10 +505,10 @@ Public Class Main_Expressions
         
         Protected Property listeCollections As String()
             Get
-                Return DirectCast(MyBase.GetVariableValue(2 + Me.locationsOffset),String())
+                Return DirectCast(MyBase.GetVariableValue(1 + Me.locationsOffset),String())
             End Get
             Set
-                MyBase.SetVariableValue(2 + Me.locationsOffset, value)
+                MyBase.SetVariableValue(1 + Me.locationsOffset, value)
             End Set
         End Property
         
@@ -522,29 +522,25 @@ Public Class Main_Expressions
         End Sub
         
         Protected Overrides Sub GetValueTypeValues()
-            Me.numeroCollection = CInt(MyBase.GetVariableValue(1 + Me.locationsOffset))
             MyBase.GetValueTypeValues
         End Sub
         
         Protected Overrides Sub SetValueTypeValues()
-            MyBase.SetVariableValue(1 + Me.locationsOffset, Me.numeroCollection)
             MyBase.SetValueTypeValues
         End Sub
         
         Public Overloads Shared Function Validate(locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference), validateLocationCount As Boolean, offset As Integer) As Boolean
-            If (validateLocationCount AndAlso (locationReferences.Count < 3)) Then
+            If (validateLocationCount AndAlso (locationReferences.Count < 2)) Then
                 Return false
             End If
             If validateLocationCount Then
-	offset = locationReferences.Count - 3
+	offset = locationReferences.Count - 2
             End If
-            expectedLocationsCount = 3
+            expectedLocationsCount = 2
             If ((Not (locationReferences(offset+0).Name = "affichageListeCollections")  _
                         OrElse (Not (locationReferences(offset+0).Type Is GetType(String))))  _
-                        OrElse (Not (locationReferences(offset+2).Name = "listeCollections")  _
-                        OrElse (Not (locationReferences(offset+2).Type Is GetType(String()))))  _
-                        OrElse (Not (locationReferences(offset+1).Name = "numeroCollection")  _
-                        OrElse (Not (locationReferences(offset+1).Type Is GetType(Integer))))) Then
+                        OrElse (Not (locationReferences(offset+1).Name = "listeCollections")  _
+                        OrElse (Not (locationReferences(offset+1).Type Is GetType(String()))))) Then
                 Return false
             End If
             If Main_Expressions_TypedDataContext1.Validate(locationReferences,false,offset) Then
@@ -592,7 +588,7 @@ Public Class Main_Expressions
         
         Protected ReadOnly Property listeCollections As String()
             Get
-                Return DirectCast(MyBase.GetVariableValue(2 + Me.locationsOffset),String())
+                Return DirectCast(MyBase.GetVariableValue(1 + Me.locationsOffset),String())
             End Get
         End Property
         
@@ -606,24 +602,21 @@ Public Class Main_Expressions
         End Sub
         
         Protected Overrides Sub GetValueTypeValues()
-            Me.numeroCollection = CInt(MyBase.GetVariableValue(1 + Me.locationsOffset))
             MyBase.GetValueTypeValues
         End Sub
         
         Public Overloads Shared Function Validate(locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference), validateLocationCount As Boolean, offset As Integer) As Boolean
-            If (validateLocationCount AndAlso (locationReferences.Count < 3)) Then
+            If (validateLocationCount AndAlso (locationReferences.Count < 2)) Then
                 Return false
             End If
             If validateLocationCount Then
-	offset = locationReferences.Count - 3
+	offset = locationReferences.Count - 2
             End If
-            expectedLocationsCount = 3
+            expectedLocationsCount = 2
             If ((Not (locationReferences(offset+0).Name = "affichageListeCollections")  _
                         OrElse (Not (locationReferences(offset+0).Type Is GetType(String))))  _
-                        OrElse (Not (locationReferences(offset+2).Name = "listeCollections")  _
-                        OrElse (Not (locationReferences(offset+2).Type Is GetType(String()))))  _
-                        OrElse (Not (locationReferences(offset+1).Name = "numeroCollection")  _
-                        OrElse (Not (locationReferences(offset+1).Type Is GetType(Integer))))) Then
+                        OrElse (Not (locationReferences(offset+1).Name = "listeCollections")  _
+                        OrElse (Not (locationReferences(offset+1).Type Is GetType(String()))))) Then
                 Return false
             End If
             If Main_Expressions_TypedDataContext1_ForReadOnly.Validate(locationReferences,false,offset) Then
@@ -663,10 +656,10 @@ Public Class Main_Expressions
         
         Protected Property MongoClient() As MongoDB.Driver.MongoClient
             Get
-                Return DirectCast(MyBase.GetVariableValue(3 + Me.locationsOffset),MongoDB.Driver.MongoClient)
+                Return DirectCast(MyBase.GetVariableValue(2 + Me.locationsOffset),MongoDB.Driver.MongoClient)
             End Get
             Set
-                MyBase.SetVariableValue(3 + Me.locationsOffset, value)
+                MyBase.SetVariableValue(2 + Me.locationsOffset, value)
             End Set
         End Property
         
@@ -707,15 +700,15 @@ Public Class Main_Expressions
         End Sub
         
         Public Overloads Shared Function Validate(locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference), validateLocationCount As Boolean, offset As Integer) As Boolean
-            If (validateLocationCount AndAlso (locationReferences.Count < 4)) Then
+            If (validateLocationCount AndAlso (locationReferences.Count < 3)) Then
                 Return false
             End If
             If validateLocationCount Then
-	offset = locationReferences.Count - 4
+	offset = locationReferences.Count - 3
             End If
-            expectedLocationsCount = 4
-            If ((Not (locationReferences(offset+3).Name = "MongoClient")  _
-                        OrElse (Not (locationReferences(offset+3).Type Is GetType(MongoDB.Driver.MongoClient))))) Then
+            expectedLocationsCount = 3
+            If ((Not (locationReferences(offset+2).Name = "MongoClient")  _
+                        OrElse (Not (locationReferences(offset+2).Type Is GetType(MongoDB.Driver.MongoClient))))) Then
                 Return false
             End If
             If Main_Expressions_TypedDataContext2.Validate(locationReferences,false,offset) Then
@@ -755,7 +748,7 @@ Public Class Main_Expressions
         
         Protected ReadOnly Property MongoClient As MongoDB.Driver.MongoClient
             Get
-                Return DirectCast(MyBase.GetVariableValue(3 + Me.locationsOffset),MongoDB.Driver.MongoClient)
+                Return DirectCast(MyBase.GetVariableValue(2 + Me.locationsOffset),MongoDB.Driver.MongoClient)
             End Get
         End Property
         
@@ -816,15 +809,15 @@ Public Class Main_Expressions
         End Function
         
         Public Overloads Shared Function Validate(locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference), validateLocationCount As Boolean, offset As Integer) As Boolean
-            If (validateLocationCount AndAlso (locationReferences.Count < 4)) Then
+            If (validateLocationCount AndAlso (locationReferences.Count < 3)) Then
                 Return false
             End If
             If validateLocationCount Then
-	offset = locationReferences.Count - 4
+	offset = locationReferences.Count - 3
             End If
-            expectedLocationsCount = 4
-            If ((Not (locationReferences(offset+3).Name = "MongoClient")  _
-                        OrElse (Not (locationReferences(offset+3).Type Is GetType(MongoDB.Driver.MongoClient))))) Then
+            expectedLocationsCount = 3
+            If ((Not (locationReferences(offset+2).Name = "MongoClient")  _
+                        OrElse (Not (locationReferences(offset+2).Type Is GetType(MongoDB.Driver.MongoClient))))) Then
                 Return false
             End If
             If Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locationReferences,false,offset) Then
@@ -864,10 +857,10 @@ Public Class Main_Expressions
         
         Protected Property currentText() As String
             Get
-                Return CStr(MyBase.GetVariableValue(4 + Me.locationsOffset))
+                Return CStr(MyBase.GetVariableValue(3 + Me.locationsOffset))
             End Get
             Set
-                MyBase.SetVariableValue(4 + Me.locationsOffset, value)
+                MyBase.SetVariableValue(3 + Me.locationsOffset, value)
             End Set
         End Property
         
@@ -935,15 +928,15 @@ Public Class Main_Expressions
         End Sub
         
         Public Overloads Shared Function Validate(locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference), validateLocationCount As Boolean, offset As Integer) As Boolean
-            If (validateLocationCount AndAlso (locationReferences.Count < 5)) Then
+            If (validateLocationCount AndAlso (locationReferences.Count < 4)) Then
                 Return false
             End If
             If validateLocationCount Then
-	offset = locationReferences.Count - 5
+	offset = locationReferences.Count - 4
             End If
-            expectedLocationsCount = 5
-            If ((Not (locationReferences(offset+4).Name = "currentText")  _
-                        OrElse (Not (locationReferences(offset+4).Type Is GetType(String))))) Then
+            expectedLocationsCount = 4
+            If ((Not (locationReferences(offset+3).Name = "currentText")  _
+                        OrElse (Not (locationReferences(offset+3).Type Is GetType(String))))) Then
                 Return false
             End If
             If Main_Expressions_TypedDataContext3.Validate(locationReferences,false,offset) Then
@@ -983,7 +976,7 @@ Public Class Main_Expressions
         
         Protected ReadOnly Property currentText As String
             Get
-                Return CStr(MyBase.GetVariableValue(4 + Me.locationsOffset))
+                Return CStr(MyBase.GetVariableValue(3 + Me.locationsOffset))
             End Get
         End Property
         
@@ -1032,15 +1025,15 @@ Public Class Main_Expressions
         End Function
         
         Public Overloads Shared Function Validate(locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference), validateLocationCount As Boolean, offset As Integer) As Boolean
-            If (validateLocationCount AndAlso (locationReferences.Count < 5)) Then
+            If (validateLocationCount AndAlso (locationReferences.Count < 4)) Then
                 Return false
             End If
             If validateLocationCount Then
-	offset = locationReferences.Count - 5
+	offset = locationReferences.Count - 4
             End If
-            expectedLocationsCount = 5
-            If ((Not (locationReferences(offset+4).Name = "currentText")  _
-                        OrElse (Not (locationReferences(offset+4).Type Is GetType(String))))) Then
+            expectedLocationsCount = 4
+            If ((Not (locationReferences(offset+3).Name = "currentText")  _
+                        OrElse (Not (locationReferences(offset+3).Type Is GetType(String))))) Then
                 Return false
             End If
             If Main_Expressions_TypedDataContext3_ForReadOnly.Validate(locationReferences,false,offset) Then
