@@ -1055,6 +1055,13 @@ Partial Public Class Main_Expressions
             Return Me.__Expr0Get
         End Function
         
+        Friend Function __Expr2GetTree() As Global.System.Linq.Expressions.Expression
+            Dim exprTree As Global.System.Linq.Expressions.Expression(Of Global.System.Func(Of System.Int32))
+            exprTree = Global.System.Linq.Expressions.Expression.Lambda(Of Global.System.Func(Of System.Int32))(Global.System.Linq.Expressions.Expression.Call(Nothing, New Global.System.Func(Of Global.System.Collections.Generic.IEnumerable(Of System.String), System.Int32)(AddressOf System.Linq.Enumerable.Count).Method, New Global.System.Linq.Expressions.Expression() {Global.System.Linq.Expressions.Expression.Property(Global.System.Linq.Expressions.Expression.Constant(Me, GetType(Main_Expressions_TypedDataContext3_ForReadOnly)), GetType(Main_Expressions_TypedDataContext2_ForReadOnly).GetMethod("get_listeDocuments", (System.Reflection.BindingFlags.NonPublic  _
+                                Or (System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.Public)), Nothing, New Global.System.Type(-1) {}, Nothing))}))
+            Return Me.RewriteExpressionTree(exprTree)
+        End Function
+        
         <Global.System.Diagnostics.DebuggerHiddenAttribute()>  _
         Public Function __Expr2Get() As System.Int32
             ' On a String(), Enumerable.Count returns the array length. It throws
