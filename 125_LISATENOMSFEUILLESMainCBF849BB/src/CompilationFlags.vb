@@ -7,7 +7,6 @@ Imports System.Reflection
 Imports System.Runtime.CompilerServices
 Imports System.Xaml
 Imports UiPath.Platform.ResourceHandling
-Imports workflow = System.Func(Of System.Activities.Activity)
 ''' <summary>
 ''' Const values are inlined when compiled, so switching modes requires rebuilding.
 ''' </summary>
