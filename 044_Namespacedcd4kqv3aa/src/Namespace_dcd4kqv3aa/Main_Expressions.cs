@@ -186,7 +186,7 @@ namespace Namespace_dcd4kqv3aa
         [System.CodeDom.Compiler.GeneratedCodeAttribute("UiPath.Workflow", "6.0.0.0")]
         [System.ComponentModel.BrowsableAttribute(false)]
         [System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)]
-        public bool CanExecuteExpression(global::System.Type type, string expressionText, bool isReference, global::System.Collections.Generic.IList<System.Activities.LocationReference> locations, out int expressionId)
+        public bool CanExecuteExpression(global::System.Type type, string expressionText, bool isReference, global::System.Collections.Generic.IList<System.Activities.LocationReference> locations, ref int expressionId)
         {
             if ((isReference && (type == typeof(string)) && (string.CompareOrdinal(expressionText, "marqueVoiture") == 0) && Main_Expressions_TypedDataContext4.Validate(locations, true, 0)))
             {
