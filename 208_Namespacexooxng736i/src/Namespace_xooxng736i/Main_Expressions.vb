@@ -190,7 +190,7 @@ Public Class Main_Expressions
     <System.CodeDom.Compiler.GeneratedCodeAttribute("UiPath.Workflow", "6.0.0.0")>
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>
     <System.ComponentModel.BrowsableAttribute(False)>
-    Public Function CanExecuteExpression(ByVal expressionText As String, ByVal isReference As Boolean, ByVal locations As IList(Of System.Activities.LocationReference), ByRef expressionId as Integer) As Boolean Implements ICompiledExpressionRoot.CanExecuteExpression
+    Public Function CanExecuteExpression(ByVal expressionText As String, ByVal isReference As Boolean, ByVal locations As IList(Of System.Activities.LocationReference), ByRef expressionId as Integer) As Boolean
         ' This overload, without a result type, never matches.
         expressionId = -1
         Return False
