@@ -305,7 +305,7 @@ Public Class Main_Expressions
     <System.CodeDom.Compiler.GeneratedCodeAttribute("UiPath.Workflow","6.0.0.0"),  _
      System.ComponentModel.BrowsableAttribute(false),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>  _
-    Function CanExecuteExpression(ByVal expressionText As String, ByVal isReference As Boolean, ByVal locations As IList(Of System.Activities.LocationReference), ByRef expressionId As Integer) As Boolean Implements ICompiledExpressionRoot.CanExecuteExpression
+    Function CanExecuteExpression(ByVal expressionText As String, ByVal isReference As Boolean, ByVal locations As IList(Of System.Activities.LocationReference), ByRef expressionId As Integer) As Boolean
         Throw New NotImplementedException
     End Function
     
