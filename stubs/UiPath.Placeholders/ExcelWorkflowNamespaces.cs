@@ -1,7 +1,8 @@
 // Placeholders for namespaces that the maps and Mains of the Excel workflows import but use no type
 // of, and that no registry or other stand-in serves here: UiPath's robot, desktop-workflow and storage
-// namespaces and the .NET Framework's System.Runtime.Collections/Diagnostics. One type per namespace,
-// so the `using` lines resolve. Nothing calls them.
+// namespaces, the namespace UiPath.Shared.Activities, the namespaces the designer generates for a
+// project's global constants and variables, and the .NET Framework's System.Runtime.Collections/Diagnostics.
+// One type per namespace, so the `using` lines resolve. Nothing calls them.
 namespace System.Runtime.Collections
 {
     public static class ExcelWorkflowsPlaceholder { }
@@ -23,6 +24,21 @@ namespace UiPath.DesktopWorkflows.Activities
 }
 
 namespace UiPath.Core.Activities.Storage
+{
+    public static class ExcelWorkflowsPlaceholder { }
+}
+
+namespace UiPath.Shared.Activities
+{
+    public static class ExcelWorkflowsPlaceholder { }
+}
+
+namespace GlobalVariablesNamespace
+{
+    public static class ExcelWorkflowsPlaceholder { }
+}
+
+namespace GlobalConstantsNamespace
 {
     public static class ExcelWorkflowsPlaceholder { }
 }
