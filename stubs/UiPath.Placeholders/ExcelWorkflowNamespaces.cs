@@ -1,7 +1,7 @@
 // Placeholders for namespaces that the maps of the Excel workflows import but use no type of, and that
-// no registry or other stand-in serves: UiPath's robot and desktop-workflow activity namespaces and the
-// .NET Framework's System.Runtime.Collections/Diagnostics. One type per namespace, so the `using` lines
-// resolve. Nothing calls them.
+// no registry or other stand-in serves: UiPath's robot, desktop-workflow, mail and UI-automation API
+// namespaces and the .NET Framework's System.Runtime.Collections/Diagnostics. One type per namespace, so
+// the `using` lines resolve. Nothing calls them.
 namespace System.Runtime.Collections
 {
     public static class ExcelWorkflowsPlaceholder { }
@@ -18,6 +18,31 @@ namespace UiPath.Robot.Activities
 }
 
 namespace UiPath.DesktopWorkflows.Activities
+{
+    public static class ExcelWorkflowsPlaceholder { }
+}
+
+namespace UiPath.Mail
+{
+    public static class ExcelWorkflowsPlaceholder { }
+}
+
+namespace UiPath.Mail.Activities.Api
+{
+    public static class ExcelWorkflowsPlaceholder { }
+}
+
+namespace UiPath.UIAutomationNext.API.Contracts
+{
+    public static class ExcelWorkflowsPlaceholder { }
+}
+
+namespace UiPath.UIAutomationNext.API.Models
+{
+    public static class ExcelWorkflowsPlaceholder { }
+}
+
+namespace UiPath.UIAutomationNext.Enums
 {
     public static class ExcelWorkflowsPlaceholder { }
 }
