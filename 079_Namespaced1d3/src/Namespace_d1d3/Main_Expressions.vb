@@ -1205,7 +1205,7 @@ Public Class Main_Expressions
             Return Me.sumResult
         End Function
         Public Function ValueType___Expr13Get() As System.Int32
-            MyBase.GetValueTypeValues()
+            Me.GetValueTypeValues()
             Return Me.__Expr13Get()
         End Function
 
@@ -1218,9 +1218,9 @@ Public Class Main_Expressions
         ''' the last call loses the assignment.
         ''' </summary>
         Public Sub ValueType___Expr13Set(value As System.Int32)
-            MyBase.GetValueTypeValues()
+            Me.GetValueTypeValues()
             Me.__Expr13Set(value)
-            MyBase.SetValueTypeValues()
+            Me.SetValueTypeValues()
         End Sub
 
         ''' <summary>
@@ -1368,7 +1368,7 @@ Public Class Main_Expressions
             Return Me.sumResult
         End Function
         Public Function ValueType___Expr15Get() As Object
-            MyBase.GetValueTypeValues()
+            Me.GetValueTypeValues()
             Return Me.__Expr15Get()
         End Function
 
