@@ -127,7 +127,7 @@ namespace CaltaRix
             });
 
             this.Implementation = GetImplementation;
-            global::System.Activities.Expressions.CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new global::Namespace_2qcm0iklq6.Main_Expressions(this));}
+            global::System.Activities.Expressions.CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new global::Namespace_vq3xl93p31.Main_Expressions(this));}
 
         #pragma warning disable 1591
 

@@ -1,0 +1,6 @@
+def addition(a, b):
+    return a + b
+
+
+def soustraction(a, b):
+    return a - b
