@@ -8,7 +8,7 @@ Imports UiPath.Python
 #End Region
 
 
-Namespace Namespace_22tswkr2f2
+Namespace Namespace_sv9c824xai
 ''' <summary>
 ''' Holds the VB expressions of the workflow in compiled form. CanExecuteExpression maps expression
 ''' text to an id, InvokeExpression evaluates it and GetExpressionTreeForExpression describes it as
@@ -421,13 +421,13 @@ Public Class Main_Expressions
             expressionId = 5
             Return True
         End If
-        If isReference AndAlso type Is GetType(String) AndAlso expressionText = "cheminProcessusUiPath" AndAlso Main_Expressions_TypedDataContext2.Validate(locations, True, 0) Then
+        If isReference AndAlso type Is GetType(String) AndAlso expressionText = "cheminScriptPython" AndAlso Main_Expressions_TypedDataContext2.Validate(locations, True, 0) Then
             expressionId = 6
             Return True
         End If
         ' The comparison covers the full text, including the doubled quotes that VB uses inside
         ' string literals and the VbCrLf spelling.
-        If Not isReference AndAlso type Is GetType(String) AndAlso expressionText = """Chemin vers les applications locales : "" & racineApplicationsLocales & VbCrLf & VbCrLf & ""Répertoire environnement Python : "" & environnementPython312 & VbCrLf & VbCrLf & ""Chemin DLL Python : "" & librairiePython312 & VbCrLf & VbCrLf & ""Chemin de l'application Python : "" & cheminProcessusUiPath" AndAlso Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, True, 0) Then
+        If Not isReference AndAlso type Is GetType(String) AndAlso expressionText = """Chemin vers les applications locales : "" & racineApplicationsLocales & VbCrLf & VbCrLf & ""Répertoire environnement Python : "" & environnementPython312 & VbCrLf & VbCrLf & ""Chemin DLL Python : "" & librairiePython312 & VbCrLf & VbCrLf & ""Chemin de l'application Python : "" & cheminScriptPython" AndAlso Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, True, 0) Then
             expressionId = 7
             Return True
         End If
@@ -449,7 +449,7 @@ Public Class Main_Expressions
             expressionId = 11
             Return True
         End If
-        If Not isReference AndAlso type Is GetType(String) AndAlso expressionText = "cheminProcessusUiPath & ""/HelloWorld.py""" AndAlso Main_Expressions_TypedDataContext3_ForReadOnly.Validate(locations, True, 0) Then
+        If Not isReference AndAlso type Is GetType(String) AndAlso expressionText = "cheminScriptPython & ""/HelloWorld.py""" AndAlso Main_Expressions_TypedDataContext3_ForReadOnly.Validate(locations, True, 0) Then
             expressionId = 12
             Return True
         End If
@@ -467,7 +467,7 @@ Public Class Main_Expressions
             expressionId = 15
             Return True
         End If
-        If isReference AndAlso type Is GetType(String) AndAlso expressionText = "message_de_bienvenue" AndAlso Main_Expressions_TypedDataContext3.Validate(locations, True, 0) Then
+        If isReference AndAlso type Is GetType(String) AndAlso expressionText = "messageBienvenue" AndAlso Main_Expressions_TypedDataContext3.Validate(locations, True, 0) Then
             expressionId = 16
             Return True
         End If
@@ -475,7 +475,7 @@ Public Class Main_Expressions
             expressionId = 17
             Return True
         End If
-        If Not isReference AndAlso type Is GetType(Object) AndAlso expressionText = """Message : "" + message_de_bienvenue" AndAlso Main_Expressions_TypedDataContext3_ForReadOnly.Validate(locations, True, 0) Then
+        If Not isReference AndAlso type Is GetType(Object) AndAlso expressionText = """Message : "" + messageBienvenue" AndAlso Main_Expressions_TypedDataContext3_ForReadOnly.Validate(locations, True, 0) Then
             expressionId = 18
             Return True
         End If
@@ -488,7 +488,7 @@ Public Class Main_Expressions
     <System.CodeDom.Compiler.GeneratedCodeAttribute("UiPath.Workflow", "6.0.0.0")> _
     <System.ComponentModel.BrowsableAttribute(False)> _
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)> _
-    Function CanExecuteExpression(ByVal expressionText As String, ByVal isReference As Boolean, ByVal locations As IList(Of LocationReference), ByRef expressionId As Integer) As Boolean Implements ICompiledExpressionRoot.CanExecuteExpression
+    Function CanExecuteExpression(ByVal expressionText As String, ByVal isReference As Boolean, ByVal locations As IList(Of LocationReference), ByRef expressionId As Integer) As Boolean
         ' Only the typed overload resolves expressions; this one always reports no match.
         expressionId = -1
         Return False
@@ -882,7 +882,7 @@ Public Class Main_Expressions
         End Property
 
 
-        Protected Property message_de_bienvenue() As String
+        Protected Property messageBienvenue() As String
             Get
                 Return CType(GetVariableValue(6 + locationsOffset), String)
             End Get
@@ -892,7 +892,7 @@ Public Class Main_Expressions
         End Property
 
 
-        Protected Property cheminProcessusUiPath() As String
+        Protected Property cheminScriptPython() As String
             Get
                 Return CType(GetVariableValue(7 + locationsOffset), String)
             End Get
@@ -1027,7 +1027,7 @@ Public Class Main_Expressions
 
         <System.Diagnostics.DebuggerHiddenAttribute()> _
         Function __Expr6Get() As String
-            Return cheminProcessusUiPath
+            Return cheminScriptPython
         End Function
 
 
@@ -1039,7 +1039,7 @@ Public Class Main_Expressions
 
         <System.Diagnostics.DebuggerHiddenAttribute()> _
         Sub __Expr6Set(ByVal value As String)
-            cheminProcessusUiPath = value
+            cheminScriptPython = value
         End Sub
 
 
@@ -1083,7 +1083,7 @@ Public Class Main_Expressions
         Public Shared Shadows Function Validate(ByVal locationReferences As IList(Of LocationReference), ByVal validateLocationCount As Boolean, ByVal offset As Integer) As Boolean
             ' The eight workflow variables must be the last eight location references, in exactly
             ' this order and with exactly these types. With validation on, offset is Count - 8, so
-            ' with 11 references listeChemins is expected at index 3 and cheminProcessusUiPath at
+            ' with 11 references listeChemins is expected at index 3 and cheminScriptPython at
             ' index 10. Fewer than eight references returns False before any index is read.
             If validateLocationCount AndAlso locationReferences.Count < 8 Then Return False
             If validateLocationCount Then offset = locationReferences.Count - 8
@@ -1105,9 +1105,9 @@ Public Class Main_Expressions
                 Return False
             ElseIf locationReferences(offset + 5).Name <> "HelloWorld" OrElse locationReferences(offset + 5).Type IsNot GetType(PythonObject) Then
                 Return False
-            ElseIf locationReferences(offset + 6).Name <> "message_de_bienvenue" OrElse locationReferences(offset + 6).Type IsNot GetType(String) Then
+            ElseIf locationReferences(offset + 6).Name <> "messageBienvenue" OrElse locationReferences(offset + 6).Type IsNot GetType(String) Then
                 Return False
-            ElseIf locationReferences(offset + 7).Name <> "cheminProcessusUiPath" OrElse locationReferences(offset + 7).Type IsNot GetType(String) Then
+            ElseIf locationReferences(offset + 7).Name <> "cheminScriptPython" OrElse locationReferences(offset + 7).Type IsNot GetType(String) Then
                 Return False
             End If
             ' This passes False so the lower levels reuse the offset found here instead of
@@ -1193,14 +1193,14 @@ Public Class Main_Expressions
         End Property
 
 
-        Protected ReadOnly Property message_de_bienvenue() As String
+        Protected ReadOnly Property messageBienvenue() As String
             Get
                 Return CType(GetVariableValue(6 + locationsOffset), String)
             End Get
         End Property
 
 
-        Protected ReadOnly Property cheminProcessusUiPath() As String
+        Protected ReadOnly Property cheminScriptPython() As String
             Get
                 Return CType(GetVariableValue(7 + locationsOffset), String)
             End Get
@@ -1295,7 +1295,7 @@ Public Class Main_Expressions
             ' VB & treats Nothing as an empty string, so an unset variable prints an empty value
             ' instead of failing. Each pair of vbCrLf leaves a blank line between the four
             ' entries.
-            Return "Chemin vers les applications locales : " & racineApplicationsLocales & vbCrLf & vbCrLf & "Répertoire environnement Python : " & environnementPython312 & vbCrLf & vbCrLf & "Chemin DLL Python : " & librairiePython312 & vbCrLf & vbCrLf & "Chemin de l'application Python : " & cheminProcessusUiPath
+            Return "Chemin vers les applications locales : " & racineApplicationsLocales & vbCrLf & vbCrLf & "Répertoire environnement Python : " & environnementPython312 & vbCrLf & vbCrLf & "Chemin DLL Python : " & librairiePython312 & vbCrLf & vbCrLf & "Chemin de l'application Python : " & cheminScriptPython
         End Function
 
 
@@ -1377,9 +1377,9 @@ Public Class Main_Expressions
                 Return False
             ElseIf locationReferences(offset + 5).Name <> "HelloWorld" OrElse locationReferences(offset + 5).Type IsNot GetType(PythonObject) Then
                 Return False
-            ElseIf locationReferences(offset + 6).Name <> "message_de_bienvenue" OrElse locationReferences(offset + 6).Type IsNot GetType(String) Then
+            ElseIf locationReferences(offset + 6).Name <> "messageBienvenue" OrElse locationReferences(offset + 6).Type IsNot GetType(String) Then
                 Return False
-            ElseIf locationReferences(offset + 7).Name <> "cheminProcessusUiPath" OrElse locationReferences(offset + 7).Type IsNot GetType(String) Then
+            ElseIf locationReferences(offset + 7).Name <> "cheminScriptPython" OrElse locationReferences(offset + 7).Type IsNot GetType(String) Then
                 Return False
             End If
             Return Main_Expressions_TypedDataContext1_ForReadOnly.Validate(locationReferences, False, offset)
@@ -1525,7 +1525,7 @@ Public Class Main_Expressions
 
         <System.Diagnostics.DebuggerHiddenAttribute()> _
         Function __Expr16Get() As String
-            Return message_de_bienvenue
+            Return messageBienvenue
         End Function
 
 
@@ -1537,7 +1537,7 @@ Public Class Main_Expressions
 
         <System.Diagnostics.DebuggerHiddenAttribute()> _
         Sub __Expr16Set(ByVal value As String)
-            message_de_bienvenue = value
+            messageBienvenue = value
         End Sub
 
 
@@ -1626,7 +1626,7 @@ Public Class Main_Expressions
 
 
         Friend Function __Expr12GetTree() As System.Linq.Expressions.Expression
-            ' The getter of cheminProcessusUiPath is taken from
+            ' The getter of cheminScriptPython is taken from
             ' Main_Expressions_TypedDataContext2_ForReadOnly, where it is declared, and the result
             ' is concatenated with the file name constant.
             Return RewriteExpressionTree(Expression.Lambda(Of Func(Of String))(Expression.Call(Nothing, GetType(String).GetMethod("Concat", System.Reflection.BindingFlags.InvokeMethod Or System.Reflection.BindingFlags.Static Or System.Reflection.BindingFlags.Public Or System.Reflection.BindingFlags.NonPublic, Nothing, New Type() {GetType(String), GetType(String)}, Nothing), New Expression() {Expression.Property(Expression.Constant(Me, GetType(Main_Expressions_TypedDataContext3_ForReadOnly)), GetType(Main_Expressions_TypedDataContext2_ForReadOnly).GetMethod("get_cheminProcessusUiPath", System.Reflection.BindingFlags.GetProperty Or System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.Public Or System.Reflection.BindingFlags.NonPublic, Nothing, New Type() {}, Nothing)), Expression.Constant("/HelloWorld.py", GetType(String))}), New ParameterExpression() {}))
@@ -1637,8 +1637,8 @@ Public Class Main_Expressions
         Function __Expr12Get() As String
             ' The file name is joined with a forward slash while the other paths use backslashes;
             ' Windows accepts both. Example: D:\Projets\Demo gives D:\Projets\Demo/HelloWorld.py.
-            ' A trailing separator on cheminProcessusUiPath would double it.
-            Return cheminProcessusUiPath & "/HelloWorld.py"
+            ' A trailing separator on cheminScriptPython would double it.
+            Return cheminScriptPython & "/HelloWorld.py"
         End Function
 
 
@@ -1696,8 +1696,8 @@ Public Class Main_Expressions
         <System.Diagnostics.DebuggerHiddenAttribute()> _
         Function __Expr18Get() As Object
             ' The result is returned as Object for a consumer typed Object. When
-            ' message_de_bienvenue is Nothing, the result is just the label with nothing after it.
-            Return "Message : " & message_de_bienvenue
+            ' messageBienvenue is Nothing, the result is just the label with nothing after it.
+            Return "Message : " & messageBienvenue
         End Function
 
 

@@ -1,0 +1,2 @@
+def HelloWorld():
+    return "Bienvenue dans le monde de Python !"
