@@ -236,7 +236,7 @@ namespace CyviRa {
                                                     }, 
                                                     DisplayName = "Corps"
                                                 }, "Sequence_48"), 
-                                            Condition = new Microsoft.VisualBasic.Activities.VisualBasicValue<System.Boolean>() {ExpressionText = "numeroEnregistrement<nombreEnregistrements", DisplayName = "VisualBasicValue<Boolean>"}, 
+                                            Condition = new Microsoft.VisualBasic.Activities.VisualBasicValue<System.Boolean>() {ExpressionText = "numeroEnregistrement<=nombreEnregistrements", DisplayName = "VisualBasicValue<Boolean>"}, 
                                             MaxIterations = null, 
                                             CurrentIndex = null, 
                                             DisplayName = "While"
