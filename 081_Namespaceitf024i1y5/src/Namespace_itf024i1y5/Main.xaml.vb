@@ -10,7 +10,7 @@ Imports Microsoft.VisualBasic.CompilerServices
 Imports UiPath.Excel
 Imports UiPath.Excel.Activities
 Imports System.ComponentModel
-Namespace Namespace_itf024i1y5
+Namespace SolneTor_Expressions
 ''' <summary>
 ''' Maps each expression text used by the workflow to an id from 0 to 7 and evaluates it against
 ''' typed views of the workflow variables. An id must mean the same expression in
@@ -821,11 +821,11 @@ Public Class Main_Expressions
         End Function
         
         Public Function ValueType___Expr6Get() As Object
-            ' The cast only names the method. GetValueTypeValues is Overridable, so the call still
-            ' runs the most-derived override, which loads cptFeuillesSupprimees. Without it the
+            ' GetValueTypeValues is Overridable, so the call runs the most-derived override, which
+            ' loads cptFeuillesSupprimees. Without it the
             ' message would show 0 on a new context, or the value from an earlier call on a cached
             ' one.
-            CType(Me,Main_Expressions_TypedDataContext2_ForReadOnly).GetValueTypeValues
+            Me.GetValueTypeValues
             Return Me.__Expr6Get
         End Function
         
@@ -845,7 +845,7 @@ Public Class Main_Expressions
         End Function
         
         Public Function ValueType___Expr7Get() As Object
-            CType(Me,Main_Expressions_TypedDataContext2_ForReadOnly).GetValueTypeValues
+            Me.GetValueTypeValues
             Return Me.__Expr7Get
         End Function
         
@@ -994,7 +994,7 @@ Public Class Main_Expressions
         End Function
         
         Public Function ValueType___Expr0Get() As IWorkbookQuickHandle
-            CType(Me,Main_Expressions_TypedDataContext2_ForReadOnly).GetValueTypeValues
+            Me.GetValueTypeValues
             Return Me.__Expr0Get
         End Function
         
