@@ -8,7 +8,7 @@ namespace Workflows.Tests
         public void RemovesTheRepeatedRidersOfSheetCoureurAndSaves()
         {
             using var robot = new Robot();
-            Melletia.Save(robot.PathOf("MELLETIA.xlsx"), new[]
+            Workbooks.SaveMelletia(robot.PathOf("MELLETIA.xlsx"), new[]
             {
                 new object[] { 1, "POGACAR Tadej", "SLO", "UAD" },
                 new object[] { 2, "VINGEGAARD Jonas", "DEN", "TVL" },
@@ -21,10 +21,10 @@ namespace Workflows.Tests
 
             Assert.Equal(0, exitCode);
             Assert.Contains("Suppression des doublons terminée", output);
-            var rows = Melletia.Rows(robot.PathOf("MELLETIA.xlsx"), "COUREUR");
+            var rows = Workbooks.Rows(robot.PathOf("MELLETIA.xlsx"), "COUREUR");
             Assert.Equal(new[]
             {
-                Melletia.Header,
+                Workbooks.MelletiaHeader,
                 new[] { "1", "POGACAR Tadej", "SLO", "UAD" },
                 new[] { "2", "VINGEGAARD Jonas", "DEN", "TVL" },
                 new[] { "1", "POGACAR Tadej", "SLO", "XXX" },

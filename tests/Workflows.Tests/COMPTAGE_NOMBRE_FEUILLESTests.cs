@@ -8,7 +8,7 @@ namespace Workflows.Tests
         public void CountsTheSheetsOfTheWorkbook()
         {
             using var robot = new Robot();
-            Melletia.Save(robot.PathOf("MELLETIA.xlsx"), new[] { new object[] { 1, "POGACAR Tadej", "SLO", "UAD" } },
+            Workbooks.SaveMelletia(robot.PathOf("MELLETIA.xlsx"), new[] { new object[] { 1, "POGACAR Tadej", "SLO", "UAD" } },
                 "CLASSEMENT_ETAPE_1", "CLASSEMENT_GENERAL");
 
             var (exitCode, output) = robot.Run("COMPTAGE_NOMBRE_FEUILLES_Main");

@@ -8,7 +8,7 @@ namespace Workflows.Tests
         public void SaysTheMacroWasNotRunThenShowsTheEndMessage()
         {
             using var robot = new Robot();
-            Melletia.Save(robot.PathOf("MELLETIA_VBA.xlsm"), new[] { new object[] { 1, "POGACAR Tadej", "SLO", "UAD" } });
+            Workbooks.SaveMelletia(robot.PathOf("MELLETIA_VBA.xlsm"), new[] { new object[] { 1, "POGACAR Tadej", "SLO", "UAD" } });
 
             var (exitCode, output) = robot.Run("JalraVan_Main");
 

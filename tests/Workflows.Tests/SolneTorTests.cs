@@ -10,7 +10,7 @@ namespace Workflows.Tests
         public void DeletesTheRankingSheetsReportsEachAndTheirCountAndSaves()
         {
             using var robot = new Robot();
-            Melletia.Save(robot.PathOf("MELLETIA.xlsx"), new[] { new object[] { 1, "POGACAR Tadej", "SLO", "UAD" } },
+            Workbooks.SaveMelletia(robot.PathOf("MELLETIA.xlsx"), new[] { new object[] { 1, "POGACAR Tadej", "SLO", "UAD" } },
                 "CLASSEMENT_ETAPE_1", "EQUIPES", "CLASSEMENT_GENERAL");
 
             var (exitCode, output) = robot.Run("SolneTor_Main");

@@ -8,7 +8,7 @@ namespace Workflows.Tests
         public void SortsSheetCoureurOnTheBibNumberBelowItsHeaderAndSaves()
         {
             using var robot = new Robot();
-            Melletia.Save(robot.PathOf("MELLETIA.xlsm"), new[]
+            Workbooks.SaveMelletia(robot.PathOf("MELLETIA.xlsm"), new[]
             {
                 new object[] { 11, "VINGEGAARD Jonas", "DEN", "TVL" },
                 new object[] { 2, "POGACAR Tadej", "SLO", "UAD" },
@@ -21,11 +21,11 @@ namespace Workflows.Tests
             Assert.Contains("Fin du tri de la feuille COUREUR", output);
             Assert.Equal(new[]
             {
-                Melletia.Header,
+                Workbooks.MelletiaHeader,
                 new[] { "1", "EVENEPOEL Remco", "BEL", "SOQ" },
                 new[] { "2", "POGACAR Tadej", "SLO", "UAD" },
                 new[] { "11", "VINGEGAARD Jonas", "DEN", "TVL" },
-            }, Melletia.Rows(robot.PathOf("MELLETIA.xlsm"), "COUREUR"));
+            }, Workbooks.Rows(robot.PathOf("MELLETIA.xlsm"), "COUREUR"));
         }
     }
 }

@@ -9,7 +9,7 @@ namespace Workflows.Tests
         public void ReplacesSheetCoureurWithTheLinesOfCoureurCsv()
         {
             using var robot = new Robot();
-            Melletia.Save(robot.PathOf("MELLETIA.xlsx"), new[]
+            Workbooks.SaveMelletia(robot.PathOf("MELLETIA.xlsx"), new[]
             {
                 new object[] { 7, "ANCIEN Coureur", "FRA", "AAA" },
                 new object[] { 8, "AUTRE Coureur", "FRA", "AAA" },
@@ -26,24 +26,24 @@ namespace Workflows.Tests
             Assert.Contains("Import du fichier COUREUR.csv dans la feuille COUREUR terminé", output);
             Assert.Equal(new[]
             {
-                Melletia.Header,
+                Workbooks.MelletiaHeader,
                 new[] { "1", "POGACAR Tadej", "SLO", "UAD" },
                 new[] { "2", "VINGEGAARD; Jonas", "DEN", "TVL" },
-            }, Melletia.Rows(robot.PathOf("MELLETIA.xlsx"), "COUREUR"));
-            Assert.Equal(new[] { new[] { "CLASSEMENT_ETAPE_1" } }, Melletia.Rows(robot.PathOf("MELLETIA.xlsx"), "CLASSEMENT_ETAPE_1"));
+            }, Workbooks.Rows(robot.PathOf("MELLETIA.xlsx"), "COUREUR"));
+            Assert.Equal(new[] { new[] { "CLASSEMENT_ETAPE_1" } }, Workbooks.Rows(robot.PathOf("MELLETIA.xlsx"), "CLASSEMENT_ETAPE_1"));
         }
 
         [Fact]
         public void AMissingCsvFileLeavesTheWorkbookAsItWas()
         {
             using var robot = new Robot();
-            Melletia.Save(robot.PathOf("MELLETIA.xlsx"), new[] { new object[] { 7, "ANCIEN Coureur", "FRA", "AAA" } });
+            Workbooks.SaveMelletia(robot.PathOf("MELLETIA.xlsx"), new[] { new object[] { 7, "ANCIEN Coureur", "FRA", "AAA" } });
 
             var (exitCode, output) = robot.Run("ZalbeRa_Main");
 
             Assert.Equal(1, exitCode);
             Assert.Contains("COUREUR.csv", output);
-            Assert.Equal(2, Melletia.Rows(robot.PathOf("MELLETIA.xlsx"), "COUREUR").Length);
+            Assert.Equal(2, Workbooks.Rows(robot.PathOf("MELLETIA.xlsx"), "COUREUR").Length);
         }
     }
 }

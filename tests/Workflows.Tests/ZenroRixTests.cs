@@ -9,7 +9,7 @@ namespace Workflows.Tests
         public void ExportsSheetCoureurToCoureurCsv()
         {
             using var robot = new Robot();
-            Melletia.Save(robot.PathOf("MELLETIA.xlsx"), new[]
+            Workbooks.SaveMelletia(robot.PathOf("MELLETIA.xlsx"), new[]
             {
                 new object[] { 1, "POGACAR Tadej", "SLO", "UAD" },
                 new object[] { 2, "VINGEGAARD; Jonas", "DEN", "TVL" },

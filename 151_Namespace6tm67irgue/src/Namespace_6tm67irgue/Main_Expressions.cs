@@ -1,6 +1,6 @@
 using System;
 
-namespace Namespace_6tm67irgue
+namespace DraleRel
 {
     public class Main_Expressions : System.Activities.XamlIntegration.ICompiledExpressionRoot
     {
@@ -407,7 +407,7 @@ namespace Namespace_6tm67irgue
         [System.CodeDom.Compiler.GeneratedCodeAttribute("UiPath.Workflow", "6.0.0.0")]
         [System.ComponentModel.BrowsableAttribute(false)]
         [System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)]
-        public bool CanExecuteExpression(System.Type type, string expressionText, bool isReference, System.Collections.Generic.IList<System.Activities.LocationReference> locations, out int expressionId)
+        public bool CanExecuteExpression(System.Type type, string expressionText, bool isReference, System.Collections.Generic.IList<System.Activities.LocationReference> locations, ref int expressionId)
         {
             if (((!isReference && ((type == typeof(string)) && (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(expressionText, "Nothing", false) == 0))) && Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0)))
             {

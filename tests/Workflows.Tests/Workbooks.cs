@@ -2,18 +2,19 @@ using ClosedXML.Excel;
 
 namespace Workflows.Tests
 {
-    /// <summary>The riders' workbook the MELLETIA workflows work on: sheet COUREUR with its header row
-    /// and the given riders (bib, name, country, team), plus the extra sheets named.</summary>
-    internal static class Melletia
+    /// <summary>Workbooks of the Excel workflows' tests, made and read with ClosedXML.</summary>
+    internal static class Workbooks
     {
-        public static readonly string[] Header = { "DOSSARD_COUREUR", "IDENTITE_COUREUR", "CODE_PAYS_COUREUR", "CODE_EQUIPE_COUREUR" };
+        public static readonly string[] MelletiaHeader = { "DOSSARD_COUREUR", "IDENTITE_COUREUR", "CODE_PAYS_COUREUR", "CODE_EQUIPE_COUREUR" };
 
-        public static void Save(string path, object[][] riders, params string[] otherSheets)
+        /// <summary>The riders' workbook the MELLETIA workflows work on: sheet COUREUR with its header row
+        /// and the given riders (bib, name, country, team), plus the extra sheets named.</summary>
+        public static void SaveMelletia(string path, object[][] riders, params string[] otherSheets)
         {
             using var book = new XLWorkbook();
             var sheet = book.AddWorksheet("COUREUR");
-            for (var c = 0; c < Header.Length; c++)
-                sheet.Cell(1, c + 1).Value = Header[c];
+            for (var c = 0; c < MelletiaHeader.Length; c++)
+                sheet.Cell(1, c + 1).Value = MelletiaHeader[c];
             for (var r = 0; r < riders.Length; r++)
                 for (var c = 0; c < riders[r].Length; c++)
                     sheet.Cell(r + 2, c + 1).Value = XLCellValue.FromObject(riders[r][c]);
