@@ -34,6 +34,8 @@ Imports UiPath.UIAutomationNext.API.Models
 Imports UiPath.UIAutomationNext.Enums
 Imports UiPath.Web.Activities
 
+Namespace Global.ZalraVik.Expressions
+
 ''' <summary>
 ''' Maps each VB expression text of the Main workflow to a numbered expression and evaluates it
 ''' against the workflow's variables. Reference ids return writable locations, and value ids return
@@ -77,21 +79,21 @@ Public Class Main_Expressions
         ' The data-context activities are looked up once from the root and kept for every later
         ' call on this instance.
         If (Me.dataContextActivities Is Nothing) Then
-            Me.dataContextActivities = Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext0.GetDataContextActivitiesHelper(Me._rootActivity, Me.forImplementation)
+            Me.dataContextActivities = Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext0.GetDataContextActivitiesHelper(Me._rootActivity, Me.forImplementation)
         End If
         If (expressionId = 0) Then
             ' The cache holds two contexts per activity context. Slot 0 is the read-write context
-            ' used by the reference expressions 0, 2, 5, 7, 9 and 11. Slot 1 is the read-only
-            ' context used by the value expressions 1, 3, 4, 6, 8, 10 and 12. The count argument 2
+            ' used by the reference expressions 0, 2, 5, 7, 9, 11, 14, 16 and 18. Slot 1 is the read-only
+            ' context used by the value expressions 1, 3, 4, 6, 8, 10, 12, 13, 15, 17, 19 and 20. The count argument 2
             ' must match the number of slots used.
-            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
+            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
             ' A context is built once per slot and reused for later expressions in the same
             ' activity context. The True argument makes it compute its offset from the location
             ' count.
             If (compiledDataContexts(0) Is Nothing) Then
-                compiledDataContexts(0) = New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2(locations, activityContext, true)
+                compiledDataContexts(0) = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2(locations, activityContext, true)
             End If
-            Dim dataContext As Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2 = DirectCast(compiledDataContexts(0),Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2)
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2 = DirectCast(compiledDataContexts(0),Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2)
             ' A reference expression returns a location with getter and setter delegates rather
             ' than a value, so an activity can assign fluxJSON through it.
             Return dataContext.GetLocation(Of System.String)(AddressOf dataContext.ValueType___Expr0Get, AddressOf dataContext.ValueType___Expr0Set, expressionId, Me._rootActivity, activityContext)
@@ -99,104 +101,168 @@ Public Class Main_Expressions
         If (expressionId = 1) Then
             ' Value expressions share slot 1, so a read-only context created by one of them serves
             ' all the others.
-            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
+            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
             If (compiledDataContexts(1) Is Nothing) Then
-                compiledDataContexts(1) = New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, activityContext, true)
+                compiledDataContexts(1) = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, activityContext, true)
             End If
-            Dim dataContext As Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = DirectCast(compiledDataContexts(1),Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly)
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = DirectCast(compiledDataContexts(1),Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly)
             ' A value expression returns the evaluated result itself, not a location.
             Return dataContext.ValueType___Expr1Get()
         End If
         If (expressionId = 2) Then
-            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
+            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
             If (compiledDataContexts(0) Is Nothing) Then
-                compiledDataContexts(0) = New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2(locations, activityContext, true)
+                compiledDataContexts(0) = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2(locations, activityContext, true)
             End If
-            Dim dataContext As Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2 = DirectCast(compiledDataContexts(0),Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2)
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2 = DirectCast(compiledDataContexts(0),Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2)
             ' Through this location, an activity can store the parsed array in tableauPersonne.
             Return dataContext.GetLocation(Of Newtonsoft.Json.Linq.JArray)(AddressOf dataContext.ValueType___Expr2Get, AddressOf dataContext.ValueType___Expr2Set, expressionId, Me._rootActivity, activityContext)
         End If
         If (expressionId = 3) Then
-            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
+            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
             If (compiledDataContexts(1) Is Nothing) Then
-                compiledDataContexts(1) = New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, activityContext, true)
+                compiledDataContexts(1) = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, activityContext, true)
             End If
-            Dim dataContext As Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = DirectCast(compiledDataContexts(1),Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly)
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = DirectCast(compiledDataContexts(1),Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly)
             Return dataContext.ValueType___Expr3Get()
         End If
         If (expressionId = 4) Then
-            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
+            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
             If (compiledDataContexts(1) Is Nothing) Then
-                compiledDataContexts(1) = New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, activityContext, true)
+                compiledDataContexts(1) = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, activityContext, true)
             End If
-            Dim dataContext As Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = DirectCast(compiledDataContexts(1),Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly)
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = DirectCast(compiledDataContexts(1),Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly)
             Return dataContext.ValueType___Expr4Get()
         End If
         If (expressionId = 5) Then
-            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
+            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
             If (compiledDataContexts(0) Is Nothing) Then
-                compiledDataContexts(0) = New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2(locations, activityContext, true)
+                compiledDataContexts(0) = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2(locations, activityContext, true)
             End If
-            Dim dataContext As Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2 = DirectCast(compiledDataContexts(0),Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2)
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2 = DirectCast(compiledDataContexts(0),Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2)
             Return dataContext.GetLocation(Of System.String)(AddressOf dataContext.ValueType___Expr5Get, AddressOf dataContext.ValueType___Expr5Set, expressionId, Me._rootActivity, activityContext)
         End If
         If (expressionId = 6) Then
-            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
+            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
             If (compiledDataContexts(1) Is Nothing) Then
-                compiledDataContexts(1) = New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, activityContext, true)
+                compiledDataContexts(1) = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, activityContext, true)
             End If
-            Dim dataContext As Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = DirectCast(compiledDataContexts(1),Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly)
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = DirectCast(compiledDataContexts(1),Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly)
             Return dataContext.ValueType___Expr6Get()
         End If
         If (expressionId = 7) Then
-            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
+            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
             If (compiledDataContexts(0) Is Nothing) Then
-                compiledDataContexts(0) = New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2(locations, activityContext, true)
+                compiledDataContexts(0) = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2(locations, activityContext, true)
             End If
-            Dim dataContext As Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2 = DirectCast(compiledDataContexts(0),Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2)
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2 = DirectCast(compiledDataContexts(0),Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2)
             Return dataContext.GetLocation(Of System.String)(AddressOf dataContext.ValueType___Expr7Get, AddressOf dataContext.ValueType___Expr7Set, expressionId, Me._rootActivity, activityContext)
         End If
         If (expressionId = 8) Then
-            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
+            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
             If (compiledDataContexts(1) Is Nothing) Then
-                compiledDataContexts(1) = New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, activityContext, true)
+                compiledDataContexts(1) = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, activityContext, true)
             End If
-            Dim dataContext As Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = DirectCast(compiledDataContexts(1),Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly)
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = DirectCast(compiledDataContexts(1),Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly)
             Return dataContext.ValueType___Expr8Get()
         End If
         If (expressionId = 9) Then
-            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
+            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
             If (compiledDataContexts(0) Is Nothing) Then
-                compiledDataContexts(0) = New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2(locations, activityContext, true)
+                compiledDataContexts(0) = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2(locations, activityContext, true)
             End If
-            Dim dataContext As Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2 = DirectCast(compiledDataContexts(0),Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2)
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2 = DirectCast(compiledDataContexts(0),Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2)
             Return dataContext.GetLocation(Of System.String)(AddressOf dataContext.ValueType___Expr9Get, AddressOf dataContext.ValueType___Expr9Set, expressionId, Me._rootActivity, activityContext)
         End If
         If (expressionId = 10) Then
-            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
+            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
             If (compiledDataContexts(1) Is Nothing) Then
-                compiledDataContexts(1) = New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, activityContext, true)
+                compiledDataContexts(1) = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, activityContext, true)
             End If
-            Dim dataContext As Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = DirectCast(compiledDataContexts(1),Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly)
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = DirectCast(compiledDataContexts(1),Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly)
             Return dataContext.ValueType___Expr10Get()
         End If
         If (expressionId = 11) Then
-            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
+            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
             If (compiledDataContexts(0) Is Nothing) Then
-                compiledDataContexts(0) = New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2(locations, activityContext, true)
+                compiledDataContexts(0) = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2(locations, activityContext, true)
             End If
-            Dim dataContext As Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2 = DirectCast(compiledDataContexts(0),Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2)
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2 = DirectCast(compiledDataContexts(0),Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2)
             Return dataContext.GetLocation(Of System.String)(AddressOf dataContext.ValueType___Expr11Get, AddressOf dataContext.ValueType___Expr11Set, expressionId, Me._rootActivity, activityContext)
         End If
         If (expressionId = 12) Then
-            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
+            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
             If (compiledDataContexts(1) Is Nothing) Then
-                compiledDataContexts(1) = New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, activityContext, true)
+                compiledDataContexts(1) = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, activityContext, true)
             End If
-            Dim dataContext As Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = DirectCast(compiledDataContexts(1),Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly)
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = DirectCast(compiledDataContexts(1),Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly)
             Return dataContext.ValueType___Expr12Get()
         End If
-        ' An id outside 0 to 12 yields Nothing rather than an error.
+        If (expressionId = 13) Then
+            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
+            If (compiledDataContexts(1) Is Nothing) Then
+                compiledDataContexts(1) = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, activityContext, true)
+            End If
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = DirectCast(compiledDataContexts(1),Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly)
+            Return dataContext.ValueType___Expr13Get()
+        End If
+        If (expressionId = 14) Then
+            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
+            If (compiledDataContexts(0) Is Nothing) Then
+                compiledDataContexts(0) = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2(locations, activityContext, true)
+            End If
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2 = DirectCast(compiledDataContexts(0),Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2)
+            Return dataContext.GetLocation(Of System.String)(AddressOf dataContext.ValueType___Expr14Get, AddressOf dataContext.ValueType___Expr14Set, expressionId, Me._rootActivity, activityContext)
+        End If
+        If (expressionId = 15) Then
+            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
+            If (compiledDataContexts(1) Is Nothing) Then
+                compiledDataContexts(1) = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, activityContext, true)
+            End If
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = DirectCast(compiledDataContexts(1),Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly)
+            Return dataContext.ValueType___Expr15Get()
+        End If
+        If (expressionId = 16) Then
+            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
+            If (compiledDataContexts(0) Is Nothing) Then
+                compiledDataContexts(0) = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2(locations, activityContext, true)
+            End If
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2 = DirectCast(compiledDataContexts(0),Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2)
+            Return dataContext.GetLocation(Of System.String)(AddressOf dataContext.ValueType___Expr16Get, AddressOf dataContext.ValueType___Expr16Set, expressionId, Me._rootActivity, activityContext)
+        End If
+        If (expressionId = 17) Then
+            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
+            If (compiledDataContexts(1) Is Nothing) Then
+                compiledDataContexts(1) = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, activityContext, true)
+            End If
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = DirectCast(compiledDataContexts(1),Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly)
+            Return dataContext.ValueType___Expr17Get()
+        End If
+        If (expressionId = 18) Then
+            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
+            If (compiledDataContexts(0) Is Nothing) Then
+                compiledDataContexts(0) = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2(locations, activityContext, true)
+            End If
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2 = DirectCast(compiledDataContexts(0),Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2)
+            Return dataContext.GetLocation(Of System.String)(AddressOf dataContext.ValueType___Expr18Get, AddressOf dataContext.ValueType___Expr18Set, expressionId, Me._rootActivity, activityContext)
+        End If
+        If (expressionId = 19) Then
+            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
+            If (compiledDataContexts(1) Is Nothing) Then
+                compiledDataContexts(1) = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, activityContext, true)
+            End If
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = DirectCast(compiledDataContexts(1),Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly)
+            Return dataContext.ValueType___Expr19Get()
+        End If
+        If (expressionId = 20) Then
+            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
+            If (compiledDataContexts(1) Is Nothing) Then
+                compiledDataContexts(1) = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, activityContext, true)
+            End If
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = DirectCast(compiledDataContexts(1),Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly)
+            Return dataContext.ValueType___Expr20Get()
+        End If
+        ' An id outside 0 to 20 yields Nothing rather than an error.
         Return Nothing
     End Function
     
@@ -207,58 +273,90 @@ Public Class Main_Expressions
         ' This overload receives resolved locations and no activity context. It builds a new data
         ' context on every call and uses no cache.
         If (expressionId = 0) Then
-            Dim dataContext As Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2 = New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2(locations, true)
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2 = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2(locations, true)
             Return dataContext.GetLocation(Of System.String)(AddressOf dataContext.ValueType___Expr0Get, AddressOf dataContext.ValueType___Expr0Set)
         End If
         If (expressionId = 1) Then
-            Dim dataContext As Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, true)
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, true)
             Return dataContext.ValueType___Expr1Get()
         End If
         If (expressionId = 2) Then
-            Dim dataContext As Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2 = New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2(locations, true)
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2 = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2(locations, true)
             Return dataContext.GetLocation(Of Newtonsoft.Json.Linq.JArray)(AddressOf dataContext.ValueType___Expr2Get, AddressOf dataContext.ValueType___Expr2Set)
         End If
         If (expressionId = 3) Then
-            Dim dataContext As Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, true)
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, true)
             Return dataContext.ValueType___Expr3Get()
         End If
         If (expressionId = 4) Then
-            Dim dataContext As Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, true)
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, true)
             Return dataContext.ValueType___Expr4Get()
         End If
         If (expressionId = 5) Then
-            Dim dataContext As Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2 = New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2(locations, true)
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2 = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2(locations, true)
             Return dataContext.GetLocation(Of System.String)(AddressOf dataContext.ValueType___Expr5Get, AddressOf dataContext.ValueType___Expr5Set)
         End If
         If (expressionId = 6) Then
-            Dim dataContext As Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, true)
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, true)
             Return dataContext.ValueType___Expr6Get()
         End If
         If (expressionId = 7) Then
-            Dim dataContext As Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2 = New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2(locations, true)
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2 = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2(locations, true)
             Return dataContext.GetLocation(Of System.String)(AddressOf dataContext.ValueType___Expr7Get, AddressOf dataContext.ValueType___Expr7Set)
         End If
         If (expressionId = 8) Then
-            Dim dataContext As Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, true)
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, true)
             Return dataContext.ValueType___Expr8Get()
         End If
         If (expressionId = 9) Then
-            Dim dataContext As Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2 = New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2(locations, true)
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2 = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2(locations, true)
             Return dataContext.GetLocation(Of System.String)(AddressOf dataContext.ValueType___Expr9Get, AddressOf dataContext.ValueType___Expr9Set)
         End If
         If (expressionId = 10) Then
-            Dim dataContext As Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, true)
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, true)
             Return dataContext.ValueType___Expr10Get()
         End If
         If (expressionId = 11) Then
-            Dim dataContext As Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2 = New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2(locations, true)
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2 = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2(locations, true)
             Return dataContext.GetLocation(Of System.String)(AddressOf dataContext.ValueType___Expr11Get, AddressOf dataContext.ValueType___Expr11Set)
         End If
         If (expressionId = 12) Then
-            Dim dataContext As Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, true)
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, true)
             Return dataContext.ValueType___Expr12Get()
         End If
         ' An unknown id yields Nothing here as well.
+        If (expressionId = 13) Then
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, true)
+            Return dataContext.ValueType___Expr13Get()
+        End If
+        If (expressionId = 14) Then
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2 = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2(locations, true)
+            Return dataContext.GetLocation(Of System.String)(AddressOf dataContext.ValueType___Expr14Get, AddressOf dataContext.ValueType___Expr14Set)
+        End If
+        If (expressionId = 15) Then
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, true)
+            Return dataContext.ValueType___Expr15Get()
+        End If
+        If (expressionId = 16) Then
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2 = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2(locations, true)
+            Return dataContext.GetLocation(Of System.String)(AddressOf dataContext.ValueType___Expr16Get, AddressOf dataContext.ValueType___Expr16Set)
+        End If
+        If (expressionId = 17) Then
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, true)
+            Return dataContext.ValueType___Expr17Get()
+        End If
+        If (expressionId = 18) Then
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2 = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2(locations, true)
+            Return dataContext.GetLocation(Of System.String)(AddressOf dataContext.ValueType___Expr18Get, AddressOf dataContext.ValueType___Expr18Set)
+        End If
+        If (expressionId = 19) Then
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, true)
+            Return dataContext.ValueType___Expr19Get()
+        End If
+        If (expressionId = 20) Then
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, true)
+            Return dataContext.ValueType___Expr20Get()
+        End If
         Return Nothing
     End Function
     
@@ -272,20 +370,20 @@ Public Class Main_Expressions
         ' GetExpressionTreeForExpression.
         If ((isReference = true)  _
                     AndAlso ((type Is GetType(System.String)) AndAlso ((expressionText = "fluxJSON")  _
-                    AndAlso Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2.Validate(locations, true, 0))))  Then
+                    AndAlso Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2.Validate(locations, true, 0))))  Then
             expressionId = 0
             Return true
         End If
         ' The requested type must be Object. The same text requested as String would not match.
         If ((isReference = false)  _
                     AndAlso ((type Is GetType(Object)) AndAlso ((expressionText = """Flux JSON : "" + fluxJSON")  _
-                    AndAlso Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))))  Then
+                    AndAlso Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))))  Then
             expressionId = 1
             Return true
         End If
         If ((isReference = true)  _
                     AndAlso ((type Is GetType(Newtonsoft.Json.Linq.JArray)) AndAlso ((expressionText = "tableauPersonne")  _
-                    AndAlso Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2.Validate(locations, true, 0))))  Then
+                    AndAlso Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2.Validate(locations, true, 0))))  Then
             expressionId = 2
             Return true
         End If
@@ -293,64 +391,112 @@ Public Class Main_Expressions
         ' is requested. Only isReference tells the two apart.
         If ((isReference = false)  _
                     AndAlso ((type Is GetType(System.String)) AndAlso ((expressionText = "fluxJSON")  _
-                    AndAlso Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))))  Then
+                    AndAlso Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))))  Then
             expressionId = 3
             Return true
         End If
         If ((isReference = false)  _
                     AndAlso ((type Is GetType(System.String)) AndAlso ((expressionText = "tableauPersonne(0)(""nom"").ToString")  _
-                    AndAlso Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))))  Then
+                    AndAlso Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))))  Then
             expressionId = 4
             Return true
         End If
         If ((isReference = true)  _
                     AndAlso ((type Is GetType(System.String)) AndAlso ((expressionText = "nom")  _
-                    AndAlso Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2.Validate(locations, true, 0))))  Then
+                    AndAlso Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2.Validate(locations, true, 0))))  Then
             expressionId = 5
             Return true
         End If
         If ((isReference = false)  _
                     AndAlso ((type Is GetType(System.String)) AndAlso ((expressionText = "tableauPersonne(0)(""prenom"").ToString")  _
-                    AndAlso Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))))  Then
+                    AndAlso Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))))  Then
             expressionId = 6
             Return true
         End If
         If ((isReference = true)  _
                     AndAlso ((type Is GetType(System.String)) AndAlso ((expressionText = "prenom")  _
-                    AndAlso Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2.Validate(locations, true, 0))))  Then
+                    AndAlso Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2.Validate(locations, true, 0))))  Then
             expressionId = 7
             Return true
         End If
         If ((isReference = false)  _
                     AndAlso ((type Is GetType(System.String)) AndAlso ((expressionText = "tableauPersonne(0)(""age"").ToString")  _
-                    AndAlso Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))))  Then
+                    AndAlso Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))))  Then
             expressionId = 8
             Return true
         End If
         If ((isReference = true)  _
                     AndAlso ((type Is GetType(System.String)) AndAlso ((expressionText = "age")  _
-                    AndAlso Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2.Validate(locations, true, 0))))  Then
+                    AndAlso Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2.Validate(locations, true, 0))))  Then
             expressionId = 9
             Return true
         End If
         If ((isReference = false)  _
                     AndAlso ((type Is GetType(System.String)) AndAlso ((expressionText = "tableauPersonne(0)(""genre"").ToString")  _
-                    AndAlso Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))))  Then
+                    AndAlso Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))))  Then
             expressionId = 10
             Return true
         End If
         If ((isReference = true)  _
                     AndAlso ((type Is GetType(System.String)) AndAlso ((expressionText = "genre")  _
-                    AndAlso Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2.Validate(locations, true, 0))))  Then
+                    AndAlso Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2.Validate(locations, true, 0))))  Then
             expressionId = 11
             Return true
         End If
         ' This text must match the workflow character for character, including the accented
         ' "Prénom" and the spaces around each colon.
         If ((isReference = false)  _
-                    AndAlso ((type Is GetType(System.Object)) AndAlso ((expressionText = """Nom : "" + nom + VbCrLf + ""Prénom : "" + prenom + VbCrLf + ""Age : "" + age + VbCrLf + ""Genre : "" + genre")  _
-                    AndAlso Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))))  Then
+                    AndAlso ((type Is GetType(System.Object)) AndAlso ((expressionText = """Nom : "" + nom + VbCrLf + ""Prénom : "" + prenom + VbCrLf + ""Age : "" + age + VbCrLf + ""Genre : "" + genre + VbCrLf + ""Sport favori : "" + sport_favori + VbCrLf + ""Sports pratiqués : "" + sports_pratiques")  _
+                    AndAlso Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))))  Then
             expressionId = 12
+            Return true
+        End If
+        If ((isReference = false)  _
+                    AndAlso ((type Is GetType(System.String)) AndAlso ((expressionText = "tableauPersonne(0)(""sport_favori"").ToString")  _
+                    AndAlso Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))))  Then
+            expressionId = 13
+            Return true
+        End If
+        If ((isReference = true)  _
+                    AndAlso ((type Is GetType(System.String)) AndAlso ((expressionText = "sport_favori")  _
+                    AndAlso Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2.Validate(locations, true, 0))))  Then
+            expressionId = 14
+            Return true
+        End If
+        If ((isReference = false)  _
+                    AndAlso ((type Is GetType(System.String)) AndAlso ((expressionText = "tableauPersonne(0)(""sports_pratiques"").ToString")  _
+                    AndAlso Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))))  Then
+            expressionId = 15
+            Return true
+        End If
+        If ((isReference = true)  _
+                    AndAlso ((type Is GetType(System.String)) AndAlso ((expressionText = "sports_pratiques")  _
+                    AndAlso Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2.Validate(locations, true, 0))))  Then
+            expressionId = 16
+            Return true
+        End If
+        If ((isReference = false)  _
+                    AndAlso ((type Is GetType(System.String)) AndAlso ((expressionText = """insert into personnes (nom, prenom, age, genre, sport_favori, sports_pratiques) values ('"" + nom.Replace(""'"", ""''"") + ""','"" + prenom.Replace(""'"", ""''"") + ""','"" + age.Replace(""'"", ""''"") + ""','"" + genre.Replace(""'"", ""''"") + ""','"" + sport_favori.Replace(""'"", ""''"") + ""','"" + sports_pratiques.Replace(""'"", ""''"") + ""')""")  _
+                    AndAlso Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))))  Then
+            expressionId = 17
+            Return true
+        End If
+        If ((isReference = true)  _
+                    AndAlso ((type Is GetType(System.String)) AndAlso ((expressionText = "requeteSQL")  _
+                    AndAlso Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2.Validate(locations, true, 0))))  Then
+            expressionId = 18
+            Return true
+        End If
+        If ((isReference = false)  _
+                    AndAlso ((type Is GetType(System.String)) AndAlso ((expressionText = "requeteSQL")  _
+                    AndAlso Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))))  Then
+            expressionId = 19
+            Return true
+        End If
+        If ((isReference = false)  _
+                    AndAlso ((type Is GetType(System.Object)) AndAlso ((expressionText = """Ajout enregistrement réalisé""")  _
+                    AndAlso Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))))  Then
+            expressionId = 20
             Return true
         End If
         ' When nothing matches, the id is set to -1 and False is returned.
@@ -375,43 +521,67 @@ Public Class Main_Expressions
         ' expression tree rewritten against those references. An unknown id falls through to
         ' Nothing.
         If (expressionId = 0) Then
-            Return (New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2(locationReferences)).__Expr0GetTree
+            Return (New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2(locationReferences)).__Expr0GetTree
         End If
         If (expressionId = 1) Then
-            Return (New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locationReferences)).__Expr1GetTree
+            Return (New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locationReferences)).__Expr1GetTree
         End If
         If (expressionId = 2) Then
-            Return (New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2(locationReferences)).__Expr2GetTree
+            Return (New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2(locationReferences)).__Expr2GetTree
         End If
         If (expressionId = 3) Then
-            Return (New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locationReferences)).__Expr3GetTree
+            Return (New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locationReferences)).__Expr3GetTree
         End If
         If (expressionId = 4) Then
-            Return (New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locationReferences)).__Expr4GetTree
+            Return (New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locationReferences)).__Expr4GetTree
         End If
         If (expressionId = 5) Then
-            Return (New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2(locationReferences)).__Expr5GetTree
+            Return (New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2(locationReferences)).__Expr5GetTree
         End If
         If (expressionId = 6) Then
-            Return (New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locationReferences)).__Expr6GetTree
+            Return (New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locationReferences)).__Expr6GetTree
         End If
         If (expressionId = 7) Then
-            Return (New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2(locationReferences)).__Expr7GetTree
+            Return (New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2(locationReferences)).__Expr7GetTree
         End If
         If (expressionId = 8) Then
-            Return (New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locationReferences)).__Expr8GetTree
+            Return (New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locationReferences)).__Expr8GetTree
         End If
         If (expressionId = 9) Then
-            Return (New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2(locationReferences)).__Expr9GetTree
+            Return (New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2(locationReferences)).__Expr9GetTree
         End If
         If (expressionId = 10) Then
-            Return (New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locationReferences)).__Expr10GetTree
+            Return (New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locationReferences)).__Expr10GetTree
         End If
         If (expressionId = 11) Then
-            Return (New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2(locationReferences)).__Expr11GetTree
+            Return (New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2(locationReferences)).__Expr11GetTree
         End If
         If (expressionId = 12) Then
-            Return (New Global.Namespace_w7qk1har67.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locationReferences)).__Expr12GetTree
+            Return (New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locationReferences)).__Expr12GetTree
+        End If
+        If (expressionId = 13) Then
+            Return (New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locationReferences)).__Expr13GetTree
+        End If
+        If (expressionId = 14) Then
+            Return (New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2(locationReferences)).__Expr14GetTree
+        End If
+        If (expressionId = 15) Then
+            Return (New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locationReferences)).__Expr15GetTree
+        End If
+        If (expressionId = 16) Then
+            Return (New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2(locationReferences)).__Expr16GetTree
+        End If
+        If (expressionId = 17) Then
+            Return (New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locationReferences)).__Expr17GetTree
+        End If
+        If (expressionId = 18) Then
+            Return (New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2(locationReferences)).__Expr18GetTree
+        End If
+        If (expressionId = 19) Then
+            Return (New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locationReferences)).__Expr19GetTree
+        End If
+        If (expressionId = 20) Then
+            Return (New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locationReferences)).__Expr20GetTree
         End If
         Return Nothing
     End Function
@@ -624,8 +794,8 @@ Public Class Main_Expressions
     End Class
     
     ''' <summary>
-    ''' Read-write view of the six workflow variables fluxJSON, nom, prenom, age, genre and
-    ''' tableauPersonne. It serves the reference expressions, which return locations that can be
+    ''' Read-write view of the nine workflow variables fluxJSON, nom, prenom, age, genre,
+    ''' tableauPersonne, sport_favori, sports_pratiques and requeteSQL. It serves the reference expressions, which return locations that can be
     ''' written.
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("UiPath.Workflow", "6.0.0.0"),  _
@@ -715,6 +885,33 @@ Public Class Main_Expressions
             End Get
             Set
                 Me.SetVariableValue((5 + Me.locationsOffset), value)
+            End Set
+        End Property
+        
+        Protected Property sport_favori() As Global.System.String
+            Get
+                Return CType(MyBase.GetVariableValue((6 + Me.locationsOffset)),Global.System.String)
+            End Get
+            Set
+                Me.SetVariableValue((6 + Me.locationsOffset), value)
+            End Set
+        End Property
+        
+        Protected Property sports_pratiques() As Global.System.String
+            Get
+                Return CType(MyBase.GetVariableValue((7 + Me.locationsOffset)),Global.System.String)
+            End Get
+            Set
+                Me.SetVariableValue((7 + Me.locationsOffset), value)
+            End Set
+        End Property
+        
+        Protected Property requeteSQL() As Global.System.String
+            Get
+                Return CType(MyBase.GetVariableValue((8 + Me.locationsOffset)),Global.System.String)
+            End Get
+            Set
+                Me.SetVariableValue((8 + Me.locationsOffset), value)
             End Set
         End Property
         
@@ -891,28 +1088,106 @@ Public Class Main_Expressions
             MyBase.SetValueTypeValues()
         End Sub
         
+        Friend Function __Expr14GetTree() As Global.System.Linq.Expressions.Expression
+            Dim _expression As System.Linq.Expressions.Expression(Of System.Func(Of System.String)) = function() Me.sport_favori
+            Return MyBase.RewriteExpressionTree(_expression)
+        End Function
+        
+        <System.Diagnostics.DebuggerHiddenAttribute>  _
+        Public Function __Expr14Get() As Global.System.String
+            Return Me.sport_favori
+        End Function
+        
+        Public Function ValueType___Expr14Get() As Global.System.String
+            MyBase.GetValueTypeValues()
+            Return Me.__Expr14Get
+        End Function
+        
+        <System.Diagnostics.DebuggerHiddenAttribute>  _
+        Public Sub __Expr14Set(ByVal value As Global.System.String)
+            Me.sport_favori = value
+        End Sub
+        
+        Public Sub ValueType___Expr14Set(ByVal value As Global.System.String)
+            MyBase.GetValueTypeValues()
+            Me.__Expr14Set(value)
+            MyBase.SetValueTypeValues()
+        End Sub
+        
+        Friend Function __Expr16GetTree() As Global.System.Linq.Expressions.Expression
+            Dim _expression As System.Linq.Expressions.Expression(Of System.Func(Of System.String)) = function() Me.sports_pratiques
+            Return MyBase.RewriteExpressionTree(_expression)
+        End Function
+        
+        <System.Diagnostics.DebuggerHiddenAttribute>  _
+        Public Function __Expr16Get() As Global.System.String
+            Return Me.sports_pratiques
+        End Function
+        
+        Public Function ValueType___Expr16Get() As Global.System.String
+            MyBase.GetValueTypeValues()
+            Return Me.__Expr16Get
+        End Function
+        
+        <System.Diagnostics.DebuggerHiddenAttribute>  _
+        Public Sub __Expr16Set(ByVal value As Global.System.String)
+            Me.sports_pratiques = value
+        End Sub
+        
+        Public Sub ValueType___Expr16Set(ByVal value As Global.System.String)
+            MyBase.GetValueTypeValues()
+            Me.__Expr16Set(value)
+            MyBase.SetValueTypeValues()
+        End Sub
+        
+        Friend Function __Expr18GetTree() As Global.System.Linq.Expressions.Expression
+            Dim _expression As System.Linq.Expressions.Expression(Of System.Func(Of System.String)) = function() Me.requeteSQL
+            Return MyBase.RewriteExpressionTree(_expression)
+        End Function
+        
+        <System.Diagnostics.DebuggerHiddenAttribute>  _
+        Public Function __Expr18Get() As Global.System.String
+            Return Me.requeteSQL
+        End Function
+        
+        Public Function ValueType___Expr18Get() As Global.System.String
+            MyBase.GetValueTypeValues()
+            Return Me.__Expr18Get
+        End Function
+        
+        <System.Diagnostics.DebuggerHiddenAttribute>  _
+        Public Sub __Expr18Set(ByVal value As Global.System.String)
+            Me.requeteSQL = value
+        End Sub
+        
+        Public Sub ValueType___Expr18Set(ByVal value As Global.System.String)
+            MyBase.GetValueTypeValues()
+            Me.__Expr18Set(value)
+            MyBase.SetValueTypeValues()
+        End Sub
+        
         Public Shared Shadows Function Validate(ByVal locationReferences As Global.System.Collections.Generic.IList(Of Global.System.Activities.LocationReference), ByVal validateLocationCount As Boolean, ByVal offset As Integer) As Boolean
-            ' With fewer than six references, at least one of the variables below cannot be
+            ' With fewer than nine references, at least one of the variables below cannot be
             ' present. Validate then returns False, and CanExecuteExpression does not claim the
             ' expression.
-            If (validateLocationCount AndAlso (locationReferences.Count < 6)) Then
+            If (validateLocationCount AndAlso (locationReferences.Count < 9)) Then
                 Return false
             End If
             If validateLocationCount Then
-                ' The six variables are taken from the end of the list. With 8 location references
-                ' the offset is 2, so fluxJSON is checked at index 2 and tableauPersonne at index
-                ' 7. Entries before them are not examined here.
-                offset = (locationReferences.Count - 6)
+                ' The nine variables are taken from the end of the list. With 11 location references
+                ' the offset is 2, so fluxJSON is checked at index 2 and requeteSQL at index 10.
+                ' Entries before them are not examined here.
+                offset = (locationReferences.Count - 9)
             End If
-            ' Validate stores 6 in this shared field, and the constructors subtract it from the
+            ' Validate stores 9 in this shared field, and the constructors subtract it from the
             ' location count to find the offset. A context built with computelocationsOffset True
             ' therefore depends on Validate having run first for this class. If the field were
             ' still 0, the offset would equal the full count, and every variable index would point
             ' past the last location.
-            Main_Expressions.Main_Expressions_TypedDataContext2.expectedLocationsCount = 6
+            Main_Expressions.Main_Expressions_TypedDataContext2.expectedLocationsCount = 9
             ' Each slot must match both the name and the exact type. The order fluxJSON, nom,
-            ' prenom, age, genre, tableauPersonne is the same order the properties use for indexes
-            ' 0 to 5. Reordering the variables in one place means reordering them in the other.
+            ' prenom, age, genre, tableauPersonne, sport_favori, sports_pratiques, requeteSQL is the
+            ' same order the properties use for indexes 0 to 8. Reordering the variables in one place means reordering them in the other.
             If ((locationReferences((offset + 0)).Name <> "fluxJSON")  _
                         OrElse (locationReferences((offset + 0)).Type IsNot GetType(System.String))) Then
                 Return false
@@ -937,6 +1212,18 @@ Public Class Main_Expressions
                         OrElse (locationReferences((offset + 5)).Type IsNot GetType(Newtonsoft.Json.Linq.JArray))) Then
                 Return false
             End If
+            If ((locationReferences((offset + 6)).Name <> "sport_favori")  _
+                        OrElse (locationReferences((offset + 6)).Type IsNot GetType(System.String))) Then
+                Return false
+            End If
+            If ((locationReferences((offset + 7)).Name <> "sports_pratiques")  _
+                        OrElse (locationReferences((offset + 7)).Type IsNot GetType(System.String))) Then
+                Return false
+            End If
+            If ((locationReferences((offset + 8)).Name <> "requeteSQL")  _
+                        OrElse (locationReferences((offset + 8)).Type IsNot GetType(System.String))) Then
+                Return false
+            End If
             ' The offset found here is passed up with validateLocationCount False, so the lower
             ' levels keep it instead of recomputing it from the count.
             Return Main_Expressions.Main_Expressions_TypedDataContext1.Validate(locationReferences, false, offset)
@@ -944,7 +1231,7 @@ Public Class Main_Expressions
     End Class
     
     ''' <summary>
-    ''' Read-only counterpart of TypedDataContext2 over the same six variables and slots. It serves
+    ''' Read-only counterpart of TypedDataContext2 over the same nine variables and slots. It serves
     ''' the value expressions, including the JSON lookups and the text built for display.
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("UiPath.Workflow", "6.0.0.0"),  _
@@ -1014,6 +1301,24 @@ Public Class Main_Expressions
         Protected ReadOnly Property tableauPersonne() As Global.Newtonsoft.Json.Linq.JArray
             Get
                 Return CType(MyBase.GetVariableValue((5 + Me.locationsOffset)),Global.Newtonsoft.Json.Linq.JArray)
+            End Get
+        End Property
+        
+        Protected ReadOnly Property sport_favori() As Global.System.String
+            Get
+                Return CType(MyBase.GetVariableValue((6 + Me.locationsOffset)),Global.System.String)
+            End Get
+        End Property
+        
+        Protected ReadOnly Property sports_pratiques() As Global.System.String
+            Get
+                Return CType(MyBase.GetVariableValue((7 + Me.locationsOffset)),Global.System.String)
+            End Get
+        End Property
+        
+        Protected ReadOnly Property requeteSQL() As Global.System.String
+            Get
+                Return CType(MyBase.GetVariableValue((8 + Me.locationsOffset)),Global.System.String)
             End Get
         End Property
         
@@ -1134,7 +1439,7 @@ Public Class Main_Expressions
         Friend Function __Expr12GetTree() As Global.System.Linq.Expressions.Expression
             ' This tree must build the same text as __Expr12Get, including the labels and the
             ' vbCrLf separators.
-            Dim _expression As System.Linq.Expressions.Expression(Of System.Func(Of Object)) = function() ("Nom : " + Me.nom + vbCrLf + "Prénom : " + Me.prenom + vbCrLf + "Age : " + Me.age + vbCrLf + "Genre : " + Me.genre)
+            Dim _expression As System.Linq.Expressions.Expression(Of System.Func(Of Object)) = function() ("Nom : " + Me.nom + vbCrLf + "Prénom : " + Me.prenom + vbCrLf + "Age : " + Me.age + vbCrLf + "Genre : " + Me.genre + vbCrLf + "Sport favori : " + Me.sport_favori + vbCrLf + "Sports pratiqués : " + Me.sports_pratiques)
             Return MyBase.RewriteExpressionTree(_expression)
         End Function
         
@@ -1142,9 +1447,9 @@ Public Class Main_Expressions
         Public Function __Expr12Get() As Global.System.Object
             ' + between Strings treats Nothing as empty, so an unset variable leaves its label
             ' with nothing after it. With nom "A", prenom "B", age "30" and genre "F", the result
-            ' is "Nom : A", CR LF, "Prénom : B", CR LF, "Age : 30", CR LF, "Genre : F". That is
-            ' three line breaks and none at the end.
-            Return ("Nom : " + Me.nom + vbCrLf + "Prénom : " + Me.prenom + vbCrLf + "Age : " + Me.age + vbCrLf + "Genre : " + Me.genre)
+            ' is "Nom : A", CR LF, "Prénom : B", CR LF, "Age : 30", CR LF, "Genre : F", then the
+            ' two sport lines. That is five line breaks and none at the end.
+            Return ("Nom : " + Me.nom + vbCrLf + "Prénom : " + Me.prenom + vbCrLf + "Age : " + Me.age + vbCrLf + "Genre : " + Me.genre + vbCrLf + "Sport favori : " + Me.sport_favori + vbCrLf + "Sports pratiqués : " + Me.sports_pratiques)
         End Function
         
         Public Function ValueType___Expr12Get() As Global.System.Object
@@ -1152,16 +1457,95 @@ Public Class Main_Expressions
             Return Me.__Expr12Get
         End Function
         
+        Friend Function __Expr13GetTree() As Global.System.Linq.Expressions.Expression
+            Dim _expression As System.Linq.Expressions.Expression(Of System.Func(Of System.String)) = function() Me.tableauPersonne.Item(0).Item("sport_favori").ToString
+            Return MyBase.RewriteExpressionTree(_expression)
+        End Function
+        
+        <System.Diagnostics.DebuggerHiddenAttribute>  _
+        Public Function __Expr13Get() As Global.System.String
+            ' The same failure cases as for "nom" apply to a missing "sport_favori" key.
+            Return Me.tableauPersonne.Item(0).Item("sport_favori").ToString
+        End Function
+        
+        Public Function ValueType___Expr13Get() As Global.System.String
+            MyBase.GetValueTypeValues()
+            Return Me.__Expr13Get
+        End Function
+        
+        Friend Function __Expr15GetTree() As Global.System.Linq.Expressions.Expression
+            Dim _expression As System.Linq.Expressions.Expression(Of System.Func(Of System.String)) = function() Me.tableauPersonne.Item(0).Item("sports_pratiques").ToString
+            Return MyBase.RewriteExpressionTree(_expression)
+        End Function
+        
+        <System.Diagnostics.DebuggerHiddenAttribute>  _
+        Public Function __Expr15Get() As Global.System.String
+            ' The same failure cases as for "nom" apply to a missing "sports_pratiques" key.
+            Return Me.tableauPersonne.Item(0).Item("sports_pratiques").ToString
+        End Function
+        
+        Public Function ValueType___Expr15Get() As Global.System.String
+            MyBase.GetValueTypeValues()
+            Return Me.__Expr15Get
+        End Function
+        
+        Friend Function __Expr17GetTree() As Global.System.Linq.Expressions.Expression
+            Dim _expression As System.Linq.Expressions.Expression(Of System.Func(Of System.String)) = function() ("insert into personnes (nom, prenom, age, genre, sport_favori, sports_pratiques) values ('" + Me.nom.Replace("'", "''") + "','" + Me.prenom.Replace("'", "''") + "','" + Me.age.Replace("'", "''") + "','" + Me.genre.Replace("'", "''") + "','" + Me.sport_favori.Replace("'", "''") + "','" + Me.sports_pratiques.Replace("'", "''") + "')")
+            Return MyBase.RewriteExpressionTree(_expression)
+        End Function
+        
+        <System.Diagnostics.DebuggerHiddenAttribute>  _
+        Public Function __Expr17Get() As Global.System.String
+            ' Each value is quoted with its apostrophes doubled, so a name such as O'Brien stays
+            ' one SQL string.
+            Return ("insert into personnes (nom, prenom, age, genre, sport_favori, sports_pratiques) values ('" + Me.nom.Replace("'", "''") + "','" + Me.prenom.Replace("'", "''") + "','" + Me.age.Replace("'", "''") + "','" + Me.genre.Replace("'", "''") + "','" + Me.sport_favori.Replace("'", "''") + "','" + Me.sports_pratiques.Replace("'", "''") + "')")
+        End Function
+        
+        Public Function ValueType___Expr17Get() As Global.System.String
+            MyBase.GetValueTypeValues()
+            Return Me.__Expr17Get
+        End Function
+        
+        Friend Function __Expr19GetTree() As Global.System.Linq.Expressions.Expression
+            Dim _expression As System.Linq.Expressions.Expression(Of System.Func(Of System.String)) = function() Me.requeteSQL
+            Return MyBase.RewriteExpressionTree(_expression)
+        End Function
+        
+        <System.Diagnostics.DebuggerHiddenAttribute>  _
+        Public Function __Expr19Get() As Global.System.String
+            Return Me.requeteSQL
+        End Function
+        
+        Public Function ValueType___Expr19Get() As Global.System.String
+            MyBase.GetValueTypeValues()
+            Return Me.__Expr19Get
+        End Function
+        
+        Friend Function __Expr20GetTree() As Global.System.Linq.Expressions.Expression
+            Dim _expression As System.Linq.Expressions.Expression(Of System.Func(Of System.Object)) = function() "Ajout enregistrement réalisé"
+            Return MyBase.RewriteExpressionTree(_expression)
+        End Function
+        
+        <System.Diagnostics.DebuggerHiddenAttribute>  _
+        Public Function __Expr20Get() As Global.System.Object
+            Return "Ajout enregistrement réalisé"
+        End Function
+        
+        Public Function ValueType___Expr20Get() As Global.System.Object
+            MyBase.GetValueTypeValues()
+            Return Me.__Expr20Get
+        End Function
+        
         Public Shared Shadows Function Validate(ByVal locationReferences As Global.System.Collections.Generic.IList(Of Global.System.Activities.LocationReference), ByVal validateLocationCount As Boolean, ByVal offset As Integer) As Boolean
-            If (validateLocationCount AndAlso (locationReferences.Count < 6)) Then
+            If (validateLocationCount AndAlso (locationReferences.Count < 9)) Then
                 Return false
             End If
             If validateLocationCount Then
-                offset = (locationReferences.Count - 6)
+                offset = (locationReferences.Count - 9)
             End If
-            Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.expectedLocationsCount = 6
+            Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.expectedLocationsCount = 9
             ' These slot checks repeat those of the read-write context. The read-only properties
-            ' index the same six positions, so the two lists must stay identical.
+            ' index the same nine positions, so the two lists must stay identical.
             If ((locationReferences((offset + 0)).Name <> "fluxJSON")  _
                         OrElse (locationReferences((offset + 0)).Type IsNot GetType(System.String))) Then
                 Return false
@@ -1186,8 +1570,21 @@ Public Class Main_Expressions
                         OrElse (locationReferences((offset + 5)).Type IsNot GetType(Newtonsoft.Json.Linq.JArray))) Then
                 Return false
             End If
+            If ((locationReferences((offset + 6)).Name <> "sport_favori")  _
+                        OrElse (locationReferences((offset + 6)).Type IsNot GetType(System.String))) Then
+                Return false
+            End If
+            If ((locationReferences((offset + 7)).Name <> "sports_pratiques")  _
+                        OrElse (locationReferences((offset + 7)).Type IsNot GetType(System.String))) Then
+                Return false
+            End If
+            If ((locationReferences((offset + 8)).Name <> "requeteSQL")  _
+                        OrElse (locationReferences((offset + 8)).Type IsNot GetType(System.String))) Then
+                Return false
+            End If
             ' The lower levels keep this offset because validateLocationCount is False.
             Return Main_Expressions.Main_Expressions_TypedDataContext1_ForReadOnly.Validate(locationReferences, false, offset)
         End Function
     End Class
 End Class
+End Namespace
