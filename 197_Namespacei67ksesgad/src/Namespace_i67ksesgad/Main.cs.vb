@@ -1,4 +1,4 @@
-Namespace Namespace_i67ksesgad
+Namespace GalmeZa
 Public Class Main_Expressions
     Implements System.Activities.XamlIntegration.ICompiledExpressionRoot
     Private rootActivity As System.Activities.Activity
@@ -274,7 +274,8 @@ Public Class Main_Expressions
     Public Function GetExpressionTreeForExpression( _
             ByVal expressionId As Integer,  _
             ByVal locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference)) _
-        As System.Linq.Expressions.Expression
+        As System.Linq.Expressions.Expression _
+        Implements System.Activities.XamlIntegration.ICompiledExpressionRoot.GetExpressionTreeForExpression
         If expressionId = 0 Then
             Dim dataContext As Main_Expressions_TypedDataContext2 = New Main_Expressions_TypedDataContext2(locationReferences)
             If True Then
