@@ -20,15 +20,12 @@ Public Module GlobalVariables
         End Set
     End Property
 
-    ''' <summary>
-    ''' Nothing on an Integer is 0, so an unset age reads as 0.
-    ''' </summary>
-    Private _agePersonne As Integer = Nothing
-    Public Property agePersonne As Integer
+    Private _agePersonne As String = Nothing
+    Public Property agePersonne As String
         Get
             Return _agePersonne
         End Get
-        Set(value As Integer)
+        Set(value As String)
             If SetIfChanged(value, _agePersonne) Then
                 RaiseEvent PropertyChanged("agePersonne", value)
             End If
@@ -58,6 +55,27 @@ Public Module GlobalVariables
             End If
         End Set
     End Property
+
+    Private _fichePersonne As String = Nothing
+    Public Property fichePersonne As String
+        Get
+            Return _fichePersonne
+        End Get
+        Set(value As String)
+            If SetIfChanged(value, _fichePersonne) Then
+                RaiseEvent PropertyChanged("fichePersonne", value)
+            End If
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Stores the value in the field and returns True when it differs from what the field held.
+    ''' </summary>
+    Private Function SetIfChanged(Of T)(value As T, ByRef field As T) As Boolean
+        If Collections.Generic.EqualityComparer(Of T).Default.Equals(field, value) Then Return False
+        field = value
+        Return True
+    End Function
 
     Friend Sub SubscribeToPropertyChanged(callback As Action(Of String, Object))
         ' Each call adds another handler, and none is ever removed. Subscribing the same callback

@@ -1,4 +1,4 @@
-Namespace Namespace_0r12nun7cm
+Namespace FenviLix_Expressions
 ''' <summary>
 ''' Resolves workflow expressions about a person's card to ids 0-6 and evaluates them against the
 ''' shared GlobalVariables members. The reference ids are 0-3 and 5 (nom, prénom, age, genre and
@@ -144,7 +144,7 @@ Public Class Main_Expressions
    End Function
 
    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("UiPath.Workflow", "6.0.0.0"), Global.System.ComponentModel.BrowsableAttribute(False), Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Never)>
-   Public Function CanExecuteExpression(expressionText As String, isReference As Boolean, locations As Global.System.Collections.Generic.IList(Of Global.System.Activities.LocationReference), ByRef expressionId As Integer) As Boolean Implements Global.System.Activities.XamlIntegration.ICompiledExpressionRoot.CanExecuteExpression
+   Public Function CanExecuteExpression(expressionText As String, isReference As Boolean, locations As Global.System.Collections.Generic.IList(Of Global.System.Activities.LocationReference), ByRef expressionId As Integer) As Boolean
       Throw New Global.System.NotImplementedException()
    End Function
 
