@@ -1,0 +1,58 @@
+// Placeholders for namespaces of UiPath's UI automation packages that the workflows import but use no
+// type of (UiPath.UIAutomationNext.Activities.Api, .Models, .Models.GetAppsResult,
+// .Models.GetElevationForAppResult, .API.Contracts, .API.Models; UiPath.UiAutomation.Activities, .Api,
+// UiPath.UiAutomation.Core, .Enums, .Models). One type per namespace, so the `using` lines resolve.
+namespace UiPath.UIAutomationNext.Activities.Api
+{
+    public static class UiAutomationPlaceholder { }
+}
+
+namespace UiPath.UIAutomationNext.Models
+{
+    public static class UiAutomationPlaceholder { }
+}
+
+namespace UiPath.UIAutomationNext.Models.GetAppsResult
+{
+    public static class UiAutomationPlaceholder { }
+}
+
+namespace UiPath.UIAutomationNext.Models.GetElevationForAppResult
+{
+    public static class UiAutomationPlaceholder { }
+}
+
+namespace UiPath.UIAutomationNext.API.Contracts
+{
+    public static class UiAutomationPlaceholder { }
+}
+
+namespace UiPath.UIAutomationNext.API.Models
+{
+    public static class UiAutomationPlaceholder { }
+}
+
+namespace UiPath.UiAutomation.Activities
+{
+    public static class UiAutomationPlaceholder { }
+}
+
+namespace UiPath.UiAutomation.Activities.Api
+{
+    public static class UiAutomationPlaceholder { }
+}
+
+namespace UiPath.UiAutomation.Core
+{
+    public static class UiAutomationPlaceholder { }
+}
+
+namespace UiPath.UiAutomation.Core.Enums
+{
+    public static class UiAutomationPlaceholder { }
+}
+
+namespace UiPath.UiAutomation.Core.Models
+{
+    public static class UiAutomationPlaceholder { }
+}
