@@ -314,7 +314,7 @@ namespace ObleRix
             // The outer sequence holds the data table variable so that the extraction, which
             // writes it, and the row loop, which reads it, both see the same value.
             return ((System.Activities.Statements.Sequence)(this.Init(((System.Activities.Statements.Sequence)new System.Activities.Statements.Sequence() {
-                    Variables = {new System.Activities.Variable<System.Data.DataTable>() {
+                    Variables = {new System.Activities.Variable<System.Data.DataTable4>() {
                                 // Declared without an initial value. It stays null until the
                                 // extraction assigns it.
                                 Name = "dataTablePersonnes",

@@ -12,6 +12,7 @@ namespace Workflows.Tests
     {
         private readonly HttpListener _listener = new();
         private readonly Task _loop;
+        private volatile bool _stopped;
 
         public LocalWebServer(string prefix, string contentType, string body)
         {
@@ -19,14 +20,14 @@ namespace Workflows.Tests
             _listener.Start();
             _loop = Task.Run(() =>
             {
-                while (_listener.IsListening)
+                while (!_stopped)
                 {
                     HttpListenerContext context;
                     try
                     {
                         context = _listener.GetContext();
                     }
-                    catch (Exception) when (!_listener.IsListening)
+                    catch (Exception) when (_stopped)
                     {
                         return;
                     }
@@ -44,6 +45,7 @@ namespace Workflows.Tests
 
         public void Dispose()
         {
+            _stopped = true;
             _listener.Stop();
             _loop.Wait();
             _listener.Close();
