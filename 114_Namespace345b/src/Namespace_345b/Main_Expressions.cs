@@ -1777,11 +1777,11 @@ namespace Namespace_345b
             {
                 get
                 {
-                    return this.GetVariableValue((5 + this.locationsOffset));
+                    return this.GetVariableValue((4 + this.locationsOffset));
                 }
                 set
                 {
-                    this.SetVariableValue((5 + this.locationsOffset), value);
+                    this.SetVariableValue((4 + this.locationsOffset), value);
                 }
             }
 
@@ -2054,17 +2054,17 @@ namespace Namespace_345b
 
             public static new bool Validate(System.Collections.Generic.IList<System.Activities.LocationReference> locationReferences, bool validateLocationCount, int offset)
             {
-                if ((validateLocationCount && (locationReferences.Count < 6)))
+                if ((validateLocationCount && (locationReferences.Count < 5)))
                 {
                     return false;
                 }
                 if (validateLocationCount)
                 {
-                    offset = (locationReferences.Count - 6);
+                    offset = (locationReferences.Count - 5);
                 }
-                global::Namespace_345b.Main_Expressions.Main_Expressions_TypedDataContext5.expectedLocationsCount = 6;
-                if (((Microsoft.VisualBasic.CompilerServices.Operators.CompareString(locationReferences[(offset + 5)].Name, "enregistrement", false) != 0) 
-                            || (locationReferences[(offset + 5)].Type != typeof(object))))
+                global::Namespace_345b.Main_Expressions.Main_Expressions_TypedDataContext5.expectedLocationsCount = 5;
+                if (((Microsoft.VisualBasic.CompilerServices.Operators.CompareString(locationReferences[(offset + 4)].Name, "enregistrement", false) != 0) 
+                            || (locationReferences[(offset + 4)].Type != typeof(object))))
                 {
                     return false;
                 }
@@ -2107,7 +2107,7 @@ namespace Namespace_345b
             {
                 get
                 {
-                    return this.GetVariableValue((5 + this.locationsOffset));
+                    return this.GetVariableValue((4 + this.locationsOffset));
                 }
             }
 
@@ -2374,17 +2374,17 @@ namespace Namespace_345b
 
             public static new bool Validate(System.Collections.Generic.IList<System.Activities.LocationReference> locationReferences, bool validateLocationCount, int offset)
             {
-                if ((validateLocationCount && (locationReferences.Count < 6)))
+                if ((validateLocationCount && (locationReferences.Count < 5)))
                 {
                     return false;
                 }
                 if (validateLocationCount)
                 {
-                    offset = (locationReferences.Count - 6);
+                    offset = (locationReferences.Count - 5);
                 }
-                global::Namespace_345b.Main_Expressions.Main_Expressions_TypedDataContext5_ForReadOnly.expectedLocationsCount = 6;
-                if (((Microsoft.VisualBasic.CompilerServices.Operators.CompareString(locationReferences[(offset + 5)].Name, "enregistrement", false) != 0) 
-                            || (locationReferences[(offset + 5)].Type != typeof(object))))
+                global::Namespace_345b.Main_Expressions.Main_Expressions_TypedDataContext5_ForReadOnly.expectedLocationsCount = 5;
+                if (((Microsoft.VisualBasic.CompilerServices.Operators.CompareString(locationReferences[(offset + 4)].Name, "enregistrement", false) != 0) 
+                            || (locationReferences[(offset + 4)].Type != typeof(object))))
                 {
                     return false;
                 }
