@@ -1,7 +1,8 @@
 // Placeholders for namespaces of UiPath's UI automation packages that the workflows import but use no
 // type of (UiPath.UIAutomationNext.Activities.Api, .Models, .Models.GetAppsResult,
-// .Models.GetElevationForAppResult, .API.Contracts, .API.Models; UiPath.UiAutomation.Activities, .Api,
-// UiPath.UiAutomation.Core, .Enums, .Models). One type per namespace, so the `using` lines resolve.
+// .Models.GetElevationForAppResult; UiPath.UiAutomation.Activities, .Api, UiPath.UiAutomation.Core, .Enums,
+// .Models). One type per namespace, so the `using` lines resolve. (.API.Contracts and .API.Models are in
+// stubs/UiPath.Placeholders.)
 namespace UiPath.UIAutomationNext.Activities.Api
 {
     public static class UiAutomationPlaceholder { }
@@ -18,16 +19,6 @@ namespace UiPath.UIAutomationNext.Models.GetAppsResult
 }
 
 namespace UiPath.UIAutomationNext.Models.GetElevationForAppResult
-{
-    public static class UiAutomationPlaceholder { }
-}
-
-namespace UiPath.UIAutomationNext.API.Contracts
-{
-    public static class UiAutomationPlaceholder { }
-}
-
-namespace UiPath.UIAutomationNext.API.Models
 {
     public static class UiAutomationPlaceholder { }
 }
