@@ -1,5 +1,3 @@
-using System;
-using System.IO;
 using Xunit;
 
 namespace Workflows.Tests
@@ -10,7 +8,7 @@ namespace Workflows.Tests
         public void ShowsTheIdentityCardOfTheFieldsTypedInTheForm()
         {
             using var robot = new Robot();
-            File.Copy(Path.Combine(ProjectFolder(), "Formulaire_saisie.uiform"), robot.PathOf("Formulaire_saisie.uiform"));
+            Shipped.CopyTo(robot, "205_FenviLix/src/Formulaire_saisie.uiform");
 
             var (exitCode, output) = robot.Run("FenviLix_Main", "Dupont", "Marie", "34", "Féminin");
 
@@ -18,15 +16,6 @@ namespace Workflows.Tests
             Assert.True(output.IndexOf("Nom :") < output.IndexOf("Prénom :") && output.IndexOf("Prénom :") < output.IndexOf("Age :")
                 && output.IndexOf("Age :") < output.IndexOf("Genre :"), output);
             Assert.Contains("Fiche d'identité : \r\nNom : Dupont\r\nPrénom : Marie\r\nAge : 34\r\nGenre : Féminin", output);
-        }
-
-        /// <summary>The workflow's own folder, where its form definition ships.</summary>
-        private static string ProjectFolder()
-        {
-            var folder = new DirectoryInfo(AppContext.BaseDirectory);
-            while (!File.Exists(Path.Combine(folder.FullName, "Directory.Build.props")))
-                folder = folder.Parent;
-            return Path.Combine(folder.FullName, "205_FenviLix", "src");
         }
     }
 }
