@@ -1887,6 +1887,11 @@ Namespace Namespace_vgyhqbpinw
                 Return Me.__Expr16Get()
             End Function
 
+            Friend Function __Expr17GetTree() As Expression
+                Dim expressionTree As Expression(Of Func(Of DataTable)) = Function() Newtonsoft.Json.JsonConvert.DeserializeObject(Of DataTable)(tableauPalmares.ToString())
+                Return MyBase.RewriteExpressionTree(expressionTree)
+            End Function
+
             <DebuggerHidden()>
             Public Function __Expr17Get() As DataTable
                 ' The JArray is turned back into JSON text and then read as a DataTable, with one
