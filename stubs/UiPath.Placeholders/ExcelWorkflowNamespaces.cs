@@ -32,11 +32,6 @@ namespace UiPath.Mail.Activities.Api
     public static class ExcelWorkflowsPlaceholder { }
 }
 
-namespace UiPath.UIAutomationNext.API.Contracts
-{
-    public static class ExcelWorkflowsPlaceholder { }
-}
-
 namespace UiPath.UIAutomationNext.API.Models
 {
     public static class ExcelWorkflowsPlaceholder { }

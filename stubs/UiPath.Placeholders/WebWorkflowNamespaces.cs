@@ -1,12 +1,7 @@
 // Placeholders for namespaces that ElnoZa's Main and CompilationFlags (078, 114) import but use no type
-// of, and that no registry or other stand-in serves: WPF's System.Windows.Controls and
-// System.Windows.Media (not on .NET for Linux), UiPath.Robot.Activities.Api(.Models) and the
-// UiPath.Shared.Activities sub-namespaces. One type per namespace, so the `using` lines resolve.
-namespace System.Windows.Controls
-{
-    public static class WebWorkflowsPlaceholder { }
-}
-
+// of, and that no registry or other stand-in serves: WPF's System.Windows.Media (not on .NET for
+// Linux; System.Windows.Controls is in SolroRixFlagsNamespaces.cs), UiPath.Robot.Activities.Api(.Models)
+// and the UiPath.Shared.Activities sub-namespaces. One type per namespace, so the `using` lines resolve.
 namespace System.Windows.Media
 {
     public static class WebWorkflowsPlaceholder { }
