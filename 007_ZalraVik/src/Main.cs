@@ -408,7 +408,15 @@ namespace ZalraVik
                         ExistingDbConnection = null,
                         CommandType = System.Data.CommandType.Text,
                         DataTable = null,
-                        Parameters = new System.Collections.Generic.Dictionary<string, Argument>(),
+                        Parameters = new System.Collections.Generic.Dictionary<string, Argument>
+                        {
+                            { "nom", new InArgument<string>((new VisualBasicValue<string> { ExpressionText = "nom" })) },
+                            { "prenom", new InArgument<string>((new VisualBasicValue<string> { ExpressionText = "prenom" })) },
+                            { "age", new InArgument<string>((new VisualBasicValue<string> { ExpressionText = "age" })) },
+                            { "genre", new InArgument<string>((new VisualBasicValue<string> { ExpressionText = "genre" })) },
+                            { "sport_favori", new InArgument<string>((new VisualBasicValue<string> { ExpressionText = "sport_favori" })) },
+                            { "sports_pratiques", new InArgument<string>((new VisualBasicValue<string> { ExpressionText = "sports_pratiques" })) },
+                        },
                         ContinueOnError = null,
                         TimeoutMS = null, DisplayName = "Connexion à la BDD et exécution requête SQL"
                     }, "ExecuteQuery_1")

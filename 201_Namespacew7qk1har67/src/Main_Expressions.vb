@@ -84,7 +84,7 @@ Public Class Main_Expressions
         If (expressionId = 0) Then
             ' The cache holds two contexts per activity context. Slot 0 is the read-write context
             ' used by the reference expressions 0, 2, 5, 7, 9, 11, 14, 16 and 18. Slot 1 is the read-only
-            ' context used by the value expressions 1, 3, 4, 6, 8, 10, 12, 13, 15, 17, 19 and 20. The count argument 2
+            ' context used by the value expressions 1, 3, 4, 6, 8, 10, 12, 13, 15, 17, 19 to 26. The count argument 2
             ' must match the number of slots used.
             Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
             ' A context is built once per slot and reused for later expressions in the same
@@ -262,7 +262,55 @@ Public Class Main_Expressions
             Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = DirectCast(compiledDataContexts(1),Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly)
             Return dataContext.ValueType___Expr20Get()
         End If
-        ' An id outside 0 to 20 yields Nothing rather than an error.
+        If (expressionId = 21) Then
+            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
+            If (compiledDataContexts(1) Is Nothing) Then
+                compiledDataContexts(1) = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, activityContext, true)
+            End If
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = DirectCast(compiledDataContexts(1),Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly)
+            Return dataContext.ValueType___Expr21Get()
+        End If
+        If (expressionId = 22) Then
+            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
+            If (compiledDataContexts(1) Is Nothing) Then
+                compiledDataContexts(1) = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, activityContext, true)
+            End If
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = DirectCast(compiledDataContexts(1),Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly)
+            Return dataContext.ValueType___Expr22Get()
+        End If
+        If (expressionId = 23) Then
+            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
+            If (compiledDataContexts(1) Is Nothing) Then
+                compiledDataContexts(1) = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, activityContext, true)
+            End If
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = DirectCast(compiledDataContexts(1),Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly)
+            Return dataContext.ValueType___Expr23Get()
+        End If
+        If (expressionId = 24) Then
+            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
+            If (compiledDataContexts(1) Is Nothing) Then
+                compiledDataContexts(1) = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, activityContext, true)
+            End If
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = DirectCast(compiledDataContexts(1),Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly)
+            Return dataContext.ValueType___Expr24Get()
+        End If
+        If (expressionId = 25) Then
+            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
+            If (compiledDataContexts(1) Is Nothing) Then
+                compiledDataContexts(1) = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, activityContext, true)
+            End If
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = DirectCast(compiledDataContexts(1),Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly)
+            Return dataContext.ValueType___Expr25Get()
+        End If
+        If (expressionId = 26) Then
+            Dim compiledDataContexts As Global.System.Activities.XamlIntegration.CompiledDataContext() = Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me._rootActivity, Me.forImplementation, 2)
+            If (compiledDataContexts(1) Is Nothing) Then
+                compiledDataContexts(1) = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, activityContext, true)
+            End If
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = DirectCast(compiledDataContexts(1),Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly)
+            Return dataContext.ValueType___Expr26Get()
+        End If
+        ' An id outside 0 to 26 yields Nothing rather than an error.
         Return Nothing
     End Function
     
@@ -356,6 +404,30 @@ Public Class Main_Expressions
         If (expressionId = 20) Then
             Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, true)
             Return dataContext.ValueType___Expr20Get()
+        End If
+        If (expressionId = 21) Then
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, true)
+            Return dataContext.ValueType___Expr21Get()
+        End If
+        If (expressionId = 22) Then
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, true)
+            Return dataContext.ValueType___Expr22Get()
+        End If
+        If (expressionId = 23) Then
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, true)
+            Return dataContext.ValueType___Expr23Get()
+        End If
+        If (expressionId = 24) Then
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, true)
+            Return dataContext.ValueType___Expr24Get()
+        End If
+        If (expressionId = 25) Then
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, true)
+            Return dataContext.ValueType___Expr25Get()
+        End If
+        If (expressionId = 26) Then
+            Dim dataContext As Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly = New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locations, true)
+            Return dataContext.ValueType___Expr26Get()
         End If
         Return Nothing
     End Function
@@ -476,7 +548,7 @@ Public Class Main_Expressions
             Return true
         End If
         If ((isReference = false)  _
-                    AndAlso ((type Is GetType(System.String)) AndAlso ((expressionText = """insert into personnes (nom, prenom, age, genre, sport_favori, sports_pratiques) values ('"" + nom.Replace(""'"", ""''"") + ""','"" + prenom.Replace(""'"", ""''"") + ""','"" + age.Replace(""'"", ""''"") + ""','"" + genre.Replace(""'"", ""''"") + ""','"" + sport_favori.Replace(""'"", ""''"") + ""','"" + sports_pratiques.Replace(""'"", ""''"") + ""')""")  _
+                    AndAlso ((type Is GetType(System.String)) AndAlso ((expressionText = """insert into personnes (nom, prenom, age, genre, sport_favori, sports_pratiques) values (?, ?, ?, ?, ?, ?)""")  _
                     AndAlso Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))))  Then
             expressionId = 17
             Return true
@@ -497,6 +569,42 @@ Public Class Main_Expressions
                     AndAlso ((type Is GetType(System.Object)) AndAlso ((expressionText = """Ajout enregistrement réalisé""")  _
                     AndAlso Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))))  Then
             expressionId = 20
+            Return true
+        End If
+        If ((isReference = false)  _
+                    AndAlso ((type Is GetType(System.String)) AndAlso ((expressionText = "nom")  _
+                    AndAlso Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))))  Then
+            expressionId = 21
+            Return true
+        End If
+        If ((isReference = false)  _
+                    AndAlso ((type Is GetType(System.String)) AndAlso ((expressionText = "prenom")  _
+                    AndAlso Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))))  Then
+            expressionId = 22
+            Return true
+        End If
+        If ((isReference = false)  _
+                    AndAlso ((type Is GetType(System.String)) AndAlso ((expressionText = "age")  _
+                    AndAlso Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))))  Then
+            expressionId = 23
+            Return true
+        End If
+        If ((isReference = false)  _
+                    AndAlso ((type Is GetType(System.String)) AndAlso ((expressionText = "genre")  _
+                    AndAlso Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))))  Then
+            expressionId = 24
+            Return true
+        End If
+        If ((isReference = false)  _
+                    AndAlso ((type Is GetType(System.String)) AndAlso ((expressionText = "sport_favori")  _
+                    AndAlso Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))))  Then
+            expressionId = 25
+            Return true
+        End If
+        If ((isReference = false)  _
+                    AndAlso ((type Is GetType(System.String)) AndAlso ((expressionText = "sports_pratiques")  _
+                    AndAlso Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))))  Then
+            expressionId = 26
             Return true
         End If
         ' When nothing matches, the id is set to -1 and False is returned.
@@ -582,6 +690,24 @@ Public Class Main_Expressions
         End If
         If (expressionId = 20) Then
             Return (New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locationReferences)).__Expr20GetTree
+        End If
+        If (expressionId = 21) Then
+            Return (New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locationReferences)).__Expr21GetTree
+        End If
+        If (expressionId = 22) Then
+            Return (New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locationReferences)).__Expr22GetTree
+        End If
+        If (expressionId = 23) Then
+            Return (New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locationReferences)).__Expr23GetTree
+        End If
+        If (expressionId = 24) Then
+            Return (New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locationReferences)).__Expr24GetTree
+        End If
+        If (expressionId = 25) Then
+            Return (New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locationReferences)).__Expr25GetTree
+        End If
+        If (expressionId = 26) Then
+            Return (New Global.ZalraVik.Expressions.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly(locationReferences)).__Expr26GetTree
         End If
         Return Nothing
     End Function
@@ -1490,15 +1616,14 @@ Public Class Main_Expressions
         End Function
         
         Friend Function __Expr17GetTree() As Global.System.Linq.Expressions.Expression
-            Dim _expression As System.Linq.Expressions.Expression(Of System.Func(Of System.String)) = function() ("insert into personnes (nom, prenom, age, genre, sport_favori, sports_pratiques) values ('" + Me.nom.Replace("'", "''") + "','" + Me.prenom.Replace("'", "''") + "','" + Me.age.Replace("'", "''") + "','" + Me.genre.Replace("'", "''") + "','" + Me.sport_favori.Replace("'", "''") + "','" + Me.sports_pratiques.Replace("'", "''") + "')")
+            Dim _expression As System.Linq.Expressions.Expression(Of System.Func(Of System.String)) = function() "insert into personnes (nom, prenom, age, genre, sport_favori, sports_pratiques) values (?, ?, ?, ?, ?, ?)"
             Return MyBase.RewriteExpressionTree(_expression)
         End Function
         
         <System.Diagnostics.DebuggerHiddenAttribute>  _
         Public Function __Expr17Get() As Global.System.String
-            ' Each value is quoted with its apostrophes doubled, so a name such as O'Brien stays
-            ' one SQL string.
-            Return ("insert into personnes (nom, prenom, age, genre, sport_favori, sports_pratiques) values ('" + Me.nom.Replace("'", "''") + "','" + Me.prenom.Replace("'", "''") + "','" + Me.age.Replace("'", "''") + "','" + Me.genre.Replace("'", "''") + "','" + Me.sport_favori.Replace("'", "''") + "','" + Me.sports_pratiques.Replace("'", "''") + "')")
+            ' The six values are bound by position to the query's parameters, in column order.
+            Return "insert into personnes (nom, prenom, age, genre, sport_favori, sports_pratiques) values (?, ?, ?, ?, ?, ?)"
         End Function
         
         Public Function ValueType___Expr17Get() As Global.System.String
@@ -1534,6 +1659,96 @@ Public Class Main_Expressions
         Public Function ValueType___Expr20Get() As Global.System.Object
             MyBase.GetValueTypeValues()
             Return Me.__Expr20Get
+        End Function
+        
+        Friend Function __Expr21GetTree() As Global.System.Linq.Expressions.Expression
+            Dim _expression As System.Linq.Expressions.Expression(Of System.Func(Of System.String)) = function() Me.nom
+            Return MyBase.RewriteExpressionTree(_expression)
+        End Function
+        
+        <System.Diagnostics.DebuggerHiddenAttribute>  _
+        Public Function __Expr21Get() As Global.System.String
+            Return Me.nom
+        End Function
+        
+        Public Function ValueType___Expr21Get() As Global.System.String
+            MyBase.GetValueTypeValues()
+            Return Me.__Expr21Get
+        End Function
+        
+        Friend Function __Expr22GetTree() As Global.System.Linq.Expressions.Expression
+            Dim _expression As System.Linq.Expressions.Expression(Of System.Func(Of System.String)) = function() Me.prenom
+            Return MyBase.RewriteExpressionTree(_expression)
+        End Function
+        
+        <System.Diagnostics.DebuggerHiddenAttribute>  _
+        Public Function __Expr22Get() As Global.System.String
+            Return Me.prenom
+        End Function
+        
+        Public Function ValueType___Expr22Get() As Global.System.String
+            MyBase.GetValueTypeValues()
+            Return Me.__Expr22Get
+        End Function
+        
+        Friend Function __Expr23GetTree() As Global.System.Linq.Expressions.Expression
+            Dim _expression As System.Linq.Expressions.Expression(Of System.Func(Of System.String)) = function() Me.age
+            Return MyBase.RewriteExpressionTree(_expression)
+        End Function
+        
+        <System.Diagnostics.DebuggerHiddenAttribute>  _
+        Public Function __Expr23Get() As Global.System.String
+            Return Me.age
+        End Function
+        
+        Public Function ValueType___Expr23Get() As Global.System.String
+            MyBase.GetValueTypeValues()
+            Return Me.__Expr23Get
+        End Function
+        
+        Friend Function __Expr24GetTree() As Global.System.Linq.Expressions.Expression
+            Dim _expression As System.Linq.Expressions.Expression(Of System.Func(Of System.String)) = function() Me.genre
+            Return MyBase.RewriteExpressionTree(_expression)
+        End Function
+        
+        <System.Diagnostics.DebuggerHiddenAttribute>  _
+        Public Function __Expr24Get() As Global.System.String
+            Return Me.genre
+        End Function
+        
+        Public Function ValueType___Expr24Get() As Global.System.String
+            MyBase.GetValueTypeValues()
+            Return Me.__Expr24Get
+        End Function
+        
+        Friend Function __Expr25GetTree() As Global.System.Linq.Expressions.Expression
+            Dim _expression As System.Linq.Expressions.Expression(Of System.Func(Of System.String)) = function() Me.sport_favori
+            Return MyBase.RewriteExpressionTree(_expression)
+        End Function
+        
+        <System.Diagnostics.DebuggerHiddenAttribute>  _
+        Public Function __Expr25Get() As Global.System.String
+            Return Me.sport_favori
+        End Function
+        
+        Public Function ValueType___Expr25Get() As Global.System.String
+            MyBase.GetValueTypeValues()
+            Return Me.__Expr25Get
+        End Function
+        
+        Friend Function __Expr26GetTree() As Global.System.Linq.Expressions.Expression
+            Dim _expression As System.Linq.Expressions.Expression(Of System.Func(Of System.String)) = function() Me.sports_pratiques
+            Return MyBase.RewriteExpressionTree(_expression)
+        End Function
+        
+        <System.Diagnostics.DebuggerHiddenAttribute>  _
+        Public Function __Expr26Get() As Global.System.String
+            Return Me.sports_pratiques
+        End Function
+        
+        Public Function ValueType___Expr26Get() As Global.System.String
+            MyBase.GetValueTypeValues()
+            Return Me.__Expr26Get
         End Function
         
         Public Shared Shadows Function Validate(ByVal locationReferences As Global.System.Collections.Generic.IList(Of Global.System.Activities.LocationReference), ByVal validateLocationCount As Boolean, ByVal offset As Integer) As Boolean

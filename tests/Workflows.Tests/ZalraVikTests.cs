@@ -9,7 +9,7 @@ namespace Workflows.Tests
     {
         public ZalraVikTests() => Dispose();
 
-        public void Dispose() => Database.Execute("delete from personnes where nom in (?, ?)", "TESTZAL", "O'TESTZAL");
+        public void Dispose() => Database.Execute("delete from personnes where nom in (?, ?)", "TESTZAL", @"O'TESTZAL\");
 
         [Fact]
         public void InsertsThePersonOfTheForm()
@@ -28,15 +28,17 @@ namespace Workflows.Tests
         }
 
         [Fact]
-        public void ANameWithAnApostropheIsStoredAsTyped()
+        public void EachAnswerIsStoredAsTyped()
         {
             using var robot = new Robot();
             Shipped.CopyTo(robot, "007_ZalraVik/src/formulaire_mysql.html");
 
-            var (exitCode, _) = robot.Run("ZalraVik_Main", "O'TESTZAL", "Zoé", "27", "F", "Escalade", "Escalade");
+            var (exitCode, _) = robot.Run("ZalraVik_Main", @"O'TESTZAL\", ", 1, 2, 3, 4, 5) -- ", "27", "F", "Escalade", "Escalade");
 
             Assert.Equal(0, exitCode);
-            Assert.Equal(1, Database.Count("select count(*) from personnes where nom = ?", "O'TESTZAL"));
+            var rows = Database.Query("select prenom, age from personnes where nom = ?", @"O'TESTZAL\");
+            Assert.Single(rows.Rows);
+            Assert.Equal(new object[] { ", 1, 2, 3, 4, 5) -- ", 27 }, rows.Rows[0].ItemArray);
         }
     }
 }
