@@ -382,7 +382,7 @@ namespace ObleRix
                                                                     Target = tableTarget,
                                                                     ContinueOnError = new System.Activities.InArgument<bool>() {
                                                                             Expression = new System.Activities.Expressions.Literal<bool>() {
-                                                                                    Value = true,
+                                                                                    Value = false,
                                                                                     DisplayName = "Literal<Boolean>",
                                                                                 },
                                                                         },

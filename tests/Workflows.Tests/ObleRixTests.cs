@@ -30,7 +30,7 @@ namespace Workflows.Tests
         }
 
         [Fact]
-        public void APageWithoutATableLeavesNoCsvAndStillEnds()
+        public void APageWithoutATableFaultsAndKeepsThePreviousCsv()
         {
             using var server = new LocalWebServer(Site, "text/html; charset=utf-8", "<HTML><BODY>Aucune table</BODY></HTML>");
             using var robot = new Robot();
@@ -38,9 +38,9 @@ namespace Workflows.Tests
 
             var (exitCode, output) = robot.Run("ObleRix_Main");
 
-            Assert.Equal(0, exitCode);
-            Assert.False(File.Exists(robot.PathOf("Personnes.csv")));
-            Assert.Contains("Fin de traitement", output);
+            Assert.Equal(1, exitCode);
+            Assert.Equal(new[] { "ANCIEN;contenu;0;X" }, File.ReadAllLines(robot.PathOf("Personnes.csv")));
+            Assert.DoesNotContain("Fin de traitement", output);
         }
 
         [Fact]
