@@ -30,11 +30,6 @@ namespace MelleRo.MongoDB.Activities
         /// </summary>
         public MongoClient client;
         private IMongoDatabase database;
-        /// <summary>
-        /// Filled by the background work and read in the completion callback, so it must be set
-        /// before the callback runs.
-        /// </summary>
-        private string[] res;
         #region Properties
 
         /// <summary>
@@ -120,13 +115,13 @@ namespace MelleRo.MongoDB.Activities
         /// Reads the whole cursor into memory before converting, so a large result set is held
         /// twice, as documents and as strings.
         /// </summary>
-        protected List<String> ExecuteAggregate(PipelineDefinition<BsonDocument, BsonDocument> pipeline, string collectionName, AggregateOptions options)
+        protected async Task<List<String>> ExecuteAggregate(PipelineDefinition<BsonDocument, BsonDocument> pipeline, string collectionName, AggregateOptions options, CancellationToken cancellationToken = default(CancellationToken))
         {
 
-            var results = database
+            var results = await (await database
                 .GetCollection<BsonDocument>(collectionName)
-                .Aggregate(pipeline, options)
-                .ToList();
+                .AggregateAsync(pipeline, options, cancellationToken))
+                .ToListAsync(cancellationToken);
             Console.WriteLine(results.Count);
             var ret = new List<String>();
             foreach(var d in results)
@@ -160,19 +155,18 @@ namespace MelleRo.MongoDB.Activities
             //inputs
             int timeoutMS = TimeoutMS.Get(context);
 
-            // Started before the timer so the timeout counts the client lookup and the JSON
-            // parsing as well as the query.
+            // Started before the timer; the client lookup and the JSON parsing are done before the
+            // query's first wait, so the timeout counts the query.
             var executeTask = ExecuteWithTimeout(context, cancellationToken);
             //whenany will run a series of tasks simultaneously and return the one that first completes
             if (await System.Threading.Tasks.Task.WhenAny(executeTask, Task.Delay(timeoutMS, cancellationToken)) != executeTask)
             {
-                // Raised when the delay wins; the query task is left running, so a late result can
-                // still overwrite the field afterwards.
+                // Raised when the delay wins; the query task is left running.
                 throw new TimeoutException(Resources.Timeout_Error);
             }
             // Awaited again so a failure inside the task surfaces here with its own exception, not
             // as a timeout.
-            await executeTask;
+            var res = await executeTask;
             //take the string returned and set it to our configured variable
             return (ctx) => {
                 // Output arguments can only be set through the context passed to this callback,
@@ -180,7 +174,7 @@ namespace MelleRo.MongoDB.Activities
                 Result.Set(ctx, res);
             };
         }
-        private async Task ExecuteWithTimeout(AsyncCodeActivityContext context, CancellationToken cancellationToken = default(CancellationToken))
+        private async Task<string[]> ExecuteWithTimeout(AsyncCodeActivityContext context, CancellationToken cancellationToken = default(CancellationToken))
         {
             //Load the client configured from the previous activity
             var prop = context.DataContext.GetProperties()["MongoClient"];
@@ -200,7 +194,7 @@ namespace MelleRo.MongoDB.Activities
             {
                 options = JsonConvert.DeserializeObject<AggregateOptions>(optionsString);
             }
-            res = ExecuteAggregate(pipeline, col, options).ToArray();
+            return (await ExecuteAggregate(pipeline, col, options, cancellationToken)).ToArray();
         }
         #endregion
     }
