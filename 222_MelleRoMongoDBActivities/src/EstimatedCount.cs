@@ -19,11 +19,6 @@ namespace MelleRo.MongoDB.Activities
     [LocalizedDescription(nameof(Resources.EstimatedCount_Description))]
     public class EstimatedCount : ContinuableAsyncCodeActivity
     {
-        /// <summary>
-        /// Filled by ExecuteWithTimeout and read later by the completion callback, so it holds only
-        /// the latest run's value.
-        /// </summary>
-        private long numberOfRes;
         private MongoClient client;
         private IMongoDatabase database;
 
@@ -83,9 +78,9 @@ namespace MelleRo.MongoDB.Activities
         /// Returns the estimate from collection metadata rather than counting matching documents. A
         /// collection that does not exist is not an error at this point.
         /// </summary>
-        protected long EstimatedDocuments(string collectionName)
+        protected Task<long> EstimatedDocuments(string collectionName, CancellationToken cancellationToken = default)
         {
-            return this.database.GetCollection<BsonDocument>(collectionName).EstimatedDocumentCount();
+            return this.database.GetCollection<BsonDocument>(collectionName).EstimatedDocumentCountAsync(null, cancellationToken);
         }
         #endregion
 
@@ -131,7 +126,7 @@ namespace MelleRo.MongoDB.Activities
             }
 
             // Await to handle any exceptions that occurred in ExecuteWithTimeout. If we don't, they get lost.
-            await executeTask;
+            var numberOfRes = await executeTask;
             // The output is written in the callback, because workflow arguments can only be set on
             // the context passed to it.
             return (ctx) => {
@@ -139,7 +134,7 @@ namespace MelleRo.MongoDB.Activities
             };
         }
 
-        private async Task ExecuteWithTimeout(AsyncCodeActivityContext context, CancellationToken cancellationToken = default)
+        private async Task<long> ExecuteWithTimeout(AsyncCodeActivityContext context, CancellationToken cancellationToken = default)
         {
             // The shared client is looked up by name in the workflow data. The "as" cast gives
             // null when the property holds something other than a MongoClient.
@@ -148,9 +143,7 @@ namespace MelleRo.MongoDB.Activities
             string databaseName = Database.Get(context);
             string collectionName = Collection.Get(context);
             this.SetDatabase(databaseName);
-            long res = this.EstimatedDocuments(collectionName);
-            this.numberOfRes = res;
-
+            return await this.EstimatedDocuments(collectionName, cancellationToken);
         }
 
         #endregion
