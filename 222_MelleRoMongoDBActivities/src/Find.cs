@@ -28,10 +28,6 @@ namespace MelleRo.MongoDB.Activities
         /// </summary>
         public MongoClient client;
         private IMongoDatabase database;
-        /// <summary>
-        /// Holds the serialized documents between ExecuteWithTimeout and the completion callback.
-        /// </summary>
-        private List<string> result;
 
         #region Properties
 
@@ -119,9 +115,9 @@ namespace MelleRo.MongoDB.Activities
         /// number of matches. A null options value means driver defaults, and no match gives an
         /// empty list.
         /// </summary>
-        protected List<string> GetDocuments(BsonDocument bson, string collectionName, FindOptions<BsonDocument> fo)
+        protected async Task<List<string>> GetDocuments(BsonDocument bson, string collectionName, FindOptions<BsonDocument> fo, CancellationToken cancellationToken = default)
         {
-            List<BsonDocument> listed = this.database.GetCollection<BsonDocument>(collectionName).FindSync<BsonDocument>(bson, fo).ToList<BsonDocument>();
+            List<BsonDocument> listed = await (await this.database.GetCollection<BsonDocument>(collectionName).FindAsync<BsonDocument>(bson, fo, cancellationToken)).ToListAsync<BsonDocument>(cancellationToken);
             List<string> list = new List<string>();
             foreach (BsonDocument item in listed)
             {
@@ -151,7 +147,7 @@ namespace MelleRo.MongoDB.Activities
             }
 
             // Await to handle any exceptions that occurred in ExecuteWithTimeout. If we don't, they get lost.
-            await executeTask;
+            var result = await executeTask;
             return (ctx) => {
                 // The list becomes an array because the output argument is typed string[].
                 Result.Set(ctx, result.ToArray());
@@ -159,7 +155,7 @@ namespace MelleRo.MongoDB.Activities
 
         }
 
-        private async Task ExecuteWithTimeout(AsyncCodeActivityContext context, CancellationToken cancellationToken = default)
+        private async Task<List<string>> ExecuteWithTimeout(AsyncCodeActivityContext context, CancellationToken cancellationToken = default)
         {
             PropertyDescriptor prop = context.DataContext.GetProperties()["MongoClient"];
             this.client = prop.GetValue(context.DataContext) as MongoClient;
@@ -181,7 +177,7 @@ namespace MelleRo.MongoDB.Activities
             // Query text is converted to BSON before running, so a malformed query fails here,
             // before any read.
             var bsonQuery = ConvertJSONtoBSON.Convert(query);
-            result = this.GetDocuments(bsonQuery, collection, fo);
+            return await this.GetDocuments(bsonQuery, collection, fo, cancellationToken);
         }
 
         #endregion
