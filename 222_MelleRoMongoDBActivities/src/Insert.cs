@@ -97,9 +97,9 @@ namespace MelleRo.MongoDB.Activities
             this.database = this.client.GetDatabase(databaseName);
         }
 
-        public void InsertOneDocument(BsonDocument bson, string collectionName)
+        public Task InsertOneDocument(BsonDocument bson, string collectionName, CancellationToken cancellationToken = default)
         {
-            this.database.GetCollection<BsonDocument>(collectionName).InsertOne(bson);
+            return this.database.GetCollection<BsonDocument>(collectionName).InsertOneAsync(bson, null, cancellationToken);
         }
 
         /// <summary>
@@ -123,9 +123,9 @@ namespace MelleRo.MongoDB.Activities
         /// Passes the whole list to the driver in one call. The driver rejects an empty list, so
         /// "[]" fails here.
         /// </summary>
-        public void InsertManyDocuments(List<BsonDocument> bsonList, string collectionName)
+        public Task InsertManyDocuments(List<BsonDocument> bsonList, string collectionName, CancellationToken cancellationToken = default)
         {
-            this.database.GetCollection<BsonDocument>(collectionName).InsertMany(bsonList);
+            return this.database.GetCollection<BsonDocument>(collectionName).InsertManyAsync(bsonList, null, cancellationToken);
         }
         protected override async Task<Action<AsyncCodeActivityContext>> ExecuteAsync(AsyncCodeActivityContext context, CancellationToken cancellationToken)
         {
@@ -171,7 +171,7 @@ namespace MelleRo.MongoDB.Activities
             {
                 // convert to list
                 List<BsonDocument> bsonList = this.ConvertJSONArrayToBSONArray(queryData);
-                this.InsertManyDocuments(bsonList, collection);
+                await this.InsertManyDocuments(bsonList, collection, cancellationToken);
             }
             else
             {
@@ -179,7 +179,7 @@ namespace MelleRo.MongoDB.Activities
                 var bsonQuery = ConvertJSONtoBSON.Convert(queryData);
                 // A single object is inserted as one document. Input that is neither an array nor
                 // an object fails during conversion.
-                this.InsertOneDocument(bsonQuery, collection);
+                await this.InsertOneDocument(bsonQuery, collection, cancellationToken);
             }
 
 
