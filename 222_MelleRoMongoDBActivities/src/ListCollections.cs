@@ -21,7 +21,7 @@ namespace MelleRo.MongoDB.Activities
     public class ListCollections : ContinuableAsyncCodeActivity
     {
         /// <summary>
-        /// Written by ExecuteWithTimeout and read by the completion callback.
+        /// Written by ExecuteWithTimeout: the names of the latest run.
         /// </summary>
         public String[] colNames;
 
@@ -98,16 +98,16 @@ namespace MelleRo.MongoDB.Activities
             }
 
             // Await to handle any exceptions that occurred in ExecuteWithTimeout. If we don't, they get lost.
-            await executeTask;
+            var names = await executeTask;
             return (ctx) => {
                 // Assigning through the callback is the only point where the output argument can
                 // be set.
-                CollectionNames.Set(ctx, this.colNames);
+                CollectionNames.Set(ctx, names);
             };
 
         }
 
-        private async Task ExecuteWithTimeout(AsyncCodeActivityContext context, CancellationToken cancellationToken = default)
+        private async Task<String[]> ExecuteWithTimeout(AsyncCodeActivityContext context, CancellationToken cancellationToken = default)
         {
             PropertyDescriptor prop = context.DataContext.GetProperties()["MongoClient"];
             MongoClient client = prop.GetValue(context.DataContext) as MongoClient;
@@ -125,7 +125,9 @@ namespace MelleRo.MongoDB.Activities
             IMongoDatabase database = client.GetDatabase(databaseName);
             // The cursor is fully drained into an array. An empty database gives a zero-length
             // array rather than null.
-            colNames = database.ListCollectionNames(lsco).ToList<String>().ToArray();
+            var names = (await (await database.ListCollectionNamesAsync(lsco, cancellationToken)).ToListAsync(cancellationToken)).ToArray();
+            colNames = names;
+            return names;
         }
 
         #endregion
