@@ -17,11 +17,6 @@ namespace MelleRo.MongoDB.Activities
     [LocalizedDescription(nameof(Resources.ListDatabases_Description))]
     public class ListDatabases : ContinuableAsyncCodeActivity
     {
-        /// <summary>
-        /// Bridges the result from ExecuteWithTimeout to the completion callback.
-        /// </summary>
-        private String[] databasesNames;
-
         #region Properties
 
         /// <summary>
@@ -77,21 +72,22 @@ namespace MelleRo.MongoDB.Activities
             }
 
             // Await to handle any exceptions that occurred in ExecuteWithTimeout. If we don't, they get lost.
-            await executeTask;
+            var databasesNames = await executeTask;
             return (ctx) => {
                 // Output is set only in the callback, where the context allows writing arguments.
-                Databases.Set(ctx, this.databasesNames);
+                Databases.Set(ctx, databasesNames);
             };
 
         }
 
-        private async Task ExecuteWithTimeout(AsyncCodeActivityContext context, CancellationToken cancellationToken = default)
+        private async Task<String[]> ExecuteWithTimeout(AsyncCodeActivityContext context, CancellationToken cancellationToken = default)
         {
             PropertyDescriptor prop = context.DataContext.GetProperties()["MongoClient"];
             MongoClient client = prop.GetValue(context.DataContext) as MongoClient;
             // Lists every database name the connection's credentials can see. The cursor is
             // drained into an array.
-            databasesNames = client.ListDatabaseNames().ToList<String>().ToArray();
+            var cursor = await client.ListDatabaseNamesAsync(cancellationToken);
+            return (await cursor.ToListAsync<String>(cancellationToken)).ToArray();
         }
 
         #endregion

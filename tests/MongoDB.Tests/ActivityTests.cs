@@ -2,7 +2,10 @@ using System;
 using System.Activities;
 using System.Activities.Statements;
 using System.Linq;
+using System.Net;
+using System.Net.Sockets;
 using MelleRo.MongoDB.Activities;
+using MelleRo.MongoDB.Activities.Properties;
 using MongoDB.Bson;
 using MongoDB.Driver;
 using Xunit;
@@ -23,9 +26,9 @@ namespace MongoDB.Tests
             protected override Location<T> Execute(CodeActivityContext context) => Target;
         }
 
-        private static void RunInScope(Activity activity)
+        private static void RunInScope(Activity activity, string connectionString = StandInServer.ConnectionString)
         {
-            var scope = new MongoDBApplicationScope { ConnectionString = StandInServer.ConnectionString };
+            var scope = new MongoDBApplicationScope { ConnectionString = connectionString };
             ((Sequence)scope.Body.Handler).Activities.Add(activity);
             WorkflowInvoker.Invoke(scope);
         }
@@ -219,6 +222,26 @@ namespace MongoDB.Tests
 
             Assert.Equal("Invalid JSON", error.Message);
             Assert.Equal(3, Marques(client).Length);
+        }
+
+        [Fact]
+        public void AServerThatDoesNotAnswerEndsInTheActivityTimeout()
+        {
+            // Takes connections into its backlog and never answers them.
+            var silent = new TcpListener(IPAddress.Loopback, 0);
+            silent.Start();
+            try
+            {
+                var port = ((IPEndPoint)silent.LocalEndpoint).Port;
+
+                var error = Assert.Throws<TimeoutException>(() => RunInScope(new ListDatabases { TimeoutMS = 500 }, $"mongodb://127.0.0.1:{port}"));
+
+                Assert.Equal(Resources.Timeout_Error, error.Message);
+            }
+            finally
+            {
+                silent.Stop();
+            }
         }
 
         [Fact]
