@@ -98,28 +98,28 @@ namespace MelleRo.MongoDB.Activities
         /// <summary>
         /// Applies the update to the first document matching the filter.
         /// </summary>
-        protected void UpdateOneDocument(BsonDocument filter,BsonDocument update,string collectionName, UpdateOptions options=null)
+        protected Task UpdateOneDocument(BsonDocument filter,BsonDocument update,string collectionName, UpdateOptions options=null, CancellationToken cancellationToken = default)
         {
             var collection = database.GetCollection<BsonDocument>(collectionName);
-            collection.UpdateOne(filter,update,options);
+            return collection.UpdateOneAsync(filter,update,options,cancellationToken);
         }
 
         /// <summary>
         /// Applies the update to every document matching the filter.
         /// </summary>
-        protected void UpdateManyDocuments(BsonDocument filter,BsonDocument update,string collectionName , UpdateOptions options = null)
+        protected Task UpdateManyDocuments(BsonDocument filter,BsonDocument update,string collectionName , UpdateOptions options = null, CancellationToken cancellationToken = default)
         {
             var collection = database.GetCollection<BsonDocument>(collectionName);
-			collection.UpdateMany(filter, update, options, default(CancellationToken));
+			return collection.UpdateManyAsync(filter, update, options, cancellationToken);
         }
 
         /// <summary>
         /// Here update is the whole replacement document, not an update operator document.
         /// </summary>
-        protected void ReplaceOneDocument(BsonDocument filter,BsonDocument update,string collectionName, UpdateOptions options = null)
+        protected Task ReplaceOneDocument(BsonDocument filter,BsonDocument update,string collectionName, UpdateOptions options = null, CancellationToken cancellationToken = default)
         {
             var collection = database.GetCollection<BsonDocument>(collectionName);
-			collection.ReplaceOne(filter, update, options);
+			return collection.ReplaceOneAsync(filter, update, options, cancellationToken);
         }
         #endregion
         #region	Protected Methods
@@ -186,13 +186,13 @@ namespace MelleRo.MongoDB.Activities
 			switch (UpdateType)
 			{
 				case QueryTypeEnum.UpdateOne:
-					UpdateOneDocument(destFilter, destUpdate, collectionName, updateOptions);
+					await UpdateOneDocument(destFilter, destUpdate, collectionName, updateOptions, cancellationToken);
 					break;
 				case QueryTypeEnum.UpdateMany:
-					UpdateManyDocuments(destFilter, destUpdate, collectionName ,updateOptions);
+					await UpdateManyDocuments(destFilter, destUpdate, collectionName ,updateOptions, cancellationToken);
 					break;
 				case QueryTypeEnum.ReplaceOne:
-					ReplaceOneDocument(destFilter, destUpdate, collectionName, updateOptions);
+					await ReplaceOneDocument(destFilter, destUpdate, collectionName, updateOptions, cancellationToken);
 					break;
 			}
         }
