@@ -119,10 +119,9 @@ public class RenameCollection : ContinuableAsyncCodeActivity
         }
         
         var database = client.GetDatabase(dbName);
-        // This synchronous call runs before the method's first await, so ExecuteWithTimeout
-        // finishes it before returning its task; the timeout race then starts with a task that is
-        // already complete.
-        database.RenameCollection(collection, newCollection, renameOptions);
+        // The asynchronous call lets ExecuteWithTimeout return its task before the rename
+        // finishes, so the timeout race can observe it; the token cancels the rename.
+        await database.RenameCollectionAsync(collection, newCollection, renameOptions, cancellationToken);
     }
     #endregion
 }
