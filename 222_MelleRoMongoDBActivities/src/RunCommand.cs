@@ -61,8 +61,7 @@ public class RunCommand : ContinuableAsyncCodeActivity
 
     #endregion
     /// <summary>
-    /// Holds the command result between ExecuteWithTimeout and the completion callback that copies
-    /// it into Result.
+    /// Holds the most recent command result set by ExecuteWithTimeout.
     /// </summary>
     public string res;
 
@@ -91,16 +90,16 @@ public class RunCommand : ContinuableAsyncCodeActivity
         {
             throw new TimeoutException(Resources.Timeout_Error);
         }
-        await task;
+        var result = await task;
         
         return (ctx) => {
             // Result is set in the returned callback because output arguments are written through
             // the completion context.
-            Result.Set(ctx, res);
+            Result.Set(ctx, result);
         };
     }
     
-    private async Task ExecuteWithTimeout(AsyncCodeActivityContext context, CancellationToken cancellationToken = default)
+    private async Task<string> ExecuteWithTimeout(AsyncCodeActivityContext context, CancellationToken cancellationToken = default)
     {
         var dbName = Database.Get(context);
         var command = Command.Get(context);
@@ -120,7 +119,9 @@ public class RunCommand : ContinuableAsyncCodeActivity
         
         var database = client.GetDatabase(dbName);
         // The result document is stored as its string form, which becomes the Result output.
-        this.res = database.RunCommand(destCommand, readPreference).ToString();
+        var result = (await database.RunCommandAsync(destCommand, readPreference, cancellationToken)).ToString();
+        this.res = result;
+        return result;
     }
     #endregion
 }
