@@ -113,9 +113,9 @@ namespace MelleRo.MongoDB.Activities
             {
                 options = JsonConvert.DeserializeObject<CreateCollectionOptions>(optionsString);
             }
-            // The call is synchronous, so the async method finishes before the timeout race starts
-            // and the timer only matters if it has already elapsed.
-            client.GetDatabase(databaseName).CreateCollection(collectionName, options);
+            // The asynchronous call lets ExecuteWithTimeout return its task before the create
+            // finishes, so the timeout race can observe it; the token cancels the create.
+            await client.GetDatabase(databaseName).CreateCollectionAsync(collectionName, options, cancellationToken);
         }
         #endregion
     }

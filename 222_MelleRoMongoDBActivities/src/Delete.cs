@@ -82,16 +82,16 @@ namespace MelleRo.MongoDB.Activities
             database = client.GetDatabase(databaseName);
         }
 
-        protected void DeleteOneDocument(BsonDocument bson, string collectionName)
+        protected Task DeleteOneDocument(BsonDocument bson, string collectionName, CancellationToken cancellationToken = default(CancellationToken))
         {
-            database.GetCollection<BsonDocument>(collectionName)
-                .DeleteOne(bson);
+            return database.GetCollection<BsonDocument>(collectionName)
+                .DeleteOneAsync(bson, cancellationToken);
         }
 
-        protected void DeleteManyDocuments(BsonDocument bson, string collectionName)
+        protected Task DeleteManyDocuments(BsonDocument bson, string collectionName, CancellationToken cancellationToken = default(CancellationToken))
         {
-            database.GetCollection<BsonDocument>(collectionName)
-                .DeleteMany(bson);
+            return database.GetCollection<BsonDocument>(collectionName)
+                .DeleteManyAsync(bson, cancellationToken);
         }
 
         /// <summary>
@@ -143,13 +143,13 @@ namespace MelleRo.MongoDB.Activities
             if (DeleteType == QueryTypeEnum.DeleteOne)
             {
                 BsonDocument bson = ConvertJSONtoBSON.Convert(Query2);
-                DeleteOneDocument(bson, CollectionName);
+                await DeleteOneDocument(bson, CollectionName, cancellationToken);
             }
             else
             {
 
                 BsonDocument bson = ConvertJSONtoBSON.Convert(Query2);
-                DeleteManyDocuments(bson, CollectionName);
+                await DeleteManyDocuments(bson, CollectionName, cancellationToken);
             }
         }
         #endregion

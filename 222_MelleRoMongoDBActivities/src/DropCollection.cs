@@ -95,9 +95,9 @@ namespace MelleRo.MongoDB.Activities
             string databaseName = Database.Get(context);
             string collectionName = Collection.Get(context);
 
-            // Runs synchronously inside the task, so the drop is done before the timeout check
-            // begins.
-            client.GetDatabase(databaseName).DropCollection(collectionName);
+            // The asynchronous call lets ExecuteWithTimeout return its task before the drop
+            // finishes, so the timeout race can observe it; the token cancels the drop.
+            await client.GetDatabase(databaseName).DropCollectionAsync(collectionName, cancellationToken);
         }
         #endregion
     }

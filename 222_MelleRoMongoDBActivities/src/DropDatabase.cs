@@ -84,8 +84,9 @@ namespace MelleRo.MongoDB.Activities
 
             string databaseName = Database.Get(context);
 
-            // Synchronous call: the whole drop finishes before the timeout race is evaluated.
-            client.DropDatabase(databaseName);
+            // The asynchronous call lets ExecuteWithTimeout return its task before the drop
+            // finishes, so the timeout race can observe it; the token cancels the drop.
+            await client.DropDatabaseAsync(databaseName, cancellationToken);
         }
         #endregion
     }
