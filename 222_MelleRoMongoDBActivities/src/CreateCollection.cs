@@ -79,10 +79,6 @@ namespace MelleRo.MongoDB.Activities
         {
             //inputs
             int timeoutMS = TimeoutMS.Get(context);
-            // Read here and again in the task; the values returned here are discarded.
-            Database.Get(context);
-            Collection.Get(context);
-            Options.Get(context);
             var executeTask = ExecuteWithTimeout(context, cancellationToken);
             //whenany will run a series of tasks simultaneously and return the one that first completes
             if (await System.Threading.Tasks.Task.WhenAny(executeTask, Task.Delay(timeoutMS, cancellationToken)) != executeTask)

@@ -70,9 +70,6 @@ namespace MelleRo.MongoDB.Activities
         {
             //inputs
             int timeoutMS = TimeoutMS.Get(context);
-            // Values read here are discarded; the task reads the arguments again.
-            Database.Get(context);
-            Collection.Get(context);
             var executeTask = ExecuteWithTimeout(context, cancellationToken);
             //whenany will run a series of tasks simultaneously and return the one that first completes
             if (await System.Threading.Tasks.Task.WhenAny(executeTask, Task.Delay(timeoutMS, cancellationToken)) != executeTask)

@@ -113,8 +113,6 @@ namespace MelleRo.MongoDB.Activities
         {
             // Inputs
             var timeoutMS = TimeoutMS.Get(context);
-            var collection = Collection.Get(context);
-            var database = Database.Get(context);
 
             var executeTask = ExecuteWithTimeout(context, cancellationToken);
 

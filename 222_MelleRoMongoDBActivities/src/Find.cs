@@ -132,10 +132,6 @@ namespace MelleRo.MongoDB.Activities
         {
             // Inputs
             var timeoutMS = TimeoutMS.Get(context);
-            var query = Query.Get(context);
-            var options = Options.Get(context);
-            var collection = Collection.Get(context);
-            var database = Database.Get(context);
 
             var executeTask = ExecuteWithTimeout(context, cancellationToken);
 

@@ -131,9 +131,6 @@ namespace MelleRo.MongoDB.Activities
         {
             // Inputs
             var timeoutMS = TimeoutMS.Get(context);
-            var queryData = QueryData.Get(context);
-            var database = Database.Get(context);
-            var collection = Collection.Get(context);
 
             var executeTask = ExecuteWithTimeout(context, cancellationToken);
 

@@ -85,8 +85,6 @@ namespace MelleRo.MongoDB.Activities
         {
             // Inputs
             var timeoutMS = TimeoutMS.Get(context);
-            var database = Database.Get(context);
-            var optionsJSON = Options.Get(context);
 
             var executeTask = ExecuteWithTimeout(context, cancellationToken);
 

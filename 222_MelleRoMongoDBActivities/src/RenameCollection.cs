@@ -83,9 +83,6 @@ public class RenameCollection : ContinuableAsyncCodeActivity
     protected override async Task<Action<AsyncCodeActivityContext>> ExecuteAsync(AsyncCodeActivityContext context, CancellationToken cancellationToken)
     {
         int timeout = TimeoutMS.Get(context);
-        var dbName = Database.Get(context);
-        var collection = InitialCollectionName.Get(context);
-        var newCollection = NewCollectionName.Get(context); ;
         
         // Check for timeout
         var task = ExecuteWithTimeout(context, cancellationToken);
