@@ -136,19 +136,17 @@ namespace MelleRo.MongoDB.Activities
 
             var prop = context.DataContext.GetProperties()["MongoClient"];
             client = prop.GetValue(context.DataContext) as MongoClient;
-            // Reads the same argument as the line above; both hold the same text.
-            string Query2 = Query.Get(context);
             SetDatabase(DatabaseName);
             // Any value other than DeleteOne, including DeleteMany, takes the delete-many branch.
             if (DeleteType == QueryTypeEnum.DeleteOne)
             {
-                BsonDocument bson = ConvertJSONtoBSON.Convert(Query2);
+                BsonDocument bson = ConvertJSONtoBSON.Convert(query);
                 await DeleteOneDocument(bson, CollectionName, cancellationToken);
             }
             else
             {
 
-                BsonDocument bson = ConvertJSONtoBSON.Convert(Query2);
+                BsonDocument bson = ConvertJSONtoBSON.Convert(query);
                 await DeleteManyDocuments(bson, CollectionName, cancellationToken);
             }
         }
