@@ -162,16 +162,16 @@ namespace MelleRo.MongoDB.Activities
             client = propertyDescriptor.GetValue(context.DataContext) as MongoClient;
 			string dbName = Database.Get(context);
 			string collectionName = Collection.Get(context);
-			string source = SelectionQuery.Get(context);
-			string dest = UpdateQuery.Get(context);
+			string selectionQuery = SelectionQuery.Get(context);
+			string updateQuery = UpdateQuery.Get(context);
             var options = Options.Get(context);
 
 			// The database must be selected before any of the document operations below run.
 			SetDatabase(dbName);
 
 			// SelectionQuery becomes the filter, UpdateQuery the update or replacement document.
-			var destFilter = ConvertJSONtoBSON.Convert(source);
-			var destUpdate = ConvertJSONtoBSON.Convert(dest);
+			var filter = ConvertJSONtoBSON.Convert(selectionQuery);
+			var update = ConvertJSONtoBSON.Convert(updateQuery);
             UpdateOptions updateOptions = null;
             if (!string.IsNullOrEmpty(options))
             {
@@ -186,13 +186,13 @@ namespace MelleRo.MongoDB.Activities
 			switch (UpdateType)
 			{
 				case QueryTypeEnum.UpdateOne:
-					await UpdateOneDocument(destFilter, destUpdate, collectionName, updateOptions, cancellationToken);
+					await UpdateOneDocument(filter, update, collectionName, updateOptions, cancellationToken);
 					break;
 				case QueryTypeEnum.UpdateMany:
-					await UpdateManyDocuments(destFilter, destUpdate, collectionName ,updateOptions, cancellationToken);
+					await UpdateManyDocuments(filter, update, collectionName ,updateOptions, cancellationToken);
 					break;
 				case QueryTypeEnum.ReplaceOne:
-					await ReplaceOneDocument(destFilter, destUpdate, collectionName, updateOptions, cancellationToken);
+					await ReplaceOneDocument(filter, update, collectionName, updateOptions, cancellationToken);
 					break;
 			}
         }

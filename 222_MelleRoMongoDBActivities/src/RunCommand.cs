@@ -109,7 +109,7 @@ public class RunCommand : ContinuableAsyncCodeActivity
         
         ReadPreference readPreference = null;
         // The command text is parsed as JSON into a command document returning a BsonDocument.
-        var destCommand = new JsonCommand<BsonDocument>(command);
+        var jsonCommand = new JsonCommand<BsonDocument>(command);
         if (!string.IsNullOrEmpty(options))
         {
             // Options, when present, is read as JSON into a ReadPreference; null keeps the
@@ -119,7 +119,7 @@ public class RunCommand : ContinuableAsyncCodeActivity
         
         var database = client.GetDatabase(dbName);
         // The result document is stored as its string form, which becomes the Result output.
-        var result = (await database.RunCommandAsync(destCommand, readPreference, cancellationToken)).ToString();
+        var result = (await database.RunCommandAsync(jsonCommand, readPreference, cancellationToken)).ToString();
         this.res = result;
         return result;
     }
