@@ -79,10 +79,6 @@ namespace MelleRo.MongoDB.Activities
         {
             //inputs
             int timeoutMS = TimeoutMS.Get(context);
-            // Read here and again in the task; the values returned here are discarded.
-            Database.Get(context);
-            Collection.Get(context);
-            Options.Get(context);
             var executeTask = ExecuteWithTimeout(context, cancellationToken);
             //whenany will run a series of tasks simultaneously and return the one that first completes
             if (await System.Threading.Tasks.Task.WhenAny(executeTask, Task.Delay(timeoutMS, cancellationToken)) != executeTask)
@@ -113,9 +109,9 @@ namespace MelleRo.MongoDB.Activities
             {
                 options = JsonConvert.DeserializeObject<CreateCollectionOptions>(optionsString);
             }
-            // The call is synchronous, so the async method finishes before the timeout race starts
-            // and the timer only matters if it has already elapsed.
-            client.GetDatabase(databaseName).CreateCollection(collectionName, options);
+            // The asynchronous call lets ExecuteWithTimeout return its task before the create
+            // finishes, so the timeout race can observe it; the token cancels the create.
+            await client.GetDatabase(databaseName).CreateCollectionAsync(collectionName, options, cancellationToken);
         }
         #endregion
     }

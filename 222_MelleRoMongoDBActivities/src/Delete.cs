@@ -82,16 +82,16 @@ namespace MelleRo.MongoDB.Activities
             database = client.GetDatabase(databaseName);
         }
 
-        protected void DeleteOneDocument(BsonDocument bson, string collectionName)
+        protected Task DeleteOneDocument(BsonDocument bson, string collectionName, CancellationToken cancellationToken = default(CancellationToken))
         {
-            database.GetCollection<BsonDocument>(collectionName)
-                .DeleteOne(bson);
+            return database.GetCollection<BsonDocument>(collectionName)
+                .DeleteOneAsync(bson, cancellationToken);
         }
 
-        protected void DeleteManyDocuments(BsonDocument bson, string collectionName)
+        protected Task DeleteManyDocuments(BsonDocument bson, string collectionName, CancellationToken cancellationToken = default(CancellationToken))
         {
-            database.GetCollection<BsonDocument>(collectionName)
-                .DeleteMany(bson);
+            return database.GetCollection<BsonDocument>(collectionName)
+                .DeleteManyAsync(bson, cancellationToken);
         }
 
         /// <summary>
@@ -136,20 +136,18 @@ namespace MelleRo.MongoDB.Activities
 
             var prop = context.DataContext.GetProperties()["MongoClient"];
             client = prop.GetValue(context.DataContext) as MongoClient;
-            // Reads the same argument as the line above; both hold the same text.
-            string Query2 = Query.Get(context);
             SetDatabase(DatabaseName);
             // Any value other than DeleteOne, including DeleteMany, takes the delete-many branch.
             if (DeleteType == QueryTypeEnum.DeleteOne)
             {
-                BsonDocument bson = ConvertJSONtoBSON.Convert(Query2);
-                DeleteOneDocument(bson, CollectionName);
+                BsonDocument bson = ConvertJSONtoBSON.Convert(query);
+                await DeleteOneDocument(bson, CollectionName, cancellationToken);
             }
             else
             {
 
-                BsonDocument bson = ConvertJSONtoBSON.Convert(Query2);
-                DeleteManyDocuments(bson, CollectionName);
+                BsonDocument bson = ConvertJSONtoBSON.Convert(query);
+                await DeleteManyDocuments(bson, CollectionName, cancellationToken);
             }
         }
         #endregion

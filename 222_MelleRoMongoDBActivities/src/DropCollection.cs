@@ -70,9 +70,6 @@ namespace MelleRo.MongoDB.Activities
         {
             //inputs
             int timeoutMS = TimeoutMS.Get(context);
-            // Values read here are discarded; the task reads the arguments again.
-            Database.Get(context);
-            Collection.Get(context);
             var executeTask = ExecuteWithTimeout(context, cancellationToken);
             //whenany will run a series of tasks simultaneously and return the one that first completes
             if (await System.Threading.Tasks.Task.WhenAny(executeTask, Task.Delay(timeoutMS, cancellationToken)) != executeTask)
@@ -95,9 +92,9 @@ namespace MelleRo.MongoDB.Activities
             string databaseName = Database.Get(context);
             string collectionName = Collection.Get(context);
 
-            // Runs synchronously inside the task, so the drop is done before the timeout check
-            // begins.
-            client.GetDatabase(databaseName).DropCollection(collectionName);
+            // The asynchronous call lets ExecuteWithTimeout return its task before the drop
+            // finishes, so the timeout race can observe it; the token cancels the drop.
+            await client.GetDatabase(databaseName).DropCollectionAsync(collectionName, cancellationToken);
         }
         #endregion
     }

@@ -61,8 +61,6 @@ namespace MelleRo.MongoDB.Activities
         {
             //inputs
             int timeoutMS = TimeoutMS.Get(context);
-            // The value is discarded; the task reads it again from the context.
-            Database.Get(context);
             var executeTask = ExecuteWithTimeout(context, cancellationToken);
             //whenany will run a series of tasks simultaneously and return the one that first completes
             if (await System.Threading.Tasks.Task.WhenAny(executeTask, Task.Delay(timeoutMS, cancellationToken)) != executeTask)
@@ -84,8 +82,9 @@ namespace MelleRo.MongoDB.Activities
 
             string databaseName = Database.Get(context);
 
-            // Synchronous call: the whole drop finishes before the timeout race is evaluated.
-            client.DropDatabase(databaseName);
+            // The asynchronous call lets ExecuteWithTimeout return its task before the drop
+            // finishes, so the timeout race can observe it; the token cancels the drop.
+            await client.DropDatabaseAsync(databaseName, cancellationToken);
         }
         #endregion
     }
