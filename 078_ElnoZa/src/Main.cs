@@ -356,7 +356,7 @@ namespace ElnoZa
 								})),
 								Password = new System.Activities.InArgument<System.String>((System.Activities.Activity<System.String>)(new Microsoft.VisualBasic.Activities.VisualBasicValue<System.String>("motDePasseFTP"))),
 								UseAnonymousLogin = false,
-								FtpsMode = global::UiPath.FTP.FtpsMode.None,
+								FtpsMode = global::UiPath.FTP.FtpsMode.Explicit,
 								SslProtocols = UiPath.FTP.FtpSslProtocols.Default,
 								UseSftp = false,
 								ClientCertificatePath = null,

@@ -7,7 +7,8 @@ using Xunit;
 
 namespace Workflows.Tests
 {
-    /// <summary>ElnoZa against the local MariaDB (db/setup.sh) and the local FTP server (ftp/setup.sh).</summary>
+    /// <summary>ElnoZa against the local MariaDB (db/setup.sh) and the local FTP server (ftp/setup.sh), which takes
+    /// logins only over TLS: a run that sends the password in clear fails.</summary>
     public class ElnoZaTests
     {
         private const string Account = "utilisateur.exemple";
@@ -18,6 +19,7 @@ namespace Workflows.Tests
         private static FtpClient Ftp()
         {
             var client = new FtpClient("127.0.0.1", Account, Password);
+            client.Config.EncryptionMode = FtpEncryptionMode.Explicit;
             client.Connect();
             return client;
         }
