@@ -16,10 +16,10 @@ Imports System.Linq.Expressions
 
 Namespace Namespace_1ix6ybsnk4
 ''' <summary>
-''' Compiled form of the eight expressions of WelbeRo's Main, written for this repository (the first commit
+''' Compiled form of the nine expressions of WelbeRo's Main, written for this repository (the first commit
 ''' has none). CanExecuteExpression maps an expression's text, type and direction to an id; the other
-''' members evaluate that id or build its tree. Variables: sportPrefere, listeSports, listeSports_V2 of the
-''' outer Sequence, then sport, the ForEach body's argument.
+''' members evaluate that id or build its tree. Variables: sportPrefere, listeSports, listeSports_V2 and
+''' tableSports of the outer Sequence, then sport, the ForEach body's argument.
 ''' </summary>
 Public Class Main_Expressions
     Implements ICompiledExpressionRoot
@@ -106,6 +106,13 @@ Public Class Main_Expressions
                 End If
                 Dim dataContext As Main_Expressions_TypedDataContext2_ForReadOnly = CType(cache(1), Main_Expressions_TypedDataContext2_ForReadOnly)
                 Return dataContext.ValueType___Expr7Get
+            Case 8
+                Dim cache As CompiledDataContext() = Main_Expressions_TypedDataContext2.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 4)
+                If (cache(0) Is Nothing) Then
+                    cache(0) = New Main_Expressions_TypedDataContext2(locations, activityContext, True)
+                End If
+                Dim dataContext As Main_Expressions_TypedDataContext2 = CType(cache(0), Main_Expressions_TypedDataContext2)
+                Return dataContext.GetLocation(Of DataTable)(AddressOf dataContext.ValueType___Expr8Get, AddressOf dataContext.ValueType___Expr8Set, expressionId, Me.rootActivity, activityContext)
             Case Else
                 Return Nothing
         End Select
@@ -140,6 +147,9 @@ Public Class Main_Expressions
             Case 7
                 Dim dataContext As New Main_Expressions_TypedDataContext2_ForReadOnly(locations, True)
                 Return dataContext.ValueType___Expr7Get
+            Case 8
+                Dim dataContext As New Main_Expressions_TypedDataContext2(locations, True)
+                Return dataContext.GetLocation(Of DataTable)(AddressOf dataContext.ValueType___Expr8Get, AddressOf dataContext.ValueType___Expr8Set)
             Case Else
                 Return Nothing
         End Select
@@ -153,7 +163,7 @@ Public Class Main_Expressions
             expressionId = 0
             Return True
         End If
-        If ((Not isReference) AndAlso (type Is GetType(String())) AndAlso (expressionText = "{""Football"", ""Golf"", ""Tennis"", ""Natation""}") AndAlso Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, True, 0)) Then
+        If ((Not isReference) AndAlso (type Is GetType(String())) AndAlso (expressionText = "tableSports.AsEnumerable().Select(Function(ligne) ligne(0).ToString).ToArray") AndAlso Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, True, 0)) Then
             expressionId = 1
             Return True
         End If
@@ -179,6 +189,10 @@ Public Class Main_Expressions
         End If
         If ((Not isReference) AndAlso (type Is GetType(Object)) AndAlso (expressionText = """Sport préféré : "" + sportPrefere.ToString") AndAlso Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, True, 0)) Then
             expressionId = 7
+            Return True
+        End If
+        If (isReference AndAlso (type Is GetType(DataTable)) AndAlso (expressionText = "tableSports") AndAlso Main_Expressions_TypedDataContext2.Validate(locations, True, 0)) Then
+            expressionId = 8
             Return True
         End If
         expressionId = -1
@@ -213,6 +227,8 @@ Public Class Main_Expressions
                 Return New Main_Expressions_TypedDataContext2(locationReferences).__Expr6GetTree
             Case 7
                 Return New Main_Expressions_TypedDataContext2_ForReadOnly(locationReferences).__Expr7GetTree
+            Case 8
+                Return New Main_Expressions_TypedDataContext2(locationReferences).__Expr8GetTree
             Case Else
                 Return Nothing
         End Select
@@ -421,7 +437,7 @@ Public Class Main_Expressions
     End Class
 
     ''' <summary>
-    ''' Variables: sportPrefere, listeSports, listeSports_V2
+    ''' Variables: sportPrefere, listeSports, listeSports_V2, tableSports
     ''' </summary>
     <EditorBrowsable(EditorBrowsableState.Never), _
      BrowsableAttribute(False), _
@@ -475,6 +491,15 @@ Public Class Main_Expressions
             End Get
             Set
                 Me.SetVariableValue((2 + Me.locationsOffset), value)
+            End Set
+        End Property
+
+        Protected Property tableSports As DataTable
+            Get
+                Return CType(Me.GetVariableValue((3 + Me.locationsOffset)), DataTable)
+            End Get
+            Set
+                Me.SetVariableValue((3 + Me.locationsOffset), value)
             End Set
         End Property
 
@@ -539,14 +564,40 @@ Public Class Main_Expressions
             Me.SetValueTypeValues()
         End Sub
 
+        Friend Function __Expr8GetTree() As Expression
+            Dim expr As Expression(Of Func(Of DataTable)) = Function() Me.tableSports
+            Return MyBase.RewriteExpressionTree(expr)
+        End Function
+
+        <System.Diagnostics.DebuggerHidden()> _
+        Public Function __Expr8Get() As DataTable
+            Return Me.tableSports
+        End Function
+
+        Public Function ValueType___Expr8Get() As DataTable
+            Me.GetValueTypeValues()
+            Return Me.__Expr8Get()
+        End Function
+
+        <System.Diagnostics.DebuggerHidden()> _
+        Public Sub __Expr8Set(ByVal value As DataTable)
+            Me.tableSports = value
+        End Sub
+
+        Public Sub ValueType___Expr8Set(ByVal value As DataTable)
+            Me.GetValueTypeValues()
+            Me.__Expr8Set(value)
+            Me.SetValueTypeValues()
+        End Sub
+
         Public Shared Shadows Function Validate(ByVal locationReferences As IList(Of LocationReference), ByVal validateLocationCount As Boolean, ByVal offset As Integer) As Boolean
-            If (validateLocationCount AndAlso (locationReferences.Count < 3)) Then
+            If (validateLocationCount AndAlso (locationReferences.Count < 4)) Then
                 Return False
             End If
             If validateLocationCount Then
-                offset = (locationReferences.Count - 3)
+                offset = (locationReferences.Count - 4)
             End If
-            Main_Expressions_TypedDataContext2.expectedLocationsCount = 3
+            Main_Expressions_TypedDataContext2.expectedLocationsCount = 4
             If ((locationReferences((offset + 0)).Name <> "sportPrefere") OrElse (locationReferences((offset + 0)).Type IsNot GetType(String))) Then
                 Return False
             End If
@@ -556,12 +607,15 @@ Public Class Main_Expressions
             If ((locationReferences((offset + 2)).Name <> "listeSports_V2") OrElse (locationReferences((offset + 2)).Type IsNot GetType(String))) Then
                 Return False
             End If
+            If ((locationReferences((offset + 3)).Name <> "tableSports") OrElse (locationReferences((offset + 3)).Type IsNot GetType(DataTable))) Then
+                Return False
+            End If
             Return Main_Expressions_TypedDataContext1.Validate(locationReferences, False, offset)
         End Function
     End Class
 
     ''' <summary>
-    ''' Variables: sportPrefere, listeSports, listeSports_V2 Read-only twin.
+    ''' Variables: sportPrefere, listeSports, listeSports_V2, tableSports Read-only twin.
     ''' </summary>
     <EditorBrowsable(EditorBrowsableState.Never), _
      BrowsableAttribute(False), _
@@ -609,6 +663,12 @@ Public Class Main_Expressions
             End Get
         End Property
 
+        Protected ReadOnly Property tableSports As DataTable
+            Get
+                Return CType(Me.GetVariableValue((3 + Me.locationsOffset)), DataTable)
+            End Get
+        End Property
+
         Friend Shared Shadows Function GetCompiledDataContextCacheHelper(ByVal dataContextActivities As Object, ByVal activityContext As ActivityContext, ByVal compiledRoot As Activity, ByVal forImplementation As Boolean, ByVal compiledDataContextCount As Integer) As CompiledDataContext()
             Return CompiledDataContext.GetCompiledDataContextCache(dataContextActivities, activityContext, compiledRoot, forImplementation, compiledDataContextCount)
         End Function
@@ -619,13 +679,13 @@ Public Class Main_Expressions
         End Sub
 
         Friend Function __Expr1GetTree() As Expression
-            Dim expr As Expression(Of Func(Of String())) = Function() New String() {"Football", "Golf", "Tennis", "Natation"}
+            Dim expr As Expression(Of Func(Of String())) = Function() Me.tableSports.AsEnumerable().Select(Function(ligne) ligne(0).ToString).ToArray
             Return MyBase.RewriteExpressionTree(expr)
         End Function
 
         <System.Diagnostics.DebuggerHidden()> _
         Public Function __Expr1Get() As String()
-            Return New String() {"Football", "Golf", "Tennis", "Natation"}
+            Return Me.tableSports.AsEnumerable().Select(Function(ligne) ligne(0).ToString).ToArray
         End Function
 
         Public Function ValueType___Expr1Get() As String()
@@ -679,13 +739,13 @@ Public Class Main_Expressions
         End Function
 
         Public Shared Shadows Function Validate(ByVal locationReferences As IList(Of LocationReference), ByVal validateLocationCount As Boolean, ByVal offset As Integer) As Boolean
-            If (validateLocationCount AndAlso (locationReferences.Count < 3)) Then
+            If (validateLocationCount AndAlso (locationReferences.Count < 4)) Then
                 Return False
             End If
             If validateLocationCount Then
-                offset = (locationReferences.Count - 3)
+                offset = (locationReferences.Count - 4)
             End If
-            Main_Expressions_TypedDataContext2_ForReadOnly.expectedLocationsCount = 3
+            Main_Expressions_TypedDataContext2_ForReadOnly.expectedLocationsCount = 4
             If ((locationReferences((offset + 0)).Name <> "sportPrefere") OrElse (locationReferences((offset + 0)).Type IsNot GetType(String))) Then
                 Return False
             End If
@@ -693,6 +753,9 @@ Public Class Main_Expressions
                 Return False
             End If
             If ((locationReferences((offset + 2)).Name <> "listeSports_V2") OrElse (locationReferences((offset + 2)).Type IsNot GetType(String))) Then
+                Return False
+            End If
+            If ((locationReferences((offset + 3)).Name <> "tableSports") OrElse (locationReferences((offset + 3)).Type IsNot GetType(DataTable))) Then
                 Return False
             End If
             Return Main_Expressions_TypedDataContext1_ForReadOnly.Validate(locationReferences, False, offset)
@@ -732,10 +795,10 @@ Public Class Main_Expressions
 
         Protected Property sport As String
             Get
-                Return CType(Me.GetVariableValue((3 + Me.locationsOffset)), String)
+                Return CType(Me.GetVariableValue((4 + Me.locationsOffset)), String)
             End Get
             Set
-                Me.SetVariableValue((3 + Me.locationsOffset), value)
+                Me.SetVariableValue((4 + Me.locationsOffset), value)
             End Set
         End Property
 
@@ -775,14 +838,14 @@ Public Class Main_Expressions
         End Sub
 
         Public Shared Shadows Function Validate(ByVal locationReferences As IList(Of LocationReference), ByVal validateLocationCount As Boolean, ByVal offset As Integer) As Boolean
-            If (validateLocationCount AndAlso (locationReferences.Count < 4)) Then
+            If (validateLocationCount AndAlso (locationReferences.Count < 5)) Then
                 Return False
             End If
             If validateLocationCount Then
-                offset = (locationReferences.Count - 4)
+                offset = (locationReferences.Count - 5)
             End If
-            Main_Expressions_TypedDataContext3.expectedLocationsCount = 4
-            If ((locationReferences((offset + 3)).Name <> "sport") OrElse (locationReferences((offset + 3)).Type IsNot GetType(String))) Then
+            Main_Expressions_TypedDataContext3.expectedLocationsCount = 5
+            If ((locationReferences((offset + 4)).Name <> "sport") OrElse (locationReferences((offset + 4)).Type IsNot GetType(String))) Then
                 Return False
             End If
             Return Main_Expressions_TypedDataContext2.Validate(locationReferences, False, offset)
@@ -822,7 +885,7 @@ Public Class Main_Expressions
 
         Protected ReadOnly Property sport As String
             Get
-                Return CType(Me.GetVariableValue((3 + Me.locationsOffset)), String)
+                Return CType(Me.GetVariableValue((4 + Me.locationsOffset)), String)
             End Get
         End Property
 
@@ -851,14 +914,14 @@ Public Class Main_Expressions
         End Function
 
         Public Shared Shadows Function Validate(ByVal locationReferences As IList(Of LocationReference), ByVal validateLocationCount As Boolean, ByVal offset As Integer) As Boolean
-            If (validateLocationCount AndAlso (locationReferences.Count < 4)) Then
+            If (validateLocationCount AndAlso (locationReferences.Count < 5)) Then
                 Return False
             End If
             If validateLocationCount Then
-                offset = (locationReferences.Count - 4)
+                offset = (locationReferences.Count - 5)
             End If
-            Main_Expressions_TypedDataContext3_ForReadOnly.expectedLocationsCount = 4
-            If ((locationReferences((offset + 3)).Name <> "sport") OrElse (locationReferences((offset + 3)).Type IsNot GetType(String))) Then
+            Main_Expressions_TypedDataContext3_ForReadOnly.expectedLocationsCount = 5
+            If ((locationReferences((offset + 4)).Name <> "sport") OrElse (locationReferences((offset + 4)).Type IsNot GetType(String))) Then
                 Return False
             End If
             Return Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locationReferences, False, offset)

@@ -275,8 +275,8 @@ namespace WelbeRo
                 Name = "sportPrefere",
                 Modifiers = System.Activities.VariableModifiers.None
             };
-            // Holds the fixed array assigned below. It is referenced by name from the ForEach
-            // Values expression.
+            // Holds the sports of the workbook's first column, assigned below from tableSports. It is
+            // referenced by name from the ForEach Values expression.
             var __Variable_2 = new System.Activities.Variable<string[]>
             {
                 Name = "listeSports",
@@ -288,6 +288,12 @@ namespace WelbeRo
             var __Variable_3 = new System.Activities.Variable<string>
             {
                 Name = "listeSports_V2",
+                Modifiers = System.Activities.VariableModifiers.None
+            };
+            // Receives the range read from the workbook: a header row, then one sport per row.
+            var __Variable_4 = new System.Activities.Variable<System.Data.DataTable>
+            {
+                Name = "tableSports",
                 Modifiers = System.Activities.VariableModifiers.None
             };
             // Loop body run once per array element, with the element bound to "sport". Each pass
@@ -325,7 +331,7 @@ namespace WelbeRo
                 }, "Sequence_7")
             };
             
-            // The three variables are declared on the outermost sequence so every nested activity,
+            // The four variables are declared on the outermost sequence so every nested activity,
             // including the loop body delegate, can see them by name.
             var __Sequence_2 = new System.Activities.Statements.Sequence
             {
@@ -333,7 +339,8 @@ namespace WelbeRo
                 {
                     (System.Activities.Variable)__Variable_1, 
                     (System.Activities.Variable)__Variable_2, 
-                    (System.Activities.Variable)__Variable_3
+                    (System.Activities.Variable)__Variable_3, 
+                    (System.Activities.Variable)__Variable_4
                 },
                 Activities = 
                 {
@@ -375,7 +382,16 @@ namespace WelbeRo
                                         Result = null
                                     }
                                 },
-                                DataTable = null,
+                                DataTable = new System.Activities.OutArgument<System.Data.DataTable>
+                                {
+                                    EvaluationOrder = -1,
+                                    Expression = new Microsoft.VisualBasic.Activities.VisualBasicReference<System.Data.DataTable>
+                                    {
+                                        ExpressionText = "tableSports",
+                                        DisplayName = "VisualBasicReference<DataTable>",
+                                        Result = null
+                                    }
+                                },
                                 AddHeaders = true,
                                 PreserveFormat = false,
                                 Workbook = null,
@@ -393,7 +409,7 @@ namespace WelbeRo
                                         Result = null
                                     }
                                 },
-                                Value = new System.Activities.InArgument<System.String[]>(new Microsoft.VisualBasic.Activities.VisualBasicValue<System.String[]>("{\"Football\", \"Golf\", \"Tennis\", \"Natation\"}")),
+                                Value = new System.Activities.InArgument<System.String[]>(new Microsoft.VisualBasic.Activities.VisualBasicValue<System.String[]>("tableSports.AsEnumerable().Select(Function(ligne) ligne(0).ToString).ToArray")),
                                 DisplayName = "Initialisation de la liste des sports"
                             }, "Assign_1"), 
                             (System.Activities.Activity)Init(new UiPath.Core.Activities.ForEach<System.String>

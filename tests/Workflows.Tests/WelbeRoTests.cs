@@ -6,7 +6,7 @@ namespace Workflows.Tests
     public class WelbeRoTests
     {
         [Fact]
-        public void ReadsTheWorkbookThenOffersItsOwnListAndShowsTheChoice()
+        public void OffersTheSportsOfTheWorkbookAndShowsTheChoice()
         {
             using var robot = new Robot();
             using (var book = new XLWorkbook())
@@ -14,14 +14,17 @@ namespace Workflows.Tests
                 var sheet = book.AddWorksheet("Sports");
                 sheet.Cell("A1").Value = "Sport";
                 sheet.Cell("A2").Value = "Rugby";
+                sheet.Cell("A3").Value = "Judo";
+                sheet.Cell("A4").Value = "Voile";
+                sheet.Cell("A5").Value = "Escrime";
                 book.SaveAs(robot.PathOf("Sports.xlsx"));
             }
 
-            var (exitCode, output) = robot.Run("WelbeRo_Main", "Golf");
+            var (exitCode, output) = robot.Run("WelbeRo_Main", "Judo");
 
             Assert.Equal(0, exitCode);
-            Assert.Contains("Choix :  | Football | Golf | Tennis | Natation", output);
-            Assert.Contains("Sport préféré : Golf", output);
+            Assert.Contains("Choix :  | Rugby | Judo | Voile | Escrime", output);
+            Assert.Contains("Sport préféré : Judo", output);
         }
 
         [Fact]
