@@ -51,8 +51,9 @@ namespace CyreNia
             // calls never meet nodes left over from an earlier build. Reusing one map across
             // builds would risk duplicate keys and an exception.
             IdRefDictionary = new Dictionary<object, string>(ConstructorIdRefDictionary);
-            // Set by the folder picker. Directory.GetFiles throws if it is null, empty or not an
-            // existing directory, and that ends the workflow before anything is deleted.
+            // Set by the folder picker; null when the dialog is cancelled, and then no file is listed
+            // or deleted. Directory.GetFiles throws if it is empty or not an existing directory,
+            // and that ends the workflow before anything is deleted.
             Variable<string> repertoireSelectionne;
             // Holds only files directly in the chosen folder, since GetFiles without a search
             // option does not recurse. For an empty folder it is an empty array, and both loops do
@@ -99,7 +100,7 @@ namespace CyreNia
                         {
                             Expression = new VisualBasicReference<string[]>("tableauFichiers") {Result = null, DisplayName = "VisualBasicReference<String[]>"}, EvaluationOrder = -1
                         },
-                        Value = new InArgument<string[]>(new VisualBasicValue<string[]>("Directory.GetFiles(repertoireSelectionne)")),
+                        Value = new InArgument<string[]>(new VisualBasicValue<string[]>("If(repertoireSelectionne Is Nothing, New String() {}, Directory.GetFiles(repertoireSelectionne))")),
                         DisplayName = "Construction de la liste des fichiers"
                     }, "Assign_1"),
                     (UiPath.Core.Activities.ForEach<object>)Init(new UiPath.Core.Activities.ForEach<object>

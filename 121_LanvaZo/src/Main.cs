@@ -159,7 +159,7 @@ namespace LanvaZo {
             // The step order is required. The folder must be chosen before GetFiles reads
             // repertoireSelectionne, and the loop must finish filling affichageNomsFichiers before
             // the first box shows it. Directory.GetFiles returns only files directly in the
-            // folder, not subfolders, and throws if the path is null.
+            // folder, not subfolders; a cancelled dialog leaves the path null and the list empty.
             var result_1 = (System.Activities.Statements.Sequence)this.Init(new System.Activities.Statements.Sequence()
             {
                 Variables =
@@ -197,7 +197,7 @@ namespace LanvaZo {
                             EvaluationOrder = -1,
                         },
 
-                        Value = new System.Activities.InArgument<string[]>(new Microsoft.VisualBasic.Activities.VisualBasicValue<string[]>(@"Directory.GetFiles(repertoireSelectionne)")),
+                        Value = new System.Activities.InArgument<string[]>(new Microsoft.VisualBasic.Activities.VisualBasicValue<string[]>(@"If(repertoireSelectionne Is Nothing, New String() {}, Directory.GetFiles(repertoireSelectionne))")),
                         DisplayName = "Construction de la liste des fichiers",
                     }, "Assign_1"),
                     (UiPath.Core.Activities.ForEach<object>)this.Init(new UiPath.Core.Activities.ForEach<object>()

@@ -53,7 +53,7 @@ namespace LanvaZo
                 Main_Expressions_TypedDataContext2 compiledDataContext = ((Main_Expressions_TypedDataContext2)(dataContextCache[0]));
                 return compiledDataContext.GetLocation<string>(compiledDataContext.ValueType___Expr0Get, compiledDataContext.ValueType___Expr0Set, expressionId, this.rootActivity, activityContext);
             }
-            // Directory.GetFiles(repertoireSelectionne)
+            // If(repertoireSelectionne Is Nothing, New String() {}, Directory.GetFiles(repertoireSelectionne))
             if ((expressionId == 1))
             {
                 System.Activities.XamlIntegration.CompiledDataContext[] dataContextCache = Main_Expressions_TypedDataContext2_ForReadOnly.GetCompiledDataContextCacheHelper(this.dataContextActivities, activityContext, this.rootActivity, this.forImplementation, 4);
@@ -139,7 +139,7 @@ namespace LanvaZo
                 Main_Expressions_TypedDataContext2 compiledDataContext = new Main_Expressions_TypedDataContext2(locations, true);
                 return compiledDataContext.GetLocation<string>(compiledDataContext.ValueType___Expr0Get, compiledDataContext.ValueType___Expr0Set);
             }
-            // Directory.GetFiles(repertoireSelectionne)
+            // If(repertoireSelectionne Is Nothing, New String() {}, Directory.GetFiles(repertoireSelectionne))
             if ((expressionId == 1))
             {
                 Main_Expressions_TypedDataContext2_ForReadOnly compiledDataContext = new Main_Expressions_TypedDataContext2_ForReadOnly(locations, true);
@@ -194,7 +194,7 @@ namespace LanvaZo
                 expressionId = 0;
                 return true;
             }
-            if (((!isReference && ((type == typeof(string[])) && ((Microsoft.VisualBasic.CompilerServices.Operators.CompareString(expressionText, "Directory.GetFiles(repertoireSelectionne)", false) == 0) && Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))))))
+            if (((!isReference && ((type == typeof(string[])) && ((Microsoft.VisualBasic.CompilerServices.Operators.CompareString(expressionText, "If(repertoireSelectionne Is Nothing, New String() {}, Directory.GetFiles(repertoireSelectionne))", false) == 0) && Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0))))))
             {
                 expressionId = 1;
                 return true;
@@ -743,14 +743,14 @@ namespace LanvaZo
 
             internal System.Linq.Expressions.Expression __Expr1GetTree()
             {
-                System.Linq.Expressions.Expression<System.Func<string[]>> exp = () => System.IO.Directory.GetFiles(this.repertoireSelectionne);
+                System.Linq.Expressions.Expression<System.Func<string[]>> exp = () => this.repertoireSelectionne == null ? new string[0] : System.IO.Directory.GetFiles(this.repertoireSelectionne);
                 return base.RewriteExpressionTree(exp);
             }
 
             [System.Diagnostics.DebuggerHiddenAttribute()]
             public string[] __Expr1Get()
             {
-                return System.IO.Directory.GetFiles(this.repertoireSelectionne);
+                return this.repertoireSelectionne == null ? new string[0] : System.IO.Directory.GetFiles(this.repertoireSelectionne);
             }
 
             public string[] ValueType___Expr1Get()

@@ -78,7 +78,7 @@ Public Class Main_Expressions
             ' directly.
             Return currentContext.GetLocation(Of String)(AddressOf currentContext.ValueType___Expr0Get, AddressOf currentContext.ValueType___Expr0Set, expressionId, rootActivity, activityContext)
         End If
-        ' Directory.GetFiles(repertoireSelectionne)
+        ' If(repertoireSelectionne Is Nothing, New String() {}, Directory.GetFiles(repertoireSelectionne))
         If expressionId = 1 Then
             ' Slot 1 is shared by every value expression that reads only the three variables: ids
             ' 1, 3, 6, 7 and 9.
@@ -185,7 +185,7 @@ Public Class Main_Expressions
             Dim currentContext = New Main_Expressions_TypedDataContext2(locations, True)
             Return currentContext.GetLocation(Of String)(AddressOf currentContext.ValueType___Expr0Get, AddressOf currentContext.ValueType___Expr0Set)
         End If
-        ' Directory.GetFiles(repertoireSelectionne)
+        ' If(repertoireSelectionne Is Nothing, New String() {}, Directory.GetFiles(repertoireSelectionne))
         If expressionId = 1 Then
             ' Value expressions only read, so they use the read-only context and return the value
             ' itself.
@@ -248,8 +248,8 @@ Public Class Main_Expressions
             expressionId = 0
             Return True
         End If
-        ' Directory.GetFiles(repertoireSelectionne)
-        If Not isReference AndAlso type Is GetType(System.String()) AndAlso expressionText = "Directory.GetFiles(repertoireSelectionne)" AndAlso Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, True, 0) Then
+        ' If(repertoireSelectionne Is Nothing, New String() {}, Directory.GetFiles(repertoireSelectionne))
+        If Not isReference AndAlso type Is GetType(System.String()) AndAlso expressionText = "If(repertoireSelectionne Is Nothing, New String() {}, Directory.GetFiles(repertoireSelectionne))" AndAlso Main_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, True, 0) Then
             expressionId = 1
             Return True
         End If
@@ -317,7 +317,7 @@ Public Class Main_Expressions
             ' an offset.
             Return New Main_Expressions_TypedDataContext2(locationReferences).__Expr0GetTree()
         End If
-        ' Directory.GetFiles(repertoireSelectionne)
+        ' If(repertoireSelectionne Is Nothing, New String() {}, Directory.GetFiles(repertoireSelectionne))
         If expressionId = 1 Then
             Return New Main_Expressions_TypedDataContext2_ForReadOnly(locationReferences).__Expr1GetTree()
         End If
@@ -790,17 +790,17 @@ Public Class Main_Expressions
 
         Friend Function __Expr1GetTree() As System.Linq.Expressions.Expression
             ' This tree must stay identical to the body of __Expr1Get. Change both together.
-            Dim tree As System.Linq.Expressions.Expression(Of Func(Of String())) = Function() System.IO.Directory.GetFiles(repertoireSelectionne)
+            Dim tree As System.Linq.Expressions.Expression(Of Func(Of String())) = Function() If(repertoireSelectionne Is Nothing, New String() {}, System.IO.Directory.GetFiles(repertoireSelectionne))
             Return MyBase.RewriteExpressionTree(tree)
         End Function
 
         <System.Diagnostics.DebuggerHidden()>
         Public Function __Expr1Get() As String()
-            ' Directory.GetFiles throws ArgumentNullException for Nothing, ArgumentException for
-            ' an empty or blank path, and DirectoryNotFoundException when the folder does not
-            ' exist. It returns full paths for files in that folder only, not in subfolders, in no
-            ' guaranteed order. An empty folder gives an empty array.
-            Return System.IO.Directory.GetFiles(repertoireSelectionne)
+            ' Nothing (a cancelled dialog) gives an empty array. Directory.GetFiles throws
+            ' ArgumentException for an empty or blank path, and DirectoryNotFoundException when the
+            ' folder does not exist. It returns full paths for files in that folder only, not in
+            ' subfolders, in no guaranteed order. An empty folder gives an empty array.
+            Return If(repertoireSelectionne Is Nothing, New String() {}, System.IO.Directory.GetFiles(repertoireSelectionne))
         End Function
 
         Public Function ValueType___Expr1Get() As String()

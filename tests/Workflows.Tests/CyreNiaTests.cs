@@ -26,6 +26,20 @@ namespace Workflows.Tests
         }
 
         [Fact]
+        public void ACancelledFolderDialogListsAndDeletesNothing()
+        {
+            using var robot = new Robot();
+            File.WriteAllText(robot.PathOf("a.txt"), "a");
+
+            var (exitCode, output) = robot.Run("CyreNia_Main");
+
+            Assert.Equal(0, exitCode);
+            Assert.Contains("Liste des fichiers : \n", output);
+            Assert.Contains("Suppression des fichiers terminée", output);
+            Assert.True(File.Exists(robot.PathOf("a.txt")));
+        }
+
+        [Fact]
         public void AFolderThatDoesNotExistEndsTheRunBeforeAnyDeletion()
         {
             using var robot = new Robot();

@@ -34,5 +34,16 @@ namespace Workflows.Tests
             Assert.Equal(0, exitCode);
             Assert.Equal(new[] { "Sélection du répertoire (dossier) :", "", "Listage terminé", "" }, output.Replace("\r", "").Split('\n'));
         }
+
+        [Fact]
+        public void ACancelledFolderDialogShowsAnEmptyList()
+        {
+            using var robot = new Robot();
+
+            var (exitCode, output) = robot.Run("LanvaZo_Main");
+
+            Assert.Equal(0, exitCode);
+            Assert.Equal(new[] { "Sélection du répertoire (dossier) :", "", "Listage terminé", "" }, output.Replace("\r", "").Split('\n'));
+        }
     }
 }

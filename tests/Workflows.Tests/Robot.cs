@@ -26,7 +26,8 @@ namespace Workflows.Tests
             var printed = new StringWriter();
             try
             {
-                Console.SetIn(new StringReader(string.Join("\n", inputLines) + "\n"));
+                // No input lines: the console is at its end, as when a dialog is cancelled.
+                Console.SetIn(new StringReader(inputLines.Length == 0 ? "" : string.Join("\n", inputLines) + "\n"));
                 Console.SetOut(printed);
                 Console.SetError(printed);
                 Directory.SetCurrentDirectory(Folder);
